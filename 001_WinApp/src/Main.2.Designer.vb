@@ -1,0 +1,50 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DatenLadenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DatenSpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DatenSpeichernUnterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OFD_Main As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents MS_Main As System.Windows.Forms.MenuStrip
+    Friend WithEvents LV_Namen As System.Windows.Forms.ListView
+    Friend WithEvents SFD_Main As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents CB_Gender As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents CB_Zeichnung As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LV_Zeiten As System.Windows.Forms.ListView
+    Friend WithEvents CB_Arten As System.Windows.Forms.ComboBox
+    Friend WithEvents TB_TagF As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Anzahl As System.Windows.Forms.TextBox
+    Friend WithEvents CH1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CH2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents TB_Gewicht As System.Windows.Forms.TextBox
+    Friend WithEvents CH3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CH4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Btn_ZUeber As System.Windows.Forms.Button
+    Friend WithEvents CMS_Zeiten As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents LöschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_ZAendern As System.Windows.Forms.Button
+    Friend WithEvents LV_Haut As System.Windows.Forms.ListView
+    Friend WithEvents CH_H1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CH_H2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents TB_HautDat As System.Windows.Forms.TextBox
+    Friend WithEvents TB_HautBem As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_ZDate As System.Windows.Forms.Button
+    Friend WithEvents Btn_HDate As System.Windows.Forms.Button
+    Friend WithEvents Btn_HUeber As System.Windows.Forms.Button
+    Friend WithEvents Btn_HAendern As System.Windows.Forms.Button
+    Friend WithEvents CMS_Haut As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents LöschenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CB_10 As System.Windows.Forms.ComboBox
+    Friend WithEvents CB_01 As System.Windows.Forms.ComboBox
+    Friend WithEvents LV_Gewicht As System.Windows.Forms.ListView
+    Friend WithEvents CH10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CH11 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents TB_K_G As System.Windows.Forms.TextBox
+    Friend WithEvents TB_K_D As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Kaendern As System.Windows.Forms.Button
+End Class

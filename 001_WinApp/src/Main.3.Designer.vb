@@ -1,0 +1,62 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_Kueber As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents LV_Gelege As System.Windows.Forms.ListView
+    Friend WithEvents CH20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CH21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CH22 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CH23 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents TB_Gelegt As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Geschlupft As System.Windows.Forms.TextBox
+    Friend WithEvents TB_GelegtZ As System.Windows.Forms.TextBox
+    Friend WithEvents TB_GeschlupftZ As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Gaendern As System.Windows.Forms.Button
+    Friend WithEvents Btn_GUeber As System.Windows.Forms.Button
+    Friend WithEvents TB_Verkauftfuer As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Verkaufan As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_VK1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_VK2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_VK3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_VK4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_EK1 As System.Windows.Forms.Label
+    Friend WithEvents NeueKornnatterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OFD_New As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SFD_New As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents StammdatenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FuttertiereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZeichnungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÜberToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents CMS_Korn As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents LöschenToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Picture As System.Windows.Forms.Button
+    Friend WithEvents PB_Snake As System.Windows.Forms.PictureBox
+    Friend WithEvents OFD_Picture As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents TT_Komplett As System.Windows.Forms.ToolTip
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents TS_Register As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TS_Website As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Lbl_Beta As System.Windows.Forms.Label
+    Friend WithEvents TimerBeta As System.Windows.Forms.Timer
+    Friend WithEvents TS_VersionStat As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents AnsichtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabelleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DruckerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PD_Datenblatt As System.Windows.Forms.PrintDialog
+
+End Class

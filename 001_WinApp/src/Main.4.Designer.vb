@@ -1,0 +1,56 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HilfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TB_FA_Z As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_Kosten As System.Windows.Forms.Panel
+    Friend WithEvents LV_DetailF As System.Windows.Forms.ListView
+    Friend WithEvents CH_T As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CH_A As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Btn_Detail As System.Windows.Forms.Button
+    Friend WithEvents CH_X As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LV_DetailFT As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Btn_DetailOff As System.Windows.Forms.Button
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Btn_DUeber As System.Windows.Forms.Button
+    Friend WithEvents TB_PreisD As System.Windows.Forms.TextBox
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents TB_AnzahlD As System.Windows.Forms.TextBox
+    Friend WithEvents TB_FutterD As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_CalculateD As System.Windows.Forms.Button
+    Friend WithEvents TB_SummeD As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents NamensschildToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DruckerNamensschilderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PD_NamenS As System.Windows.Forms.PrintDialog
+    Friend WithEvents BackupErstellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TS_Backup As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TB_verkauftam As System.Windows.Forms.TextBox
+    Friend WithEvents TB_dob As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Gekauftam As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TB_Gekauftfuer As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_EK2 As System.Windows.Forms.Label
+    Friend WithEvents TB_GekauftVon As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_EK4 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents CB_IntFutter As System.Windows.Forms.ComboBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents ÜbersichtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FütterungsintervalleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TB_Grund As System.Windows.Forms.TextBox
+    Friend WithEvents OptionenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerkaufsformularToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_VK_Ein As System.Windows.Forms.Button
+    Friend WithEvents Btn_VK_AUS As System.Windows.Forms.Button
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_EK3 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+End Class

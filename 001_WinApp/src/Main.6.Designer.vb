@@ -1,0 +1,51 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CB_OhneFI As System.Windows.Forms.CheckBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_Gewicht As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_Details As System.Windows.Forms.Panel
+    Friend WithEvents DanksagungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FuttertierbestandToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Galerie As System.Windows.Forms.Button
+    Friend WithEvents SpielToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZeileMarkierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_verpaart As System.Windows.Forms.Button
+    Friend WithEvents NeuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeuToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeuToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeuToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Schlupf As System.Windows.Forms.Button
+    Friend WithEvents Pnl_letzteVerpaarung As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_verpaarung As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Verpaarungmit As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Verpaarungam As System.Windows.Forms.Label
+    Friend WithEvents AufzuchtboxenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pnl_Werbung As System.Windows.Forms.Panel
+    Friend WithEvents Label_Werbung As System.Windows.Forms.Label
+    Friend WithEvents PB_Werbung1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB_Werbung2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Tmr_Werbung As System.Windows.Forms.Timer
+    Friend WithEvents Pnl_Werbung2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_Werbung2 As System.Windows.Forms.Label
+    Friend WithEvents BGW1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents EinkaufVerkaufToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Stammbaum As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DuplizierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TierbestandToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PPD_Bestand As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents P_Bestand As System.Drawing.Printing.PrintDocument
+    Friend WithEvents GesamtfütterungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CSVExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OFD_Verkauf As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents VerkaufteSchlangenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AuswahlToolStripMenuItem As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents Pnl_Futtertiere As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_Allgemein As System.Windows.Forms.Panel
+    Public WithEvents Pnl_Haeutungen As System.Windows.Forms.Panel
+    Friend WithEvents DatenblattToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TerrarienToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BearbeitenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
