@@ -129,7 +129,7 @@ Public Class F_Interval
                         End Try
 
                         Try
-                            Rest = DateDiff(DateInterval.Day, Date.Today, NF, 1, 1)
+                            Rest = DateDiff(DateInterval.Day, Date.Today, NF, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
                         ' Rest is whole days from today to NF: tomorrow gives 1, today 0,
                         ' yesterday -1. Anything below -5000 becomes 0, which also covers an LF
                         ' left at Date.MinValue.

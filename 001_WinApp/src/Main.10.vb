@@ -318,6 +318,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub Btn_Picture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Picture.Click
+        Dim BName As String = ""
 
         ' Cleared first so that a cancelled or failed pick leaves no stale path.
         PBBild = ""

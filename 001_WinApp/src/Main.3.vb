@@ -38,22 +38,14 @@ Partial Public Class Main
 #Region "Prüfen ob gespeichert werden muss vor beenden"
     Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' SaveSchalter is 0 when nothing needs saving, 1 when there are unsaved changes, and 2
-        ' once leaving has been confirmed. Any other value lets the form close without calling
-        ' Application.Exit.
-        If SaveSchalter = 0 Then
-            Application.Exit()
-        ElseIf SaveSchalter = 1 Then
+        ' once leaving has been confirmed. Closing the main form ends the program.
+        If SaveSchalter = 1 Then
             ' The default button is No, so pressing Enter keeps the program open.
             If MessageBox.Show(Me, "Sie haben Ihre Änderungen noch nicht gespeichert, trotzdem Beenden?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
                 e.Cancel = True
             Else
-                ' Set to 2 before Application.Exit because Exit raises FormClosing again. At 2
-                ' that second pass exits without asking a second time.
                 SaveSchalter = 2
-                Application.Exit()
             End If
-        ElseIf SaveSchalter = 2 Then
-            Application.Exit()
         End If
     End Sub
 #End Region

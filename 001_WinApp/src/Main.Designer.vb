@@ -1425,7 +1425,7 @@ Partial Class Main
         '
         'TT_Komplett
         '
-        Me.TT_Komplett.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.TT_Komplett.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.TT_Komplett.ForeColor = System.Drawing.Color.LightGreen
         '
         'CB_IntFutter

@@ -251,8 +251,6 @@ Module ModulS
     Public VersionU As String
     Public VersionP As String
 
-    Declare Auto Function WritePrivateProfileString Lib "Kernel32" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Int32
-    Declare Auto Function GetPrivateProfileString Lib "Kernel32" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Int32, ByVal lpFileName As String) As Int32
 
     ''' <summary>
     ''' Returns the value of Key in section Sect. With a default of Nothing, a missing section or

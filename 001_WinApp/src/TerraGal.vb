@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.io.Directory
 Imports System.io.File
-Imports System.String
 Imports System.Text
 Imports Microsoft.VisualBasic.FileIO
 Imports Microsoft.Win32
