@@ -25,6 +25,31 @@ Module Programmordner
         WinApp.ModulS.AppPathV = Ordner
     End Sub
 
+    ''' <summary>
+    ''' Main behind the licence check: created through the program's own classes, then loaded by
+    ''' Main's own loaders as Main_Load would. Master data files the test has not written are
+    ''' given the samples that Main offers to create.
+    ''' </summary>
+    Public Function Hauptfenster() As WinApp.Main
+        Vorgeben("Zeich.txt", "Amelanistic", "Snow")
+        Vorgeben("Futter.txt", "Babymaus Euro 0,15 Menge 0 Meldebestand 0", "Maus Euro 0,90 Menge 0 Meldebestand 0")
+        Vorgeben("Terra.txt", "Terrarium Nr.1", "Terrarium Nr.2")
+        Vorgeben("Gattung.txt", "Pantherophis guttatus", "Pantherophis obsoletus")
+        Dim f As New WinApp.Main
+        f.AppPath = Ordner
+        WinApp.ModulS.AppPathV = Ordner
+        f.Zeichnung_laden()
+        f.Futter_laden()
+        f.Terra_laden()
+        f.Gattung_Laden()
+        f.Treeview_Fuellen()
+        Return f
+    End Function
+
+    Private Sub Vorgeben(ByVal Name As String, ParamArray Zeilen() As String)
+        If Not File.Exists(Path.Combine(Ordner, Name)) Then File.WriteAllText(Path.Combine(Ordner, Name), String.Join(vbCrLf, Zeilen) & vbCrLf, Text.Encoding.Default)
+    End Sub
+
     ''' <summary>Calls a form's private handler as its event would.</summary>
     Public Function Aufrufen(ByVal Ziel As Object, ByVal Name As String, ParamArray Argumente() As Object) As Object
         Return Ziel.GetType().GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Ziel, Argumente)

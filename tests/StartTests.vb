@@ -17,6 +17,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Main_laedt_hinter_der_Lizenzpruefung_die_Stammdaten()
+        Programmordner.Leeren()
+        Dim f As WinApp.Main = Programmordner.Hauptfenster()
+        Assert.Equal(2, f.CB_Zeichnung.Items.Count)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub KNVStart_startet_mit_Starter_und_listet_die_Tiere()
         Programmordner.Leeren()
         Dim Zeilen(15) As String
