@@ -12,6 +12,8 @@ Namespace My
         ''' </summary>
         Friend Shared Sub WindowsZeilenende()
             GetType(Environment).GetField("nl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.SetValue(Nothing, vbCrLf)
+            ' Writers take their line end from this field, once set from the one above.
+            GetType(IO.TextWriter).GetField("s_coreNewLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.SetValue(Nothing, vbCrLf.ToCharArray())
         End Sub
 
     End Class
