@@ -12,7 +12,9 @@ Public Class StartTests
         Programmordner.Leeren()
         Dim f As Form = Hauptformular(New WinApp.My.MyApplication())
         Assert.IsType(Of WinApp.Main)(f)
-        Assert.Equal(vbCrLf, Environment.NewLine)
+        Dim w As New StringWriter
+        w.WriteLine()
+        Assert.Equal(vbCrLf, w.ToString())
         f.Dispose()
     End Sub
 
