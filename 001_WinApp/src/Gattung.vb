@@ -89,7 +89,7 @@ Public Class Gattung
 
 
         Try
-            Sreader = New System.IO.StreamReader(AppPath & "\Gattung.txt")
+            Sreader = New System.IO.StreamReader(AppPath & "\Gattung.txt", Encoding.UTF7)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text2 = Split(strContents, vbNewLine)

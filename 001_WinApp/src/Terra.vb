@@ -96,7 +96,7 @@ Public Class Terra
         AppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
 
         Try
-            Sreader = New IO.StreamReader(AppPath & "\Terra.txt")
+            Sreader = New IO.StreamReader(AppPath & "\Terra.txt", System.Text.Encoding.UTF7)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
 
@@ -201,6 +201,7 @@ Public Class Terra
 
         Dim lvzlist As ListView.ListViewItemCollection = LV_Zeich.Items
         lvz = lvzlist.Add(TB_Zeich.Text)
+        lvz.Focused = True
         lvzlist = Nothing
         TB_Zeich.Text = ""
         SaveSchalter = 1
@@ -254,6 +255,9 @@ Public Class Terra
         TB_InventarPreis.Text = ""
         TB_MassnahmeDat.Text = ""
         TB_MassnahmeBem.Text = ""
+        PB_Terra.Image = Nothing
+        BildS = ""
+        Bildpfad = ""
         TB_Zeich.Focus()
         Deaktivieren()
     End Sub
@@ -284,7 +288,7 @@ Public Class Terra
             If LV_Zeich.FocusedItem.SubItems(0).Text <> Nothing Then
                 If File.Exists(AppPathV & "\Terra\" & LV_Zeich.FocusedItem.SubItems(0).Text) = True Then
 
-                    Dim FS As New FileStream(AppPathV & "\Terra\" & LV_Zeich.FocusedItem.SubItems(0).Text, FileMode.Open)
+                    Dim FS As New FileStream(AppPathV & "\Terra\" & LV_Zeich.FocusedItem.SubItems(0).Text, FileMode.Create)
                     Dim SW As New StreamWriter(FS, System.Text.Encoding.Default)
 
                     'Daten
@@ -459,6 +463,8 @@ Public Class Terra
         LV_Inventar.Items.Clear()
         LV_Massnahme.Items.Clear()
         PB_Terra.Image = Nothing
+        BildS = ""
+        Bildpfad = ""
         If Not System.IO.Directory.Exists(AppPathV & "\Terra") Then 'Wenn das Verzeichnis noch nicht existiert:
             System.IO.Directory.CreateDirectory(AppPathV & "\Terra")
         End If
@@ -477,10 +483,10 @@ Public Class Terra
                 LV_Inventar_L()
                 ' If the picture file is missing, the error is skipped and the box stays empty.
                 ' Bildpfad is still taken from the file.
-                PB_Terra.Image = Image.FromFile(Mid(Text1(1), InStr(1, Text1(1), " "), 999))
+                PB_Terra.Image = Image.FromFile(Trim(Mid(Text1(1), InStr(1, Text1(1), " "), 999)))
                 PB_Terra.SizeMode = PictureBoxSizeMode.StretchImage
 
-                Bildpfad = Mid(Text1(1), InStr(1, Text1(1), " "), 999)
+                Bildpfad = Trim(Mid(Text1(1), InStr(1, Text1(1), " "), 999))
             End If
         End If
 
@@ -825,6 +831,8 @@ Public Class Terra
             Else
                 PB_Terra.Image = Nothing
                 PBBild = ""
+                BildS = ""
+                Bildpfad = ""
             End If
             Btn_Save_Click(Nothing, Nothing)
             cd = Nothing
@@ -839,6 +847,8 @@ Public Class Terra
             reply = MsgBox("Wollen Sie das Bild wirklich löschen?", MsgBoxStyle.YesNo, "Bild löschen...")
             If reply = vbYes Then
                 PB_Terra.Image = Nothing
+                BildS = ""
+                Bildpfad = ""
                 SaveSchalter = 1
             End If
         Catch

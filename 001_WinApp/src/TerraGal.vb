@@ -113,7 +113,7 @@ Public Class TerraGal
         ' The picture comes from the B line. A file that fails to load leaves the slot blank
         ' instead of stopping the remaining slots.
         Try
-            PB_Snake01.Image = Image.FromFile(Mid(Text1(1), InStr(1, Text1(1), " "), 999))
+            PB_Snake01.Image = Image.FromFile(Trim(Mid(Text1(1), InStr(1, Text1(1), " "), 999)))
             PB_Snake01.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             ' A saved empty path ("B0001 ") leaves just " " of length 1, so values of two
@@ -145,7 +145,7 @@ Public Class TerraGal
         End Try
 
         Try
-            PB_Snake02.Image = Image.FromFile(Mid(Text1(5), InStr(1, Text1(5), " "), 999))
+            PB_Snake02.Image = Image.FromFile(Trim(Mid(Text1(5), InStr(1, Text1(5), " "), 999)))
             PB_Snake02.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(5), InStr(1, Text1(5), " "), 999).Length > 2 Then
@@ -175,7 +175,7 @@ Public Class TerraGal
         End Try
 
         Try
-            PB_Snake03.Image = Image.FromFile(Mid(Text1(9), InStr(1, Text1(9), " "), 999))
+            PB_Snake03.Image = Image.FromFile(Trim(Mid(Text1(9), InStr(1, Text1(9), " "), 999)))
             PB_Snake03.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(9), InStr(1, Text1(9), " "), 999).Length > 2 Then
@@ -204,7 +204,7 @@ Public Class TerraGal
         End Try
 
         Try
-            PB_Snake04.Image = Image.FromFile(Mid(Text1(13), InStr(1, Text1(13), " "), 999))
+            PB_Snake04.Image = Image.FromFile(Trim(Mid(Text1(13), InStr(1, Text1(13), " "), 999)))
             PB_Snake04.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(13), InStr(1, Text1(13), " "), 999).Length > 2 Then
@@ -233,7 +233,7 @@ Public Class TerraGal
         End Try
 
         Try
-            PB_Snake05.Image = Image.FromFile(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
+            PB_Snake05.Image = Image.FromFile(Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999)))
             PB_Snake05.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(17), InStr(1, Text1(17), " "), 999).Length > 2 Then
@@ -262,7 +262,7 @@ Public Class TerraGal
         End Try
 
         Try
-            PB_Snake06.Image = Image.FromFile(Mid(Text1(21), InStr(1, Text1(21), " "), 999))
+            PB_Snake06.Image = Image.FromFile(Trim(Mid(Text1(21), InStr(1, Text1(21), " "), 999)))
             PB_Snake06.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(21), InStr(1, Text1(21), " "), 999).Length > 2 Then
@@ -291,7 +291,7 @@ Public Class TerraGal
         End Try
 
         Try
-            PB_Snake07.Image = Image.FromFile(Mid(Text1(25), InStr(1, Text1(25), " "), 999))
+            PB_Snake07.Image = Image.FromFile(Trim(Mid(Text1(25), InStr(1, Text1(25), " "), 999)))
             PB_Snake07.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(25), InStr(1, Text1(25), " "), 999).Length > 2 Then
@@ -320,7 +320,7 @@ Public Class TerraGal
         End Try
 
         Try
-            PB_Snake08.Image = Image.FromFile(Mid(Text1(29), InStr(1, Text1(29), " "), 999))
+            PB_Snake08.Image = Image.FromFile(Trim(Mid(Text1(29), InStr(1, Text1(29), " "), 999)))
             PB_Snake08.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(29), InStr(1, Text1(29), " "), 999).Length > 2 Then

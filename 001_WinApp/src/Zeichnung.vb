@@ -39,7 +39,7 @@ Public Class Zeichnung
 
 
         Try
-            Sreader = New StreamReader(AppPath + "\Zeich.txt")
+            Sreader = New StreamReader(AppPath + "\Zeich.txt", Encoding.UTF7)
 
             strContents = Sreader.ReadToEnd
             Sreader.Close()
