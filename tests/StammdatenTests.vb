@@ -111,17 +111,23 @@ Public Class StammdatenTests
         a.BildS = Bild
         Programmordner.Aufrufen(a, "Btn_Save_Click", Nothing, EventArgs.Empty)
         Waehlen(a.LV_Zeich, 1)
-        Programmordner.Aufrufen(a, "Btn_Save_Click", Nothing, EventArgs.Empty)
         Assert.Null(a.PB_Terra.Image)
+        a.TB_MassnahmeDat.Text = "03.02.2024" : a.TB_MassnahmeBem.Text = "Reinigung"
+        Programmordner.Aufrufen(a, "Btn_MassnahmeNeu_Click", Nothing, EventArgs.Empty)
+        Programmordner.Aufrufen(a, "Btn_Save_Click", Nothing, EventArgs.Empty)
+        Programmordner.Aufrufen(a, "Btn_New_Click", Nothing, EventArgs.Empty)
+        a.TB_Zeich.Text = "Rack"
+        Programmordner.Aufrufen(a, "Btn_ZUeber_Click", Nothing, EventArgs.Empty)
         a.Close()
         Dim b As New WinApp.Terra
         b.Show()
-        Waehlen(b.LV_Zeich, 0)
+        Waehlen(b.LV_Zeich, 1)
         Assert.Equal(1, b.LV_Massnahme.Items.Count)
         Assert.Equal("64,40", Trim(b.TB_Summe.Text))
         Assert.NotNull(b.PB_Terra.Image)
         b.Close()
-        Assert.Equal("BILD ", File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Terra", "Terrarium Nr.2"))(1))
+        Assert.Equal({"TERRA Terrarium Nr.2", "BILD ", "MD000_0 03.02.2024", "MB000_0 Reinigung", "FREI1 ", "FREI2 ", "FREI3 "}, File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Terra", "Terrarium Nr.2")))
+        Assert.Equal("BILD ", File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Terra", "Rack"))(1))
         File.WriteAllText(Path.Combine(Programmordner.Ordner, "Terra", "Terrarium Nr.1.tgx"), "DATUM 01.01.2024" & vbCrLf & "B0001 " & Bild & vbCrLf & "S0001 Vorne" & vbCrLf & "T0001 Juni" & vbCrLf & "P0001 " & Bild & vbCrLf, Text.Encoding.Default)
         WinApp.ModulS.SnakeG = "Terrarium Nr.1"
         Dim g As New WinApp.TerraGal
