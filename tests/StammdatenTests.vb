@@ -2,13 +2,9 @@ Imports System.Reflection
 
 Public Class StammdatenTests
 
-    ''' <summary>
-    ''' Empty program folder and Main behind the licence check. The test host made its writers
-    ''' before the start code could set CRLF, so they are given it here as the start gives it.
-    ''' </summary>
+    ''' <summary>Empty program folder and Main behind the licence check.</summary>
     Private Shared Function Hauptfenster() As WinApp.Main
         Programmordner.Leeren()
-        GetType(TextWriter).GetField("s_coreNewLine", BindingFlags.NonPublic Or BindingFlags.Static)?.SetValue(Nothing, vbCrLf.ToCharArray())
         Return Programmordner.Hauptfenster()
     End Function
 
