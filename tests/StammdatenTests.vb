@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class StammdatenTests
 
     ''' <summary>Empty program folder and Main behind the licence check.</summary>
