@@ -77,9 +77,9 @@ Partial Public Class G_Futter
                 CB_Terra.Text = Trim(Mid(Text1(16), InStr(1, Text1(16), " "), 999))
 
                 Try
-                    PB_Snake.Image = Image.FromFile(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
+                    Bildpfad = Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
+                    PB_Snake.Image = Image.FromFile(Bildpfad)
                     PB_Snake.SizeMode = PictureBoxSizeMode.StretchImage
-                    Bildpfad = Mid(Text1(17), InStr(1, Text1(17), " "), 999)
                 Catch
                     If Mid(Text1(17), InStr(1, Text1(17), " "), 999).Length > 2 Then
                         PB_Snake.Image = Nothing
@@ -248,9 +248,9 @@ Partial Public Class G_Futter
 
                 Dim Durchlauf As Integer = 0
 
-                ' Rows are sorted as dates on column 0 before writing, so the _0, _1, ... suffixes
+                ' Rows are sorted as dates on column 1 before writing, so the _0, _1, ... suffixes
                 ' follow that order.
-                LV_Zeiten.ListViewItemSorter = New lvsorter(Of DateTime)(0)
+                LV_Zeiten.ListViewItemSorter = New lvsorter(Of DateTime)(1)
 
                 Me.Cursor = Cursors.WaitCursor
 
@@ -272,7 +272,7 @@ Partial Public Class G_Futter
 
                 Next
 
-                LV_Zeiten.ListViewItemSorter = New lvsorter(Of DateTime)(0)
+                LV_Zeiten.ListViewItemSorter = New lvsorter(Of DateTime)(1)
 
                 Durchlauf = 0
 

@@ -303,13 +303,12 @@ Partial Public Class G_Futter
                 Try
                     ' Swaps the rewritten file in. Futter.txt is deleted first because File.Copy
                     ' without overwrite throws when the target exists. FutterN.txt is deleted last
-                    ' so the next CreateNew in Bestand_Minus can succeed. Windows file names
-                    ' ignore case, so Futtern.txt is the file Bestand_Minus wrote.
-                    Dim KustFile As Boolean = System.IO.File.Exists(AppPath & "\Futtern.txt")
+                    ' so the next CreateNew in Bestand_Minus can succeed.
+                    Dim KustFile As Boolean = System.IO.File.Exists(AppPath & "\FutterN.txt")
                     If KustFile = True Then
                         System.IO.File.Delete(AppPath & "\Futter.txt")
-                        System.IO.File.Copy(AppPath & "\Futtern.txt", AppPath & "\Futter.txt")
-                        System.IO.File.Delete(AppPath & "\Futtern.txt")
+                        System.IO.File.Copy(AppPath & "\FutterN.txt", AppPath & "\Futter.txt")
+                        System.IO.File.Delete(AppPath & "\FutterN.txt")
                     End If
                 Catch : End Try
             End If

@@ -79,7 +79,7 @@ Public Class Gallery
         Catch
         End Try
         Try
-            PB_Snake01.Image = Image.FromFile((Mid(Text1(1), InStr(1, Text1(1), " "), 999)))
+            PB_Snake01.Image = Image.FromFile(Trim(Mid(Text1(1), InStr(1, Text1(1), " "), 999)))
             PB_Snake01.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             ' The Mid result still starts with the separating space, so an empty B line has length
@@ -108,7 +108,7 @@ Public Class Gallery
         Catch
         End Try
         Try
-            PB_Snake02.Image = Image.FromFile((Mid(Text1(5), InStr(1, Text1(5), " "), 999)))
+            PB_Snake02.Image = Image.FromFile(Trim(Mid(Text1(5), InStr(1, Text1(5), " "), 999)))
             PB_Snake02.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(5), InStr(1, Text1(5), " "), 999).Length > 2 Then
@@ -133,7 +133,7 @@ Public Class Gallery
         Catch
         End Try
         Try
-            PB_Snake03.Image = Image.FromFile((Mid(Text1(9), InStr(1, Text1(9), " "), 999)))
+            PB_Snake03.Image = Image.FromFile(Trim(Mid(Text1(9), InStr(1, Text1(9), " "), 999)))
             PB_Snake03.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(9), InStr(1, Text1(9), " "), 999).Length > 2 Then
@@ -158,7 +158,7 @@ Public Class Gallery
         Catch
         End Try
         Try
-            PB_Snake04.Image = Image.FromFile((Mid(Text1(13), InStr(1, Text1(13), " "), 999)))
+            PB_Snake04.Image = Image.FromFile(Trim(Mid(Text1(13), InStr(1, Text1(13), " "), 999)))
             PB_Snake04.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(13), InStr(1, Text1(13), " "), 999).Length > 2 Then
@@ -183,7 +183,7 @@ Public Class Gallery
         Catch
         End Try
         Try
-            PB_Snake05.Image = Image.FromFile((Mid(Text1(17), InStr(1, Text1(17), " "), 999)))
+            PB_Snake05.Image = Image.FromFile(Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999)))
             PB_Snake05.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(17), InStr(1, Text1(17), " "), 999).Length > 2 Then
@@ -208,7 +208,7 @@ Public Class Gallery
         Catch
         End Try
         Try
-            PB_Snake06.Image = Image.FromFile((Mid(Text1(21), InStr(1, Text1(21), " "), 999)))
+            PB_Snake06.Image = Image.FromFile(Trim(Mid(Text1(21), InStr(1, Text1(21), " "), 999)))
             PB_Snake06.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(21), InStr(1, Text1(21), " "), 999).Length > 2 Then
@@ -233,7 +233,7 @@ Public Class Gallery
         Catch
         End Try
         Try
-            PB_Snake07.Image = Image.FromFile((Mid(Text1(25), InStr(1, Text1(25), " "), 999)))
+            PB_Snake07.Image = Image.FromFile(Trim(Mid(Text1(25), InStr(1, Text1(25), " "), 999)))
             PB_Snake07.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(25), InStr(1, Text1(25), " "), 999).Length > 2 Then
@@ -258,7 +258,7 @@ Public Class Gallery
         Catch
         End Try
         Try
-            PB_Snake08.Image = Image.FromFile((Mid(Text1(29), InStr(1, Text1(29), " "), 999)))
+            PB_Snake08.Image = Image.FromFile(Trim(Mid(Text1(29), InStr(1, Text1(29), " "), 999)))
             PB_Snake08.SizeMode = PictureBoxSizeMode.StretchImage
         Catch
             If Mid(Text1(29), InStr(1, Text1(29), " "), 999).Length > 2 Then
@@ -699,6 +699,7 @@ Public Class Gallery
                     TB1_Snake01.Text = ""
                     TB2_Snake01.Text = ""
                     RTB_Snake01.Text = ""
+                    Bild01 = ""
                     Saveschalter = 1
                 Catch
                 End Try
@@ -714,6 +715,7 @@ Public Class Gallery
                     TB1_Snake02.Text = ""
                     TB2_Snake02.Text = ""
                     RTB_Snake02.Text = ""
+                    Bild02 = ""
                     Saveschalter = 1
                 Catch
                 End Try
@@ -729,6 +731,7 @@ Public Class Gallery
                     TB1_Snake03.Text = ""
                     TB2_Snake03.Text = ""
                     RTB_Snake03.Text = ""
+                    Bild03 = ""
                     Saveschalter = 1
                 Catch
                 End Try
@@ -744,6 +747,7 @@ Public Class Gallery
                     TB1_Snake04.Text = ""
                     TB2_Snake04.Text = ""
                     RTB_Snake04.Text = ""
+                    Bild04 = ""
                     Saveschalter = 1
                 Catch
                 End Try
@@ -759,6 +763,7 @@ Public Class Gallery
                     TB1_Snake05.Text = ""
                     TB2_Snake05.Text = ""
                     RTB_Snake05.Text = ""
+                    Bild05 = ""
                     Saveschalter = 1
                 Catch
                 End Try
@@ -774,6 +779,7 @@ Public Class Gallery
                     TB1_Snake06.Text = ""
                     TB2_Snake06.Text = ""
                     RTB_Snake06.Text = ""
+                    Bild06 = ""
                     Saveschalter = 1
                 Catch
                 End Try
@@ -789,6 +795,7 @@ Public Class Gallery
                     TB1_Snake07.Text = ""
                     TB2_Snake07.Text = ""
                     RTB_Snake07.Text = ""
+                    Bild07 = ""
                     Saveschalter = 1
                 Catch
                 End Try
@@ -804,6 +811,7 @@ Public Class Gallery
                     TB1_Snake08.Text = ""
                     TB2_Snake08.Text = ""
                     RTB_Snake08.Text = ""
+                    Bild08 = ""
                     Saveschalter = 1
                 Catch
                 End Try
@@ -820,41 +828,49 @@ Public Class Gallery
                 TB1_Snake01.Text = ""
                 TB2_Snake01.Text = ""
                 RTB_Snake01.Text = ""
+                Bild01 = ""
                 '-------------------------------------------
                 PB_Snake02.Image = Nothing
                 TB1_Snake02.Text = ""
                 TB2_Snake02.Text = ""
                 RTB_Snake02.Text = ""
+                Bild02 = ""
                 '-------------------------------------------
                 PB_Snake03.Image = Nothing
                 TB1_Snake03.Text = ""
                 TB2_Snake03.Text = ""
                 RTB_Snake03.Text = ""
+                Bild03 = ""
                 '-------------------------------------------
                 PB_Snake04.Image = Nothing
                 TB1_Snake04.Text = ""
                 TB2_Snake04.Text = ""
                 RTB_Snake04.Text = ""
+                Bild04 = ""
                 '-------------------------------------------
                 PB_Snake05.Image = Nothing
                 TB1_Snake05.Text = ""
                 TB2_Snake05.Text = ""
                 RTB_Snake05.Text = ""
+                Bild05 = ""
                 '-------------------------------------------
                 PB_Snake06.Image = Nothing
                 TB1_Snake06.Text = ""
                 TB2_Snake06.Text = ""
                 RTB_Snake06.Text = ""
+                Bild06 = ""
                 '-------------------------------------------
                 PB_Snake07.Image = Nothing
                 TB1_Snake07.Text = ""
                 TB2_Snake07.Text = ""
                 RTB_Snake07.Text = ""
+                Bild07 = ""
                 '-------------------------------------------
                 PB_Snake08.Image = Nothing
                 TB1_Snake08.Text = ""
                 TB2_Snake08.Text = ""
                 RTB_Snake08.Text = ""
+                Bild08 = ""
                 Saveschalter = 1
             Catch
             End Try

@@ -225,7 +225,7 @@ Public Class Steckbrief
         RTB_Steckbrief.SaveFile(Datei, RichTextBoxStreamType.RichText)
         Try
             Dim WordP As New Process
-            Dim si As New ProcessStartInfo("Wordpad.exe")
+            Dim si As New ProcessStartInfo("wordpad.exe")
 
             ' "/p" has WordPad print the file. WaitForExit blocks this form's thread until WordPad
             ' ends. The wait cursor is set only after Start, so a failed start leaves the cursor
@@ -359,7 +359,7 @@ Public Class Steckbrief
         RTB_Steckbrief.SaveFile(Datei, RichTextBoxStreamType.RichText)
         Try
             Dim WordP As New Process
-            Dim si As New ProcessStartInfo("Wordpad.exe")
+            Dim si As New ProcessStartInfo("wordpad.exe")
 
             si.Arguments = "/p """ + Datei + """"
             si.CreateNoWindow = True
