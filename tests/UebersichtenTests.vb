@@ -6,14 +6,6 @@ Public Class UebersichtenTests
 
     Private Const Gattung As String = "Pantherophis guttatus"
 
-    ''' <summary>
-    ''' The test host has made its writers before Programmordner sets CRLF: Mono's TextWriter keeps
-    ''' the line end it read first, so it is set here for the writers the forms make.
-    ''' </summary>
-    Shared Sub New()
-        GetType(TextWriter).GetField("s_coreNewLine", BindingFlags.NonPublic Or BindingFlags.Static)?.SetValue(Nothing, vbCrLf.ToCharArray())
-    End Sub
-
     ''' <summary>Writes an animal record in the line order Main's save writes, with one feeding.</summary>
     Private Shared Sub Tier(ByVal Name As String, ByVal Geschlecht As String, ByVal Gatt As String, ByVal LetzteFuetterung As Date,
                             Optional ByVal Grund As String = "Normal", Optional ByVal Kauf As String = "", Optional ByVal Preis As String = "",
