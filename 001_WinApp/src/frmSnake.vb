@@ -100,6 +100,7 @@ Public Class frmSnake
 
     Private Sub frmSnake_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Code = AscToString(80, 76, 65, 67, 69, 72, 79, 76, 68, 69, 82)
+        AppPath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         ' If HS.ini is missing or unreadable, the labels keep their designer defaults.
         Try
             Decrypt()
@@ -233,7 +234,7 @@ Public Class frmSnake
     End Sub
 
 #Region "auf Tastendruck reagieren"
-    Private Sub frmSnake_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frmSnake_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown, pbField.KeyDown
         Select Case e.KeyCode
             Case Keys.Up
                 CurrentDirection = eDirection.Up
@@ -321,6 +322,23 @@ Public Class frmSnake
         ' A new round always starts at 100 ms per step.
         Me.tmrUpdateSnake.Interval = 100
         Me.Timer_Neu.Start()
+    End Sub
+
+    Private Sub Timer_Neu_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_Neu.Tick
+        Me.Counter -= 1
+        Me.Lbl_Neu.Text = Me.Counter
+        If Me.Counter = 0 Then
+            Me.Timer_Neu.Stop()
+            ResetField()
+            CurrentSnakePos = New Point(FieldWidth \ 2, FieldHeight \ 2)
+            CurrentSnakeLength = 3
+            CurrentDirection = eDirection.Right
+            Lbl_Points.Text = "0"
+            PB_Status.BackColor = Color.Green
+            Lbl_Status.Text = "auf Futtersuche..."
+            SetRndFood()
+            Call Btn_Start_Click(Nothing, Nothing)
+        End If
     End Sub
 
     Private Sub BeendenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
