@@ -1,14 +1,4 @@
-Imports System.Reflection
-
 Public Class StarterTests
-
-    ''' <summary>
-    ''' The test host made TextWriter's line end before Leeren set CRLF: writers then end lines
-    ''' with LF. This gives them the start's Windows line end, as in the running program.
-    ''' </summary>
-    Private Shared Sub Schreiber_mit_Windows_Zeilenende()
-        GetType(TextWriter).GetField("s_coreNewLine", BindingFlags.NonPublic Or BindingFlags.Static)?.SetValue(Nothing, vbCrLf.ToCharArray())
-    End Sub
 
     ''' <summary>Saves one animal through Main's own Speichern, with one feeding in its list.</summary>
     Private Shared Sub Tier_speichern(ByVal f As WinApp.Main, ByVal Name As String, ByVal Gefuettert As Date, ByVal Intervall As Integer, ByVal Grund As String)
@@ -23,7 +13,6 @@ Public Class StarterTests
     <Fact>
     Public Sub Starter_listet_Tage_und_Farben_aus_den_csx_Dateien_von_WinApp()
         Programmordner.Leeren()
-        Schreiber_mit_Windows_Zeilenende()
         WinApp.ModulS.O_Autosave = True
         Dim f As WinApp.Main = Programmordner.Hauptfenster()
         Tier_speichern(f, "Cleo", Date.Today, 7, "")
