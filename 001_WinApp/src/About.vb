@@ -2,12 +2,13 @@ Option Explicit On
 Public Class About
 
     ''' <summary>
-    ''' Hands the address to the shell, which opens it in the user's default program. Any failure
-    ''' shows one generic message instead of being thrown.
+    ''' Hands the address to the desktop's opener (xdg-open), which opens it in the user's default
+    ''' program: Mono 6.8 does not pass an address on to it by itself. Any failure shows one generic
+    ''' message instead of being thrown.
     ''' </summary>
     Private Shared Sub CallUrl(ByVal Url As String)
         Try
-            System.Diagnostics.Process.Start(Url)
+            System.Diagnostics.Process.Start("xdg-open", Chr(34) & Url & Chr(34))
         Catch
             MessageBox.Show("Unbekannter Fehler")
         End Try
@@ -38,7 +39,7 @@ Public Class About
                 MsgBox("In der Demoversion gibt es keinen Support!", MsgBoxStyle.Information, "Demoversion...")
             Else
                 ' The subject carries the version, e.g. "Schlangenverwaltung Ver. 1.2.6".
-                System.Diagnostics.Process.Start("mailto:info@reptile-shop.example?subject=Schlangenverwaltung Ver. " & Version)
+                CallUrl("mailto:info@reptile-shop.example?subject=Schlangenverwaltung Ver. " & Version)
             End If
         Catch
         End Try

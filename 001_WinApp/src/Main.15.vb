@@ -597,13 +597,14 @@ Partial Public Class Main
 
 
     ''' <summary>
-    ''' Process.Start opens the address with the system's default handler; any failure only shows a
-    ''' generic message.
+    ''' The desktop's opener (xdg-open) opens the address with the system's default handler, as
+    ''' Mono 6.8 does not pass an address on to it by itself; any failure only shows a generic
+    ''' message.
     ''' </summary>
     Private Shared Sub CallUrl(ByVal Url As String)
 
         Try
-            Process.Start(Url)
+            Process.Start("xdg-open", Chr(34) & Url & Chr(34))
         Catch
             MessageBox.Show("Unbekannter Fehler")
         End Try
