@@ -47,7 +47,7 @@ Public Class InfoTests
                 f.BGW_Update.RunWorkerAsync()
                 Dim U As WinApp.Update = Nothing
                 Dim Ende As Date = Date.Now.AddSeconds(10)
-                While f.BGW_Update.IsBusy AndAlso (U Is Nothing OrElse Not U.Visible) AndAlso Date.Now < Ende
+                While f.BGW_Update.IsBusy AndAlso (U Is Nothing OrElse Not U.Visible OrElse U.RTB_News.Text = "") AndAlso Date.Now < Ende
                     Application.DoEvents()
                     U = Application.OpenForms.OfType(Of WinApp.Update)().FirstOrDefault()
                 End While
