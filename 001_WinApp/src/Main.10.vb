@@ -388,6 +388,8 @@ Partial Public Class Main
                 Else
                     PB_Snake.Image = Nothing
                     PBBild = ""
+                    Bildpfad = ""
+                    TB_Bildpfad.Text = ""
                 End If
             End With
             ' Saves right after the picture choice, including after a cancel, which removes the
@@ -413,7 +415,7 @@ Partial Public Class Main
             Sreader.Close()
             Text1 = Split(strContents, vbNewLine)
 
-            Bildpfad = Mid(Text1(17), InStr(1, Text1(17), " "), 999)
+            Bildpfad = Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
             Sreader.Close()
         Catch
         End Try

@@ -305,7 +305,7 @@ Public Function ByteArrayToString(ByRef Barr As Byte()) As String
                         ' These master data files are copied again for every animal that takes
                         ' this branch, overwriting the copies made before.
                         Try
-                            System.IO.File.Copy(My.Application.Info.DirectoryPath & "\zeich.txt", O_BPath & "-" & Date.Today & "\zeich.txt", True)
+                            System.IO.File.Copy(My.Application.Info.DirectoryPath & "\Zeich.txt", O_BPath & "-" & Date.Today & "\Zeich.txt", True)
                         Catch
                         End Try
                         Try
@@ -321,7 +321,7 @@ Public Function ByteArrayToString(ByRef Barr As Byte()) As String
                         Catch
                         End Try
                         Try
-                            System.IO.File.Copy(My.Application.Info.DirectoryPath & "\Anzahl.txt", O_BPath & "-" & Date.Today & "\Anzahl.txt", True)
+                            System.IO.File.Copy(My.Application.Info.DirectoryPath & "\anzahl.txt", O_BPath & "-" & Date.Today & "\anzahl.txt", True)
                         Catch
                         End Try
                         Try

@@ -65,7 +65,7 @@ Partial Public Class Main
         ' cancel still completes.
         If O_Futterbestaende = True Then
             Try
-                File.Delete(AppPath + "\futtern.txt")
+                File.Delete(AppPath + "\Futtern.txt")
             Catch
             End Try
         End If
@@ -387,6 +387,7 @@ Partial Public Class Main
         Try
             PB_Snake.Image = Nothing
             Bildpfad = ""
+            TB_Bildpfad.Text = ""
             SaveSchalter = 1
             Saveall()
         Catch
@@ -428,9 +429,9 @@ Partial Public Class Main
             AppPathV & "\Verkauf\ " & "verschieben?", 4, "Verkauft....") = vbYes Then
                 ' A failed creation only shows a message. The existence check and the later moves
                 ' decide whether the sale goes on.
-                If System.IO.Directory.Exists(My.Application.Info.DirectoryPath & "\verkauf") = False Then
+                If System.IO.Directory.Exists(My.Application.Info.DirectoryPath & "\Verkauf") = False Then
                     Try
-                        System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\verkauf")
+                        System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\Verkauf")
                         MsgBox("Verzeichnis wurde erfolgreich erstellt!", vbInformation)
                     Catch ex As Exception
                         MsgBox("Konnte Verzeichnis nicht erstellen." & vbNewLine &
@@ -439,7 +440,7 @@ Partial Public Class Main
 
 
                 End If
-                Dim exists As Boolean = System.IO.Directory.Exists(My.Application.Info.DirectoryPath & "\verkauf")
+                Dim exists As Boolean = System.IO.Directory.Exists(My.Application.Info.DirectoryPath & "\Verkauf")
                 If exists = True Then
                 End If
                 ' An empty sale date either becomes today, saved at once with SaveSchalter set to
@@ -465,24 +466,24 @@ Partial Public Class Main
 
                 ' An existing file of the same name in verkauf aborts the sale before anything is
                 ' moved.
-                If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\verkauf\" & N) Then
+                If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Verkauf\" & N) Then
                     MsgBox("Datei" & vbNewLine & N & vbNewLine & "bereits vorhanden!" &
                            vbNewLine & "Vorgang wurde abgebrochen!", vbInformation, "Datei bereits vorhanden")
                     Exit Sub
                 End If
-                System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\verkauf")
+                System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\Verkauf")
                 ' N is the bare node text, so the move reads it relative to the current directory,
                 ' while the target is under the application directory.
-                System.IO.File.Move(N, My.Application.Info.DirectoryPath & "\verkauf\" & N)
+                System.IO.File.Move(N, My.Application.Info.DirectoryPath & "\Verkauf\" & N)
 
 
                 ' The .gal companion is moved only when no file of that name is already in
                 ' verkauf. If M cannot be moved, for example because it does not exist, the outer
                 ' Catch swallows the error and the stock list update below still runs.
-                If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\verkauf\" & M) Then
+                If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Verkauf\" & M) Then
                 Else
-                    System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\verkauf")
-                    System.IO.File.Move(M, My.Application.Info.DirectoryPath & "\verkauf\" & M)
+                    System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\Verkauf")
+                    System.IO.File.Move(M, My.Application.Info.DirectoryPath & "\Verkauf\" & M)
                 End If
             Else
                 MsgBox("Vorgang abbgebrochen", vbCritical, "Abbruch")

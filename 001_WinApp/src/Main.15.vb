@@ -103,9 +103,9 @@ Partial Public Class Main
             TB_Status.Text = Trim(Mid(Text1(15), InStr(1, Text1(15), " "), 999))
             CB_Terra.Text = Trim(Mid(Text1(16), InStr(1, Text1(16), " "), 999))
             Try
-                PB_Snake.Image = Image.FromFile(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
+                PB_Snake.Image = Image.FromFile(Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999)))
                 PB_Snake.SizeMode = PictureBoxSizeMode.StretchImage
-                Bildpfad = Mid(Text1(17), InStr(1, Text1(17), " "), 999)
+                Bildpfad = Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
             Catch
                 ' The untrimmed value still holds the separating space, so a line with only a
                 ' label yields one character and fails quietly; longer values raise the not-found
@@ -118,7 +118,7 @@ Partial Public Class Main
                 End If
             End Try
             Try
-                TB_Bildpfad.Text = Mid(Text1(17), InStr(1, Text1(17), " "), 999)
+                TB_Bildpfad.Text = Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
                 If Not TB_Bildpfad.Text = "" Then
                     PB_Snake.Image = Image.FromFile(TB_Bildpfad.Text)
                 End If

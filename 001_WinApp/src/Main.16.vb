@@ -457,7 +457,7 @@ Partial Public Class Main
                     'Image
                     Dim img As Image
                     Try
-                        img = Image.FromFile(Mid(TextB(17), InStr(1, TextB(17), " "), 999))
+                        img = Image.FromFile(Trim(Mid(TextB(17), InStr(1, TextB(17), " "), 999)))
                         ' x = 680 equals LeftMargin + 630, the position of the Bild header.
                         g.DrawImage(img, 680, TopMargin, 60, 60)
                     Catch

@@ -316,12 +316,12 @@ Partial Public Class Main
 
 
         'Schlüssel löschen bei Update
-        Dim dateiexistiert As Boolean = File.Exists(AppPath + "\futtern.txt")
+        Dim dateiexistiert As Boolean = File.Exists(AppPath + "\Futtern.txt")
 
 
         If dateiexistiert = True Then
             Try
-                File.Delete(AppPath + "\futtern.txt")
+                File.Delete(AppPath + "\Futtern.txt")
             Catch
             End Try
         End If

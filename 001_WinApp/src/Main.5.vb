@@ -407,11 +407,11 @@ Partial Public Class Main
     End Sub 'Demoversion
     Public Sub Futter_Anzahl()
 
-        ' An existing Anzahl.txt is left untouched.
-        If File.Exists(AppPathV & "\Anzahl.txt") Then
+        ' An existing anzahl.txt is left untouched.
+        If File.Exists(AppPathV & "\anzahl.txt") Then
             Exit Sub
         Else
-            Dim fs As New FileStream(AppPathV & "\Anzahl.txt", FileMode.Create)
+            Dim fs As New FileStream(AppPathV & "\anzahl.txt", FileMode.Create)
             Dim sw As New StreamWriter(fs)
             ' This writes only a line break, so the new file is not empty.
             sw.WriteLine("")

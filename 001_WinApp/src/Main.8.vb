@@ -121,9 +121,9 @@ Partial Public Class Main
         Text2 = Split(strContents, vbNewLine)
 
 
-        ' CreateNew throws if FutterN.txt already exists in the working directory. The caller's
+        ' CreateNew throws if Futtern.txt already exists in the working directory. The caller's
         ' empty Catch then skips the whole stock update, while the feeding row stays added.
-        Dim fs As New System.IO.FileStream("FutterN.txt", IO.FileMode.CreateNew)
+        Dim fs As New System.IO.FileStream("Futtern.txt", IO.FileMode.CreateNew)
         Dim sw As New System.IO.StreamWriter(fs, System.Text.Encoding.Default)
 
         Try
@@ -359,9 +359,9 @@ Partial Public Class Main
             TB_Status.Text = Trim(Mid(Text1(15), InStr(1, Text1(15), " "), 999))
             CB_Terra.Text = Trim(Mid(Text1(16), InStr(1, Text1(16), " "), 999))
             Try
-                PB_Snake.Image = Image.FromFile(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
+                PB_Snake.Image = Image.FromFile(Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999)))
                 PB_Snake.SizeMode = PictureBoxSizeMode.StretchImage
-                Bildpfad = Mid(Text1(17), InStr(1, Text1(17), " "), 999)
+                Bildpfad = Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
             Catch
                 ' The extracted path still starts with the separator space. Shorter values count
                 ' as "no picture" and are cleared without a message.
