@@ -233,4 +233,41 @@ Public Class MainTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Futterkosten_Ein_Uebernehmen_und_Berechnen()
+        File.WriteAllText(Path.Combine(Ordner, "Futter.txt"), "Maus Euro 0,90 Menge 10 Meldebestand 2" & vbCrLf, Encoding.Default)
+        Tier("Kaa.csx", "1.0", "", "FZ000_0 Maus", "FZA000_0 01.02.2020", "FZT000_0 2", "FZG000_0 ", "FZ000_1 Maus", "FZA000_1 08.02.2020", "FZT000_1 1", "FZG000_1 ")
+        Dim f As Main = Oeffnen("Kaa.csx")
+        Klick(f, "Btn_Detail_Click")
+        Assert.True(f.Pnl_Kosten.Visible)
+        Assert.Equal("2,7 " & O_Waehrung, f.TB_SummeD.Text)
+        Waehlen(f.LV_DetailFT, 0)
+        f.TB_PreisD.Text = "1,50"
+        Klick(f, "Btn_DUeber_Click")
+        Klick(f, "Btn_CalculateD_Click")
+        Assert.Equal("4,5 " & O_Waehrung, f.TB_SummeD.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Spaltenklick_sortiert_nach_Datum_auf_und_ab()
+        Tier("Kaa.csx", "1.0", "", "KZ000_0 90", "KZD000_0 01.12.2019", "KZ000_1 120", "KZD000_1 02.02.2020", "KZ000_2 100", "KZD000_2 15.01.2020")
+        Dim f As Main = Oeffnen("Kaa.csx")
+        Programmordner.Aufrufen(f, "LV_Gewicht_ColumnClick", f.LV_Gewicht, New ColumnClickEventArgs(1))
+        Assert.Equal({"90", "100", "120"}, f.LV_Gewicht.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        Programmordner.Aufrufen(f, "LV_Gewicht_ColumnClick", f.LV_Gewicht, New ColumnClickEventArgs(1))
+        Assert.Equal({"120", "100", "90"}, f.LV_Gewicht.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Umbenennen_Dialog_gibt_den_neuen_Namen_mit_Endung()
+        DateinameX = "Kaa.csx" : KlonenX = 0 : NeuerName = 0
+        Dim u As New umbenennen
+        u.Show()
+        u.TB_Neu.Text = "Abu"
+        Programmordner.Aufrufen(u, "Btn_OK_Click", u, EventArgs.Empty)
+        Assert.Equal({"Abu.csx", "1"}, {DateinameY, CStr(NeuerName)})
+    End Sub
+
 End Class
