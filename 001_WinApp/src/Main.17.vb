@@ -245,11 +245,8 @@ Partial Public Class Main
             ' Cancelling the dialog leaves files and tree untouched.
             If .ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
             FNAHE = .FileName
-            ' pos is the 0-based index of the last backslash, and Mid is 1-based, so pos + 2
-            ' starts right after it. For example, "C:\V\a.csx" gives pos 4, start 6, and the
-            ' result "a.csx".
-            pos = .FileName.LastIndexOf("\")
-            FNUHE = Mid(.FileName, pos + 2, 999)
+            ' The file name without its folder, whichever separator the dialog returns.
+            FNUHE = Path.GetFileName(.FileName)
             ' Stops before File.Move so an animal already in stock is never replaced. File.Move
             ' also throws when the target exists.
             If File.Exists(AppPathV & "\" & FNUHE) = True Then
