@@ -120,7 +120,7 @@ Public Class Datenblatt
         ' the photo is drawn again on every page.
         If CBPict = True Then
             Try
-                mypic = Image.FromFile(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
+                mypic = Image.FromFile(Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999)))
             Catch
                 mypic = Nothing
             End Try
@@ -509,6 +509,9 @@ nextKG:
                 End Try
                 PPV_Datenblatt.ShowDialog()
             Else
+                ' Mono's preview leaves its own controller on the document, which would send the print
+                ' to the preview again.
+                P_Datenblatt.PrintController = New StandardPrintController
                 P_Datenblatt.Print()
             End If
 

@@ -805,6 +805,9 @@ Public Class NamenS
             End If
 
         Else
+            ' Mono's preview leaves its own controller on the document, which would send the print
+            ' to the preview again.
+            P_NamenS.PrintController = New System.Drawing.Printing.StandardPrintController
             P_NamenS.Print()
         End If
 
@@ -928,11 +931,12 @@ Public Class NamenS
         Else
             With (PP_NamenS)
                 .Document = P_NamenS
-                ' Controls(1) must be the dialog's ToolStrip, otherwise CType throws. Hiding its
-                ' first item removes the print button, so the preview cannot send the job.
-                Dim toolStrip As ToolStrip = CType(.Controls(1), ToolStrip)
-                toolStrip.Items(0).Visible = False
-                toolStrip = Nothing
+                ' Hiding the first item of the dialog's tool bar removes the print button, so the
+                ' preview cannot send the job. Windows has a ToolStrip there, Mono a ToolBar.
+                For Each Leiste As Control In .Controls
+                    If TypeOf Leiste Is ToolStrip Then CType(Leiste, ToolStrip).Items(0).Visible = False
+                    If TypeOf Leiste Is ToolBar Then CType(Leiste, ToolBar).Buttons(0).Visible = False
+                Next
                 .Width = Windows.Forms.Screen.PrimaryScreen.Bounds.Width
                 .Height = Windows.Forms.Screen.PrimaryScreen.Bounds.Height
                 .WindowState = Windows.Forms.FormWindowState.Maximized

@@ -329,6 +329,9 @@ Public Class NamenSMesse
       End Try
       PP_Aufzucht.ShowDialog()
     Else
+      ' Mono's preview leaves its own controller on the document, which would send the print
+      ' to the preview again.
+      Aufzucht.PrintController = New StandardPrintController
       Aufzucht.Print()
     End If
     Me.TopMost = True
