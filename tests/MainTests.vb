@@ -13,9 +13,6 @@ Public Class MainTests
 
     Public Sub New()
         Programmordner.Leeren()
-        ' The test host has made its first TextWriter before Leeren: writers created later still
-        ' take their line end from this copy.
-        GetType(TextWriter).GetField("s_coreNewLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.SetValue(Nothing, vbCrLf.ToCharArray())
         Demo = 0
         Intervallgrund = ""
         O_Autosave = True
