@@ -136,14 +136,15 @@ Public Class StammdatenTests
     <Fact>
     Public Sub Info_zeigt_Groesse_der_Stammdaten_und_der_Config_ini()
         Dim f = Hauptfenster()
-        WinApp.ModulS.INISetValue(".\Config.ini", "Stammdaten", "Waehrung", "€")
+        ' The program's first start creates the file under this name (Main.4.vb, backup reminder).
+        WinApp.ModulS.INISetValue(".\config.ini", "Info", "Backup", "1")
         Dim a As New WinApp.Info_Datei
         a.Show()
         Programmordner.Aufrufen(a, "Btn_Futtertiere_Click", Nothing, EventArgs.Empty)
         Assert.Equal(New FileInfo(Path.Combine(Programmordner.Ordner, "Futter.txt")).Length & " Bytes", a.Lbl_Filesize.Text)
         Programmordner.Aufrufen(a, "Btn_Konfig_Click", Nothing, EventArgs.Empty)
-        Assert.Equal("Config.ini", a.Lbl_Dateiname.Text)
-        Assert.Equal(New FileInfo(Path.Combine(Programmordner.Ordner, "Config.ini")).Length & " Bytes", a.Lbl_Filesize.Text)
+        Assert.Equal("config.ini", a.Lbl_Dateiname.Text)
+        Assert.Equal(New FileInfo(Path.Combine(Programmordner.Ordner, "config.ini")).Length & " Bytes", a.Lbl_Filesize.Text)
         a.Close()
         f.Dispose()
     End Sub

@@ -127,7 +127,7 @@ Public Class Info_Datei
     ''' </summary>
     Private Sub Btn_Konfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Konfig.Click
         Try
-            Dateiname = AppPathV & "\Config.ini"
+            Dateiname = AppPathV & "\config.ini"
             Lbl_Dateiname.Text = Path.GetFileName(Dateiname)
             Lbl_Datentraeger.Text = Path.GetPathRoot(Dateiname)
             Lbl_Filesize.Text = My.Computer.FileSystem.GetFileInfo(Dateiname).Length & " Bytes"
