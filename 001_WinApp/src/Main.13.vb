@@ -464,7 +464,7 @@ Partial Public Class Main
 
                 End If
 
-                ' An existing file of the same name in verkauf aborts the sale before anything is
+                ' An existing file of the same name in Verkauf aborts the sale before anything is
                 ' moved.
                 If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Verkauf\" & N) Then
                     MsgBox("Datei" & vbNewLine & N & vbNewLine & "bereits vorhanden!" &
@@ -478,7 +478,7 @@ Partial Public Class Main
 
 
                 ' The .gal companion is moved only when no file of that name is already in
-                ' verkauf. If M cannot be moved, for example because it does not exist, the outer
+                ' Verkauf. If M cannot be moved, for example because it does not exist, the outer
                 ' Catch swallows the error and the stock list update below still runs.
                 If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Verkauf\" & M) Then
                 Else
