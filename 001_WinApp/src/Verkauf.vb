@@ -133,6 +133,8 @@ Public Class Verkauf
             End Try
             PPD_Verkauf.ShowDialog()
         Else
+            ' Eine vorherige Vorschau lässt unter Mono ihre Drucksteuerung am Dokument.
+            P_Verkauf.PrintController = New StandardPrintController
             P_Verkauf.Print()
         End If
 
