@@ -181,6 +181,16 @@ Public Class UebersichtenTests
         Assert.True(f.CB_30101.Enabled)
         Assert.Contains("Alpha.csx", f.CB_4010101.Items.Cast(Of String))
         Assert.Single(Seiten(f.P_Stammbaum))
+        ' The preview's print button prints on the printer (Mono's own does not).
+        f.P_Stammbaum.PrinterSettings.PrinterName = "PDF"
+        Dim Vorher As Integer = Directory.CreateDirectory("/root/PDF").GetFiles().Length
+        Dim Leiste As ToolBar = f.PPD_Stammbaum.Controls.OfType(Of ToolBar)().First()
+        Programmordner.Aufrufen(f, "Vorschau_Drucken", Leiste, New ToolBarButtonClickEventArgs(Leiste.Buttons(0)))
+        Dim Ende As Date = Date.Now.AddSeconds(15)
+        While Directory.GetFiles("/root/PDF").Length = Vorher AndAlso Date.Now < Ende
+            Threading.Thread.Sleep(200)
+        End While
+        Assert.Equal(Vorher + 1, Directory.GetFiles("/root/PDF").Length)
         f.Dispose()
     End Sub
 
