@@ -85,6 +85,18 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub Datei_Speichern_liest_nach_dem_Neustart_zurueck()
+        Tier("Kaa.csx", "1.0", "")
+        Dim f As Main = Oeffnen("Kaa.csx")
+        f.TB_dob.Text = "02.02.2022"
+        Klick(f, "DatenSpeichernToolStripMenuItem_Click")
+        f.Dispose()
+        f = Oeffnen("Kaa.csx")
+        Assert.Equal("02.02.2022", f.TB_dob.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Felder_speichern_automatisch_und_zaehlen_in_anzahl_txt()
         Tier("Kaa.csx", "1.0", "")
         Dim f As Main = Oeffnen("Kaa.csx")
