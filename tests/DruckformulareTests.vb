@@ -18,13 +18,6 @@ Public Class DruckformulareTests
         File.WriteAllText(Path.Combine(Programmordner.Ordner, Name & ".csx"), String.Join(vbCrLf, Zeilen) & vbCrLf, Text.Encoding.Default)
     End Sub
 
-    Private Shared Function Seiten(ByVal Dokument As PrintDocument) As Integer
-        Dim Vorschau As New PreviewPrintController
-        Dokument.PrintController = Vorschau
-        Dokument.Print()
-        Return Vorschau.GetPreviewPageInfo().Length
-    End Function
-
     <Fact>
     Public Sub Datenblatt_druckt_nach_der_Vorschau_je_Tier_mit_Bild()
         Programmordner.Leeren()
@@ -70,8 +63,8 @@ Public Class DruckformulareTests
         For Each Eintrag As ListViewItem In f.LV_Namen.Items
             Eintrag.Checked = True
         Next
-        Assert.Equal(2, Seiten(f.Aufzucht))
-        Assert.Equal(2, Seiten(f.Aufzucht))
+        Assert.Equal(2, Programmordner.Seiten(f.Aufzucht).Length)
+        Assert.Equal(2, Programmordner.Seiten(f.Aufzucht).Length)
         f.Close()
     End Sub
 
@@ -87,7 +80,7 @@ Public Class DruckformulareTests
             f.CBL_Druck.SetItemChecked(i, True)
         Next
         f.CB_Braplast3.Checked = True
-        Assert.Equal(2, Seiten(f.P_NamenS))
+        Assert.Equal(2, Programmordner.Seiten(f.P_NamenS).Length)
         f.Close()
     End Sub
 
@@ -107,7 +100,7 @@ Public Class DruckformulareTests
         For Each Eintrag As ListViewItem In f.LV_Namen.Items
             Eintrag.Checked = True
         Next
-        Assert.Equal(2, Seiten(f.Aufzucht))
+        Assert.Equal(2, Programmordner.Seiten(f.Aufzucht).Length)
         f.Close()
     End Sub
 

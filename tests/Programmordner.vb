@@ -50,6 +50,15 @@ Module Programmordner
         If Not File.Exists(Path.Combine(Ordner, Name)) Then File.WriteAllText(Path.Combine(Ordner, Name), String.Join(vbCrLf, Zeilen) & vbCrLf, Text.Encoding.Default)
     End Sub
 
+    ''' <summary>Prints a document as the preview would and returns its pages.</summary>
+    Public Function Seiten(ByVal Dokument As Drawing.Printing.PrintDocument) As Drawing.Printing.PreviewPageInfo()
+        Dim Vorschau As New Drawing.Printing.PreviewPrintController
+        Dokument.PrinterSettings.PrinterName = "PDF"
+        Dokument.PrintController = Vorschau
+        Dokument.Print()
+        Return Vorschau.GetPreviewPageInfo()
+    End Function
+
     ''' <summary>Calls a form's private handler as its event would.</summary>
     Public Function Aufrufen(ByVal Ziel As Object, ByVal Name As String, ParamArray Argumente() As Object) As Object
         Return Ziel.GetType().GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Ziel, Argumente)

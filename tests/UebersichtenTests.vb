@@ -19,15 +19,6 @@ Public Class UebersichtenTests
         File.WriteAllText(Path.Combine(Ziel, Name & ".csx"), String.Join(vbCrLf, Zeilen) & vbCrLf, Text.Encoding.Default)
     End Sub
 
-    ''' <summary>Prints a document as the preview would and returns its pages.</summary>
-    Private Shared Function Seiten(ByVal Dokument As PrintDocument) As PreviewPageInfo()
-        Dim Vorschau As New PreviewPrintController
-        Dokument.PrinterSettings.PrinterName = "PDF"
-        Dokument.PrintController = Vorschau
-        Dokument.Print()
-        Return Vorschau.GetPreviewPageInfo()
-    End Function
-
     <Fact>
     Public Sub Fuetterungsintervalle_listen_sortieren_uebernehmen_und_drucken()
         Programmordner.Leeren()
@@ -41,7 +32,7 @@ Public Class UebersichtenTests
         Assert.Equal("-3", f.LV_Interval.Items(0).SubItems(4).Text)
         Assert.Equal(Color.IndianRed, f.LV_Interval.Items(0).SubItems(4).BackColor)
         Assert.Equal(Color.Yellow, f.LV_Interval.Items(1).SubItems(5).BackColor)
-        Assert.Single(Seiten(f.P_FListe))
+        Assert.Single(Programmordner.Seiten(f.P_FListe))
         f.LV_Interval.Items(0).Focused = True
         f.LV_Interval.Items(0).Selected = True
         f.CB_Grund.Text = "Winterruhe"
@@ -122,7 +113,7 @@ Public Class UebersichtenTests
                 Liste.Add(blatt.Text)
             Next
         Next
-        Assert.Equal(2, Seiten(m.P_Bestand).Length)
+        Assert.Equal(2, Programmordner.Seiten(m.P_Bestand).Length)
         m.Dispose()
     End Sub
 
@@ -180,7 +171,7 @@ Public Class UebersichtenTests
         Assert.Equal("Mutter.csx", f.CB_201.Text)
         Assert.True(f.CB_30101.Enabled)
         Assert.Contains("Alpha.csx", f.CB_4010101.Items.Cast(Of String))
-        Assert.Single(Seiten(f.P_Stammbaum))
+        Assert.Single(Programmordner.Seiten(f.P_Stammbaum))
         ' The preview's print button prints on the printer (Mono's own does not).
         f.P_Stammbaum.PrinterSettings.PrinterName = "PDF"
         Dim Vorher As Integer = Directory.CreateDirectory("/root/PDF").GetFiles().Length
