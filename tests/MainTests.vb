@@ -243,6 +243,37 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub Bild_waehlen_speichert_es_und_X_entfernt_es_gleich_danach()
+        Using b As New Bitmap(8, 8)
+            b.Save(Path.Combine(Ordner, "Kaa.png"), Imaging.ImageFormat.Png)
+        End Using
+        Tier("Kaa.csx", "1.0", "")
+        Dim f As Main = Oeffnen("Kaa.csx")
+        ' Der Dateidialog wird wie von Hand beantwortet: Dateiname eintragen, Öffnen.
+        Dim Waehler As New Timer With {.Interval = 200}
+        AddHandler Waehler.Tick, Sub()
+                                     For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
+                                         If Fenster IsNot f AndAlso Fenster.AcceptButton IsNot Nothing Then
+                                             Alle(Fenster).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(Ordner, "Kaa.png")
+                                             CType(Fenster.AcceptButton, Button).PerformClick()
+                                         End If
+                                     Next
+                                 End Sub
+        Waehler.Start()
+        Klick(f, "Btn_Picture_Click")
+        Waehler.Stop()
+        Assert.Contains("BILD " & Path.Combine(Ordner, "Kaa.png") & vbCrLf, Datei("Kaa.csx"))
+        Klick(f, "Btn_PB_Clear_Click")
+        Assert.Null(f.PB_Snake.Image)
+        Assert.Contains("BILD " & vbCrLf, Datei("Kaa.csx"))
+        f.Dispose()
+    End Sub
+
+    Private Function Alle(ByVal Steuerelement As Control) As IEnumerable(Of Control)
+        Return Steuerelement.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Alle(c)))
+    End Function
+
+    <Fact>
     Public Sub Futterkosten_Ein_Uebernehmen_und_Berechnen()
         File.WriteAllText(Path.Combine(Ordner, "Futter.txt"), "Maus Euro 0,90 Menge 10 Meldebestand 2" & vbCrLf, Encoding.Default)
         Tier("Kaa.csx", "1.0", "", "FZ000_0 Maus", "FZA000_0 01.02.2020", "FZT000_0 2", "FZG000_0 ", "FZ000_1 Maus", "FZA000_1 08.02.2020", "FZT000_1 1", "FZG000_1 ")

@@ -385,6 +385,7 @@ Partial Public Class Main
                     PB_Snake.Image = New Bitmap(BName)
                     PB_Snake.SizeMode = PictureBoxSizeMode.StretchImage
                     BildS = BName
+                    Bildpfad = BName
                 Else
                     PB_Snake.Image = Nothing
                     PBBild = ""
