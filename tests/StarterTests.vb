@@ -44,4 +44,22 @@ Public Class StarterTests
         s.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Beenden_nimmt_das_Symbol_im_Infobereich_ab_solange_die_Schleife_laeuft()
+        Programmordner.Leeren()
+        WinApp.ModulS.O_Autosave = True
+        Dim f As WinApp.Main = Programmordner.Hauptfenster()
+        Tier_speichern(f, "Amy", Date.Today.AddDays(-10), 7, "")
+        f.Dispose()
+        WinApp.ModulS.O_Autosave = False
+
+        Dim s As New KNVStart.Starter
+        Dim Abgebaut As Boolean = False
+        AddHandler s.NFI1.Disposed, Sub() Abgebaut = True
+        AddHandler s.Shown, Sub() s.Btn_ExitA.PerformClick()
+        Application.Run(s)
+        ' The icon is taken down before Run returns, so the program then ends without an exception.
+        Assert.True(Abgebaut)
+    End Sub
+
 End Class

@@ -264,6 +264,11 @@ Public Class Starter
         Application.Exit()
     End Sub
 
+    Private Sub Starter_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Das Symbol im Infobereich wird abgebaut, solange die Nachrichtenschleife noch läuft
+        NFI1.Dispose()
+    End Sub
+
     Private Sub Timer_Notify_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Notify.Tick
         ' The interval is 15 seconds and Counter starts at 1, so the reminder repeats on the ticks
         ' at 15, 30 and 45 seconds. The tick at 60 seconds stops the timer.
