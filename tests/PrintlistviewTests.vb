@@ -50,6 +50,8 @@ Public Class PrintlistviewTests
             Next
         End Using
         Assert.True(Breiten(0) > f.LV_Food.Columns(0).Width)
+        ' "Druck mit Vorschau": the preview's print button reaches the printer.
+        Assert.Equal(1, Programmordner.Aus_der_Vorschau_gedruckt(Sub() f.Btn_Druck.PerformClick()))
         WinApp.ModulS.Drucker = Nothing
         f.Dispose()
     End Sub

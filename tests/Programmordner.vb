@@ -59,6 +59,37 @@ Module Programmordner
         Return Vorschau.GetPreviewPageInfo()
     End Function
 
+    ''' <summary>
+    ''' Opens a print preview through the program's own handler, as often as asked, and presses the
+    ''' preview's print button once each time it is open. Returns how many of these prints reached
+    ''' the PDF printer.
+    ''' </summary>
+    Public Function Aus_der_Vorschau_gedruckt(ByVal Oeffnen As Action, Optional ByVal Mal As Integer = 1) As Integer
+        Dim Drucke As Integer = 0
+        Dim Zaehler As Drawing.Printing.PrintEventHandler = Sub(s, e) If Not CType(s, Drawing.Printing.PrintDocument).PrintController.IsPreview Then Drucke += 1
+        Dim Vorher As Integer = Directory.CreateDirectory("/root/PDF").GetFiles().Length
+        Dim Druecker As New Timer With {.Interval = 300}
+        AddHandler Druecker.Tick, Sub()
+                                      For Each Vorschau As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog)().ToList()
+                                          RemoveHandler Vorschau.Document.BeginPrint, Zaehler
+                                          AddHandler Vorschau.Document.BeginPrint, Zaehler
+                                          Dim Leiste As ToolBar = Vorschau.Controls.OfType(Of ToolBar)().First()
+                                          Aufrufen(Leiste, "OnButtonClick", New ToolBarButtonClickEventArgs(Leiste.Buttons(0)))
+                                          Vorschau.Close()
+                                      Next
+                                  End Sub
+        Druecker.Start()
+        For i As Integer = 1 To Mal
+            Oeffnen()
+        Next
+        Druecker.Stop()
+        Dim Ende As Date = Date.Now.AddSeconds(20)
+        While Directory.GetFiles("/root/PDF").Length < Vorher + Drucke AndAlso Date.Now < Ende
+            Threading.Thread.Sleep(200)
+        End While
+        Return Math.Min(Drucke, Directory.GetFiles("/root/PDF").Length - Vorher)
+    End Function
+
     ''' <summary>Calls a form's private handler as its event would.</summary>
     Public Function Aufrufen(ByVal Ziel As Object, ByVal Name As String, ParamArray Argumente() As Object) As Object
         Return Ziel.GetType().GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Ziel, Argumente)

@@ -33,6 +33,10 @@ Public Class UebersichtenTests
         Assert.Equal(Color.IndianRed, f.LV_Interval.Items(0).SubItems(4).BackColor)
         Assert.Equal(Color.Yellow, f.LV_Interval.Items(1).SubItems(5).BackColor)
         Assert.Single(Programmordner.Seiten(f.P_FListe))
+        ' Drucken opens the preview; its print button prints once per click, also when opened again.
+        WinApp.ModulS.Drucker = "PDF"
+        Assert.Equal(2, Programmordner.Aus_der_Vorschau_gedruckt(Sub() f.Button1.PerformClick(), 2))
+        WinApp.ModulS.Drucker = Nothing
         f.LV_Interval.Items(0).Focused = True
         f.LV_Interval.Items(0).Selected = True
         f.CB_Grund.Text = "Winterruhe"
@@ -114,6 +118,12 @@ Public Class UebersichtenTests
             Next
         Next
         Assert.Equal(2, Programmordner.Seiten(m.P_Bestand).Length)
+        ' Drucken > Tierbestand, then one genus: each preview's print button reaches the printer.
+        WinApp.ModulS.Drucker = "PDF"
+        Assert.Equal(1, Programmordner.Aus_der_Vorschau_gedruckt(Sub() m.TierbestandToolStripMenuItem.PerformClick()))
+        m.AuswahlToolStripMenuItem.Text = Gattung
+        Assert.Equal(1, Programmordner.Aus_der_Vorschau_gedruckt(Sub() Programmordner.Aufrufen(m, "AuswahlToolStripMenuItem_SelectedIndexChanged", Nothing, EventArgs.Empty)))
+        WinApp.ModulS.Drucker = Nothing
         m.Dispose()
     End Sub
 
@@ -173,15 +183,9 @@ Public Class UebersichtenTests
         Assert.Contains("Alpha.csx", f.CB_4010101.Items.Cast(Of String))
         Assert.Single(Programmordner.Seiten(f.P_Stammbaum))
         ' The preview's print button prints on the printer (Mono's own does not).
-        f.P_Stammbaum.PrinterSettings.PrinterName = "PDF"
-        Dim Vorher As Integer = Directory.CreateDirectory("/root/PDF").GetFiles().Length
-        Dim Leiste As ToolBar = f.PPD_Stammbaum.Controls.OfType(Of ToolBar)().First()
-        Programmordner.Aufrufen(f, "Vorschau_Drucken", Leiste, New ToolBarButtonClickEventArgs(Leiste.Buttons(0)))
-        Dim Ende As Date = Date.Now.AddSeconds(15)
-        While Directory.GetFiles("/root/PDF").Length = Vorher AndAlso Date.Now < Ende
-            Threading.Thread.Sleep(200)
-        End While
-        Assert.Equal(Vorher + 1, Directory.GetFiles("/root/PDF").Length)
+        WinApp.ModulS.Drucker = "PDF"
+        Assert.Equal(1, Programmordner.Aus_der_Vorschau_gedruckt(Sub() f.Btn_Print.PerformClick()))
+        WinApp.ModulS.Drucker = Nothing
         f.Dispose()
     End Sub
 

@@ -537,10 +537,7 @@ Public Class Aufzuchtboxen
 
             PP_Aufzucht.ShowDialog()
         Else
-            ' Mono's preview leaves its own controller on the document, which would send the print
-            ' to the preview again.
-            Aufzucht.PrintController = New StandardPrintController
-            Aufzucht.Print()
+            Drucken(Aufzucht)
         End If
         TopMost = True
 

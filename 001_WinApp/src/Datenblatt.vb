@@ -509,10 +509,7 @@ nextKG:
                 End Try
                 PPV_Datenblatt.ShowDialog()
             Else
-                ' Mono's preview leaves its own controller on the document, which would send the print
-                ' to the preview again.
-                P_Datenblatt.PrintController = New StandardPrintController
-                P_Datenblatt.Print()
+                Drucken(P_Datenblatt)
             End If
 
         Next

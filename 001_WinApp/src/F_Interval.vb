@@ -682,6 +682,7 @@ Public Class F_Interval
         Catch
         End Try
 
+        Vorschau_Drucken(PPV_FListe)
         PPV_FListe.ShowDialog()
 
     End Sub

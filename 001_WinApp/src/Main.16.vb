@@ -382,6 +382,7 @@ Partial Public Class Main
         Catch
         End Try
 
+        Vorschau_Drucken(PPD_Bestand)
         PPD_Bestand.ShowDialog()
     End Sub
 

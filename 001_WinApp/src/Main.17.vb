@@ -311,6 +311,7 @@ Partial Public Class Main
             Catch
             End Try
 
+            Vorschau_Drucken(PPD_Bestand)
             PPD_Bestand.ShowDialog()
         Catch
             'Keine Tiere im Bestand vorhanden...

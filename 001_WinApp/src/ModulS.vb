@@ -427,4 +427,30 @@ Module ModulS
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' Unter Mono druckt die Druckschaltfläche einer Vorschau nicht selbst: sie wird hier mit dem
+    ''' Druck des Dokuments der Vorschau verbunden, bei wiederholtem Aufruf nur einmal.
+    ''' </summary>
+    Public Sub Vorschau_Drucken(ByVal Vorschau As PrintPreviewDialog)
+        For Each Leiste As ToolBar In Vorschau.Controls.OfType(Of ToolBar)()
+            RemoveHandler Leiste.ButtonClick, AddressOf Vorschau_Druckschaltflaeche
+            AddHandler Leiste.ButtonClick, AddressOf Vorschau_Druckschaltflaeche
+        Next
+    End Sub
+
+    Private Sub Vorschau_Druckschaltflaeche(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
+        If CType(sender, ToolBar).Buttons.IndexOf(e.Button) = 0 Then
+            Drucken(CType(CType(sender, ToolBar).FindForm(), PrintPreviewDialog).Document)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Druckt ein Dokument auf seinem Drucker. Eine vorherige Vorschau lässt unter Mono ihre
+    ''' Drucksteuerung am Dokument, die den Druck sonst wieder in die Vorschau schickte.
+    ''' </summary>
+    Public Sub Drucken(ByVal Dokument As System.Drawing.Printing.PrintDocument)
+        Dokument.PrintController = New System.Drawing.Printing.StandardPrintController
+        Dokument.Print()
+    End Sub
 End Module

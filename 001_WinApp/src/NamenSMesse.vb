@@ -329,10 +329,7 @@ Public Class NamenSMesse
       End Try
       PP_Aufzucht.ShowDialog()
     Else
-      ' Mono's preview leaves its own controller on the document, which would send the print
-      ' to the preview again.
-      Aufzucht.PrintController = New StandardPrintController
-      Aufzucht.Print()
+      Drucken(Aufzucht)
     End If
     Me.TopMost = True
   End Sub

@@ -37,21 +37,12 @@ Public Class Printlistview
             AddHandler Vorschau.Document.BeginPrint, AddressOf Dokument_BeginPrint
             AddHandler Vorschau.Document.PrintPage, AddressOf Dokument_PrintPage
             Drucker_setzen(Vorschau.Document)
-            ' Unter Mono druckt die Druckschaltfläche der Vorschau nicht selbst
-            For Each Leiste As ToolBar In Vorschau.Controls.OfType(Of ToolBar)()
-                AddHandler Leiste.ButtonClick, AddressOf Vorschau_Drucken
-            Next
+            Vorschau_Drucken(Vorschau)
             Vorschau.WindowState = FormWindowState.Maximized
             Vorschau.ShowDialog()
         Catch ex As Exception
             MsgBox("Fehler beim Drucken: " & ex.Message, MsgBoxStyle.Critical, "Drucken...")
         End Try
-    End Sub
-
-    Private Sub Vorschau_Drucken(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
-        If CType(sender, ToolBar).Buttons.IndexOf(e.Button) = 0 Then
-            Print()
-        End If
     End Sub
 
     ' Druck ohne Vorschau
@@ -78,9 +69,9 @@ Public Class Printlistview
 
     Private Sub Dokument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles Dokument.PrintPage
         Dim Rand As RectangleF = e.MarginBounds
-        ' Der Direktdruck zeichnet in Punkt (1/72 Zoll) statt in 1/100 Zoll: unter Mono setzt der
-        ' Drucker Text immer in Punkt, Linien und Flächen aber in der Seiteneinheit.
-        If sender Is Dokument Then
+        ' Der Druck auf den Drucker zeichnet in Punkt (1/72 Zoll) statt in 1/100 Zoll: unter Mono
+        ' setzt der Drucker Text immer in Punkt, Linien und Flächen aber in der Seiteneinheit.
+        If Not CType(sender, PrintDocument).PrintController.IsPreview Then
             e.Graphics.PageUnit = GraphicsUnit.Point
             Rand = New RectangleF(Rand.X * 0.72F, Rand.Y * 0.72F, Rand.Width * 0.72F, Rand.Height * 0.72F)
         End If

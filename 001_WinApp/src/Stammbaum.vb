@@ -57,10 +57,7 @@ Public Class Stammbaum
     End Sub
 
     Private Sub Stammbaum_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Unter Mono druckt die Druckschaltfläche der Vorschau nicht selbst
-        For Each Leiste As ToolBar In PPD_Stammbaum.Controls.OfType(Of ToolBar)()
-            AddHandler Leiste.ButtonClick, AddressOf Vorschau_Drucken
-        Next
+        Vorschau_Drucken(PPD_Stammbaum)
         Try
             ' Only the second colour is tested, because it is the lower end of the vertical
             ' gradient in OnPaint, where these controls sit. Pure black (0, 0, 0) switches their
@@ -505,14 +502,6 @@ Public Class Stammbaum
         Catch
         End Try
         Me.PPD_Stammbaum.ShowDialog()                                                  'Aufruf des PrintPreview mit hinterlegter PrintDocumentedition
-    End Sub
-
-    Private Sub Vorschau_Drucken(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
-        If CType(sender, ToolBar).Buttons.IndexOf(e.Button) = 0 Then
-            ' Die Vorschau lässt ihre Drucksteuerung am Dokument.
-            P_Stammbaum.PrintController = New StandardPrintController
-            P_Stammbaum.Print()
-        End If
     End Sub
 
     Private Sub P_Stammbaum_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles P_Stammbaum.PrintPage

@@ -133,9 +133,7 @@ Public Class Verkauf
             End Try
             PPD_Verkauf.ShowDialog()
         Else
-            ' Eine vorherige Vorschau lässt unter Mono ihre Drucksteuerung am Dokument.
-            P_Verkauf.PrintController = New StandardPrintController
-            P_Verkauf.Print()
+            Drucken(P_Verkauf)
         End If
 
         Verkauf_Speichern()
