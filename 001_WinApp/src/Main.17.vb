@@ -234,7 +234,6 @@ Partial Public Class Main
 
         Dim FNAHE As String = ""
         Dim FNUHE As String = ""
-        Dim pos As Integer = 0
 
         With OFD_Verkauf 'Deklaration der Dateioeffnenoptionen-Komponente
             .Filter = "CSX-Dateien (*.csx)|*.csx" 'Als Dateiformat werden nur *.csx-Dateien zugelassen

@@ -251,7 +251,6 @@ Module ModulS
     Public VersionU As String
     Public VersionP As String
 
-
     ''' <summary>
     ''' Returns the value of Key in section Sect. With a default of Nothing, a missing section or
     ''' key yields an empty string. The buffer holds 256 characters including the terminator, so

@@ -805,10 +805,7 @@ Public Class NamenS
             End If
 
         Else
-            ' Mono's preview leaves its own controller on the document, which would send the print
-            ' to the preview again.
-            P_NamenS.PrintController = New System.Drawing.Printing.StandardPrintController
-            P_NamenS.Print()
+            Drucken(P_NamenS)
         End If
 
     End Sub
