@@ -9,13 +9,12 @@ Public Class DruckformulareTests
     Private Shared Sub Tier(ByVal Name As String, ByVal Geschlecht As String, Optional ByVal Bild As String = "")
         Dim Datum As String = Date.Today.AddDays(-10).ToString("dd.MM.yyyy")
         Dim Zeilen As New List(Of String) From {"Z0000 " & Date.Now, "Z0101 01.05.2023", "Z0102 " & Geschlecht, "Z0103 Amelanistic",
-            "E0X10 Vater.csx", "E0X01 Mutter", "KAUF 02.06.2023", "VKAM ", "VKEU ", "VKAN ", "KAEU 50", "KAVO Züchter",
-            "FINT 7", "LFUT " & Datum, "NFUT " & Date.Today.AddDays(-3).ToString("dd.MM.yyyy"), "FVER Normal", "FRE3 Terrarium Nr.1",
-            "BILD " & Bild, "GATT1 Pantherophis guttatus", "FIAN 0", "FREI3 ",
+            "E0X10 Vater.csx", "E0X01 Mutter", "KAUF 02.06.2023", "KAEU 50", "KAVO Züchter", "LFUT " & Datum,
+            "NFUT " & Date.Today.AddDays(-3).ToString("dd.MM.yyyy"), "BILD " & Bild,
             "FZ000_0 Babymaus", "FZA000_0 " & Datum, "FZT000_0 1", "FZG000_0 5", "HZ000_0 " & Datum, "HZB000_0 gut",
             "KZ000_0 120", "KZD000_0 " & Datum}
         If Geschlecht = "0.1" Then Zeilen.AddRange({"GZ000_0 " & Datum, "GZA000_0 12", "GZ200_0 " & Datum, "GZA200_0 11"})
-        File.WriteAllText(Path.Combine(Programmordner.Ordner, Name & ".csx"), String.Join(vbCrLf, Zeilen) & vbCrLf, Text.Encoding.Default)
+        Programmordner.Tier(Name & ".csx", Zeilen.ToArray())
     End Sub
 
     <Fact>

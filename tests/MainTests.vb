@@ -26,11 +26,7 @@ Public Class MainTests
 
     ''' <summary>A record as Speichern writes it: 21 fixed lines, then the list entries.</summary>
     Private Sub Tier(ByVal Name As String, ByVal Geschlecht As String, ByVal Bild As String, ParamArray Eintraege() As String)
-        Dim Zeilen As New List(Of String) From {"Z0000 01.01.2020 10:00:00", "Z0101 01.05.2019", "Z0102 " & Geschlecht, "Z0103 Snow", "E0X10 ", "E0X01 ",
-            "KAUF ", "VKAM ", "VKEU ", "VKAN ", "KAEU ", "KAVO ", "FINT 7", "LFUT 01.01.1901", "NFUT ", "FVER Normal", "FRE3 Terrarium Nr.1",
-            "BILD " & Bild, "GATT1 Pantherophis guttatus", "FIAN 0", "FREI3 "}
-        Zeilen.AddRange(Eintraege)
-        File.WriteAllText(Path.Combine(Ordner, Name), String.Join(vbCrLf, Zeilen) & vbCrLf, Encoding.Default)
+        Programmordner.Tier(Name, {"Z0102 " & Geschlecht, "BILD " & Bild}.Concat(Eintraege).ToArray())
     End Sub
 
     ''' <summary>Main as after the start, with the animal selected in the tree.</summary>

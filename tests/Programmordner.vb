@@ -50,6 +50,21 @@ Module Programmordner
         If Not File.Exists(Path.Combine(Ordner, Name)) Then File.WriteAllText(Path.Combine(Ordner, Name), String.Join(vbCrLf, Zeilen) & vbCrLf, Text.Encoding.Default)
     End Sub
 
+    ''' <summary>
+    ''' Writes an animal record as Main's Speichern does: the 21 fixed lines, each replaced by a
+    ''' given line with the same key, then the other given lines (the list entries).
+    ''' </summary>
+    Public Sub Tier(ByVal Name As String, ParamArray Zeilen() As String)
+        Dim Satz As New List(Of String) From {"Z0000 01.01.2020 10:00:00", "Z0101 01.05.2019", "Z0102 1.0", "Z0103 Snow", "E0X10 ", "E0X01 ",
+            "KAUF ", "VKAM ", "VKEU ", "VKAN ", "KAEU ", "KAVO ", "FINT 7", "LFUT 01.01.1901", "NFUT ", "FVER Normal", "FRE3 Terrarium Nr.1",
+            "BILD ", "GATT1 Pantherophis guttatus", "FIAN 0", "FREI3 "}
+        For Each Zeile As String In Zeilen
+            Dim i As Integer = Satz.FindIndex(Function(z) z.Split(" "c)(0) = Zeile.Split(" "c)(0))
+            If i >= 0 Then Satz(i) = Zeile Else Satz.Add(Zeile)
+        Next
+        File.WriteAllText(Path.Combine(Ordner, Name), String.Join(vbCrLf, Satz) & vbCrLf, Text.Encoding.Default)
+    End Sub
+
     ''' <summary>Prints a document as the preview would and returns its pages.</summary>
     Public Function Seiten(ByVal Dokument As Drawing.Printing.PrintDocument) As Drawing.Printing.PreviewPageInfo()
         Dim Vorschau As New Drawing.Printing.PreviewPrintController

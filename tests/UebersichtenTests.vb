@@ -10,13 +10,11 @@ Public Class UebersichtenTests
     Private Shared Sub Tier(ByVal Name As String, ByVal Geschlecht As String, ByVal Gatt As String, ByVal LetzteFuetterung As Date,
                             Optional ByVal Grund As String = "Normal", Optional ByVal Kauf As String = "", Optional ByVal Preis As String = "",
                             Optional ByVal Ordner As String = "")
-        Dim Zeilen() As String = {"Z0000 " & Date.Now, "Z0101 01.01.2020", "Z0102 " & Geschlecht, "Z0103 Snow", "E0X10 ", "E0X01 ",
-            "KAUF " & Kauf, "VKAM " & If(Ordner = "", "", Kauf), "VKEU " & If(Ordner = "", "", Preis), "VKAN ", "KAEU " & Preis, "KAVO ",
-            "FINT 7", "LFUT " & LetzteFuetterung.ToString("dd.MM.yyyy"), "NFUT ", "FVER " & Grund, "FRE3 Terrarium Nr.1", "BILD ",
-            "GATT1 " & Gatt, "FIAN 0", "FREI3 ", "FZ000_0 Maus", "FZA000_0 " & LetzteFuetterung.ToString("dd.MM.yyyy"), "FZT000_0 2", "FZG000_0 "}
-        Dim Ziel As String = Path.Combine(Programmordner.Ordner, Ordner)
-        Directory.CreateDirectory(Ziel)
-        File.WriteAllText(Path.Combine(Ziel, Name & ".csx"), String.Join(vbCrLf, Zeilen) & vbCrLf, Text.Encoding.Default)
+        Directory.CreateDirectory(Path.Combine(Programmordner.Ordner, Ordner))
+        Programmordner.Tier(Path.Combine(Ordner, Name & ".csx"), "Z0000 " & Date.Now, "Z0101 01.01.2020", "Z0102 " & Geschlecht,
+            "KAUF " & Kauf, "VKAM " & If(Ordner = "", "", Kauf), "VKEU " & If(Ordner = "", "", Preis), "KAEU " & Preis,
+            "LFUT " & LetzteFuetterung.ToString("dd.MM.yyyy"), "FVER " & Grund, "GATT1 " & Gatt,
+            "FZ000_0 Maus", "FZA000_0 " & LetzteFuetterung.ToString("dd.MM.yyyy"), "FZT000_0 2", "FZG000_0 ")
     End Sub
 
     <Fact>

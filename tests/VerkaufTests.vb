@@ -3,10 +3,8 @@ Imports System.Drawing.Printing
 Public Class VerkaufTests
 
     Private Shared Sub Tier(ByVal Name As String, ByVal Geburt As String, ByVal Geschlecht As String, ByVal Zeichnung As String, ByVal Vater As String, ByVal Mutter As String, ByVal Gattung As String)
-        Dim Zeilen As String() = {"Z0000 01.06.2024 10:00:00", "Z0101 " & Geburt, "Z0102 " & Geschlecht, "Z0103 " & Zeichnung,
-            "E0X10 " & Vater, "E0X01 " & Mutter, "KAUF ", "VKAM ", "VKEU ", "VKAN ", "KAEU ", "KAVO ", "FINT 7", "LFUT 01.01.1901",
-            "NFUT 08.01.1901", "FVER Normal", "FRE3 ", "BILD ", "GATT1 " & Gattung, "FIAN 0", "FREI3 "}
-        File.WriteAllText(Path.Combine(Programmordner.Ordner, Name), String.Join(vbCrLf, Zeilen) & vbCrLf, Text.Encoding.Default)
+        Programmordner.Tier(Name, "Z0000 01.06.2024 10:00:00", "Z0101 " & Geburt, "Z0102 " & Geschlecht, "Z0103 " & Zeichnung,
+            "E0X10 " & Vater, "E0X01 " & Mutter, "NFUT 08.01.1901", "FRE3 ", "GATT1 " & Gattung)
     End Sub
 
     <Fact>
