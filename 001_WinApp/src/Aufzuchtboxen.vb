@@ -39,6 +39,7 @@ Public Class Aufzuchtboxen
         Dim r As New Rectangle(0, 0, Me.Width, Me.Height)
         Dim b As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(b, r)
+        b.Dispose()
 
     End Sub
 
@@ -167,7 +168,7 @@ Public Class Aufzuchtboxen
             For i = 0 To LV_Namen.Items.Count - 1
                 ' The encoding must match the one used in PrintPage, because both read the same
                 ' record files.
-                Sreader = New StreamReader(AppPath & "\" & LV_Namen.Items(i).Text, System.Text.Encoding.UTF7)
+                Sreader = New StreamReader(AppPathV & "\" & LV_Namen.Items(i).Text, System.Text.Encoding.UTF7)
                 strContents = Sreader.ReadToEnd
                 Sreader.Close()
                 Text1 = Split(strContents, vbCrLf)
@@ -295,6 +296,7 @@ Public Class Aufzuchtboxen
                 Anz += 1
                 If Anz > LV_Namen.CheckedItems.Count Then
                     Anz = 0
+                    Freigeben(Btxt_Font, Btxt_Font_BOLD, Btxt_Font_UNDER, txt_Font, txt_Font_BOLD, Gr_txt_Font, Gr_txt_Font_BOLD, txt_Font_11_BOLD, txt_Font_24_BOLD, Outline)
                     Exit Sub
                 End If
 
@@ -337,6 +339,7 @@ Public Class Aufzuchtboxen
                     g.DrawRectangle(Outline, B_X, Z_Y + 20, 300, 150)
                     e.Graphics.FillRectangle(G_Rect, Rect_II)
                 End If
+                G_Rect.Dispose()
 
                 Try
 
@@ -508,6 +511,7 @@ Public Class Aufzuchtboxen
             e.HasMorePages = False
             Anz = 0
         End If
+        Freigeben(Btxt_Font, Btxt_Font_BOLD, Btxt_Font_UNDER, txt_Font, txt_Font_BOLD, Gr_txt_Font, Gr_txt_Font_BOLD, txt_Font_11_BOLD, txt_Font_24_BOLD, Outline)
 
 
     End Sub
@@ -525,6 +529,7 @@ Public Class Aufzuchtboxen
         If CB_Preview.Checked = True Then
             If Drucker2 = vbNullString Then
                 MsgBox("Sie haben noch keinen Drucker in den Stammdaten hinterlegt!", MsgBoxStyle.Critical, "Drucken...")
+                TopMost = True
                 Exit Sub
             End If
             Try
@@ -568,5 +573,11 @@ Public Class Aufzuchtboxen
 
     Private Sub PP_Aufzucht_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PP_Aufzucht.Load
 
+    End Sub
+
+    Private Sub Freigeben(ByVal ParamArray Objekte() As IDisposable)
+        For Each o As IDisposable In Objekte
+            o.Dispose()
+        Next
     End Sub
 End Class
