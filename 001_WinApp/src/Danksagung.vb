@@ -79,6 +79,14 @@ Public Class Danksagung
         If e.Button = Windows.Forms.MouseButtons.Left Then Me.Close()
     End Sub
 
+    Private Sub Danksagung_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Timer1.Stop()
+    End Sub
+
+    Private Sub Danksagung_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        Timer1.Dispose()
+    End Sub
+
     Private Sub Danksagung_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         DrawText(e)
     End Sub
