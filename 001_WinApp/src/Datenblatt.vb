@@ -34,6 +34,7 @@ Public Class Datenblatt
                 O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), _
                 LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(Brush, Gradient)
+        Brush.Dispose()
     End Sub
 
     ''' <summary>
@@ -90,7 +91,7 @@ Public Class Datenblatt
         Dim myMidFontB As Font = New Font("Arial", 10, FontStyle.Bold)
         Dim myLargeFont As Font = New Font("Arial", 12, FontStyle.Bold)
 
-        Dim mypic As Image
+        Dim mypic As Image = Nothing
         Dim aPage As Graphics = e.Graphics
         Dim MotherZ10 As Integer = 10
         Dim Geschlecht As String = "0.0"
@@ -118,6 +119,7 @@ Public Class Datenblatt
         ' Field lines used by index: 1 birth date, 2 sex, 3 pattern, 4 and 5 parents, 6 purchase
         ' date, 10 price, 11 seller, 7 to 9 sale data, 17 photo path, 18 genus. The header down to
         ' the photo is drawn again on every page.
+        Try
         If CBPict = True Then
             Try
                 mypic = Image.FromFile(Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999)))
@@ -452,7 +454,7 @@ nextKG:
             Catch
             End Try
             Try
-                aPage.DrawString(Mid(Text1(8), InStr(1, Text1(8), " "), 999) & " Euro", mySmallFont, Drawing.Brushes.Black, X + 80, 1100)
+                aPage.DrawString(Mid(Text1(8), InStr(1, Text1(8), " "), 999) & " " & O_Waehrung, mySmallFont, Drawing.Brushes.Black, X + 80, 1100)
             Catch
             End Try
             Try
@@ -465,6 +467,20 @@ nextKG:
         ' Ends the job and resets Zeiger, so the next file starts on a first page.
         e.HasMorePages = False
         Zeiger = 0
+        Finally
+            If mypic IsNot Nothing Then mypic.Dispose()
+            myPen.Dispose()
+            mySolidBrushG.Dispose()
+            mySolidBrushY.Dispose()
+            myFont.Dispose()
+            myFontBold.Dispose()
+            myFontUl.Dispose()
+            mySmallFont.Dispose()
+            mySmallFontB.Dispose()
+            myMidFont.Dispose()
+            myMidFontB.Dispose()
+            myLargeFont.Dispose()
+        End Try
     End Sub
 
     Private Sub Btn_Druck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Druck.Click
@@ -522,6 +538,14 @@ nextKG:
 
     Private Sub CBL_Druck_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBL_Druck.SelectedIndexChanged
         If CBL_Druck.CheckedItems.Count > 0 Then Btn_Druck.Enabled = True Else Btn_Druck.Enabled = False
+    End Sub
+
+    Private Sub CBL_Druck_ItemCheck(ByVal sender As Object, ByVal e As ItemCheckEventArgs) Handles CBL_Druck.ItemCheck
+        ' CheckedItems is not yet updated here, so the new state is counted from the event.
+        Dim Anzahl As Integer = CBL_Druck.CheckedItems.Count
+        If e.CurrentValue = CheckState.Checked Then Anzahl = Anzahl - 1
+        If e.NewValue = CheckState.Checked Then Anzahl = Anzahl + 1
+        Btn_Druck.Enabled = Anzahl > 0
     End Sub
 
     Private Sub Btn_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Exit.Click
