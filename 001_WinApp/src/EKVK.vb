@@ -13,10 +13,10 @@ Public Class EKVK
     Public AppPathVK As String
     Public SubItem As ListViewItem
     ''' <summary>
-    ''' Last clicked column, shared by both list views. A click on column 2 of one list right after
-    ''' column 2 of the other counts as a repeat and flips the direction.
+    ''' Last clicked column of LV_EK; colVK holds the last clicked column of LV_VK.
     ''' </summary>
     Private col As Integer
+    Private colVK As Integer
 
     Private Class lvsorter(Of T As IComparable)
         Implements IComparer
@@ -80,7 +80,7 @@ Public Class EKVK
     Private Sub LV_VK_ColumnClick(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.ColumnClickEventArgs) _
    Handles LV_VK.ColumnClick
-        If col = e.Column Then
+        If colVK = e.Column Then
             If LV_VK.Sorting = System.Windows.Forms.SortOrder.Descending Then
                 LV_VK.Sorting = System.Windows.Forms.SortOrder.Ascending
             Else
@@ -89,8 +89,8 @@ Public Class EKVK
         Else
             LV_VK.Sorting = System.Windows.Forms.SortOrder.Ascending
         End If
-        col = e.Column
-        Select Case col
+        colVK = e.Column
+        Select Case colVK
             Case 0
                 LV_VK.ListViewItemSorter = New lvsorter(Of String)(e.Column)
             Case 1
@@ -110,6 +110,7 @@ Public Class EKVK
         Dim zf As New LinearGradientBrush(zeichenflaeche, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), LinearGradientMode.Vertical)
 
         e.Graphics.FillRectangle(zf, zeichenflaeche)
+        zf.Dispose()
     End Sub
 
     Private Sub EKVK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -145,8 +146,7 @@ Public Class EKVK
             Summe_EK()
         Catch
         End Try
-        ' On load col starts at 0, so the first call sorts LV_EK ascending by date. The second
-        ' call then sees col = 2 and flips LV_VK to descending.
+        ' On load col and colVK start at 0, so both calls sort their list ascending by date.
         Me.Sortieren()
     End Sub
 
@@ -211,9 +211,13 @@ Public Class EKVK
 
                 If Datei Like "*.csx" Then
                     ' Files are decoded as UTF-7 here and in every other reader in this class.
-                    Sreader = New System.IO.StreamReader(AppPathEK + "\" + Datei, System.Text.Encoding.UTF7) 'Datei lesen
-                    strContents = Sreader.ReadToEnd()
-                    Sreader.Close()
+                    Try
+                        Sreader = New System.IO.StreamReader(AppPathEK + "\" + Datei, System.Text.Encoding.UTF7) 'Datei lesen
+                        strContents = Sreader.ReadToEnd()
+                        Sreader.Close()
+                    Catch
+                        Continue For
+                    End Try
                     ' Strips everything from the first ".csx", so "a.csx.csx" becomes "a".
                     Datei = Trim(Mid(Datei, 1, InStr(Datei, ".csx") - 1))
                     ' Only CRLF splits lines. A file with fewer than 11 lines, or with LF-only
@@ -455,6 +459,8 @@ Public Class EKVK
             MsgBox("Datei Erfolgreich auf dem Desktop gespeichert!", MsgBoxStyle.Information, "Speichern auf Desktop...")
         Catch
             MsgBox("Fehler beim Speichern der Datei auf dem Desktop!", MsgBoxStyle.Critical, "Speichern auf Desktop...")
+        Finally
+            writer.Close()
         End Try
 
     End Sub
@@ -465,6 +471,7 @@ Public Class EKVK
         Try
             Export_CSV()
         Catch
+            MsgBox("Fehler beim Speichern der Datei auf dem Desktop!", MsgBoxStyle.Critical, "Speichern auf Desktop...")
         End Try
     End Sub
 End Class
