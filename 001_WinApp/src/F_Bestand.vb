@@ -27,6 +27,7 @@ Public Class F_Bestand
 
         ' Zeichnet den Hintergrund
         e.Graphics.FillRectangle(fillBrush, fillArea)
+        fillBrush.Dispose()
 
     End Sub
 
@@ -161,7 +162,7 @@ Public Class F_Bestand
 
 
         Dim lvstart As Integer = 0
-        For zeilen As Integer = lvstart To LV_Food.Items.Count - 1
+        For zeilen As Integer = LV_Food.Items.Count - 1 To lvstart Step -1
 
             Try
                 ' Val turns non-numeric text into 0. The "999" check runs after the > and = tests,
