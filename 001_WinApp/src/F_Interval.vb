@@ -44,6 +44,7 @@ Public Class F_Interval
         Dim objBrush As New LinearGradientBrush(objRect, FromArgb(ModulS.O_Farbe1_R, ModulS.O_Farbe1_G, ModulS.O_Farbe1_B), FromArgb(ModulS.O_Farbe2_R, ModulS.O_Farbe2_G, ModulS.O_Farbe2_B), _
        LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(objBrush, objRect)
+        objBrush.Dispose()
     End Sub
 
     
@@ -57,9 +58,8 @@ Public Class F_Interval
         End If
 
         Dim Experten As String
-        ' LF and NF are declared outside the file loop. When a file's date or interval fails to
-        ' parse, they keep the previous file's values. For the first file LF stays at
-        ' Date.MinValue.
+        ' LF and NF are declared outside the file loop and are reset to Date.MinValue for each
+        ' file. When a file's date fails to parse, LF stays at Date.MinValue.
         Dim LF As DateTime
         Dim NF As DateTime
         Dim Rest As Integer
@@ -94,6 +94,8 @@ Public Class F_Interval
 
                         FutterAnz = 0
                         Rest = 0
+                        LF = Date.MinValue
+                        NF = Date.MinValue
                         Dim Test As Integer = 0
 
                         With LV_Interval.Items
@@ -190,14 +192,14 @@ Public Class F_Interval
                                 ' 3 next feeding, 4 days, 5 remark, 6 prey, 7 amount.
                                 SubItem = .Add(Paths)
                                 SubItem.UseItemStyleForSubItems = False
-                                SubItem.SubItems.Add(Trim(Mid(Text1(13), InStr(1, Text1(13), " "), 999)))
+                                SubItem.SubItems.Add(Feldwert(Text1(13)))
                                 SubItem.SubItems.Add(Trim(Mid(Text1(12), InStr(1, Text1(12), " "), 999)))
                                 ' Columns 1 and 2 show the file text, while columns 3 and 4 are
                                 ' computed. The interval shown therefore stays the file value even
                                 ' when it was forced to 0.
                                 SubItem.SubItems.Add(NF)
                                     SubItem.SubItems.Add(Rest)
-                                SubItem.SubItems.Add(Trim(Mid(Text1(15), InStr(1, Text1(15), " "), 999)))
+                                SubItem.SubItems.Add(Feldwert(Text1(15)))
                                 SubItem.SubItems.Add(LFTier)
                                     SubItem.SubItems.Add(AnzFT)
 
@@ -205,11 +207,11 @@ Public Class F_Interval
                         Catch
                             SubItem = .Add(Paths)
                             SubItem.UseItemStyleForSubItems = False
-                            SubItem.SubItems.Add(Trim(Mid(Text1(13), InStr(1, Text1(13), " "), 999)))
+                            SubItem.SubItems.Add(Feldwert(Text1(13)))
                             SubItem.SubItems.Add(Trim(Mid(Text1(12), InStr(1, Text1(12), " "), 999)))
                             SubItem.SubItems.Add(NF)
                             SubItem.SubItems.Add(Rest)
-                            SubItem.SubItems.Add(Trim(Mid(Text1(15), InStr(1, Text1(15), " "), 999)))
+                            SubItem.SubItems.Add(Feldwert(Text1(15)))
                             SubItem.SubItems.Add(LFTier)
                             SubItem.SubItems.Add(AnzFT)
 
@@ -296,6 +298,14 @@ Public Class F_Interval
 
     End Sub
 
+
+    Private Function Feldwert(ByVal Zeile As String) As String
+        Dim Pos As Integer = InStr(1, Zeile, " ")
+        If Pos = 0 Then
+            Return ""
+        End If
+        Return Trim(Mid(Zeile, Pos, 999))
+    End Function
 
     Sub LV_Farbe()
         Dim L1 As Integer = 0
@@ -548,6 +558,7 @@ Public Class F_Interval
             ' by next feeding date. Afterwards it returns to days ascending, whatever sort the
             ' user had chosen.
             Me.LV_Interval.ListViewItemSorter = New lvsorter(Of DateTime)(3)
+            col = -1
             LV_Interval_ColumnClick(LV_Interval, New ColumnClickEventArgs(3))
 
         Catch
@@ -700,7 +711,7 @@ Public Class F_Interval
         Dim g As System.Drawing.Graphics = e.Graphics
         Dim stift As Pen = New Pen(Color.Black, 1)
 
-        Dim Bef As DataTable
+        Static Bef As DataTable
         Dim X As Integer = Zeiger
 
         ' X1 and Y1 are still 0 here, so the date is drawn at 30, 30, above the header.
@@ -727,12 +738,14 @@ Public Class F_Interval
 
         Y1 = Y1 + 40
 
-        ' Bef is rebuilt on every page, so the totals on the last page count only the rows printed
-        ' on that page.
-        Bef = New DataTable()
-        Bef.Columns.Add("Id", System.Type.GetType("System.Int32"))
-        Bef.Columns.Add("Futter", System.Type.GetType("System.String"))
-        Bef.Columns.Add("Menge", System.Type.GetType("System.String"))
+        ' Bef is built on the first page and kept across pages, so the totals on the last page
+        ' count the rows of all pages.
+        If Zeiger = 0 Then
+            Bef = New DataTable()
+            Bef.Columns.Add("Id", System.Type.GetType("System.Int32"))
+            Bef.Columns.Add("Futter", System.Type.GetType("System.String"))
+            Bef.Columns.Add("Menge", System.Type.GetType("System.String"))
+        End If
 
         ' With O_StatNormal 0 every due animal is printed. Any other value prints only due animals
         ' whose remark is exactly "Normal".
@@ -754,6 +767,11 @@ Public Class F_Interval
                 ' Exit Sub skips both the summary and the reset, so totals appear only on the last
                 ' page.
                 Zeiger = X2
+                schriftArtS.Dispose()
+                FontS.Dispose()
+                schriftArtG.Dispose()
+                FontG.Dispose()
+                stift.Dispose()
                 Exit Sub
             End If
 
@@ -894,6 +912,11 @@ Public Class F_Interval
                 If Y1 > 1100 Then
                     e.HasMorePages = True
                     Zeiger = X2
+                    schriftArtS.Dispose()
+                    FontS.Dispose()
+                    schriftArtG.Dispose()
+                    FontG.Dispose()
+                    stift.Dispose()
                     Exit Sub
                 End If
 
@@ -1072,6 +1095,11 @@ Public Class F_Interval
         ' Resetting after the last page lets the next preview or print start again at the first
         ' row.
         Zeiger = 0
+        schriftArtS.Dispose()
+        FontS.Dispose()
+        schriftArtG.Dispose()
+        FontG.Dispose()
+        stift.Dispose()
 
     End Sub
 
