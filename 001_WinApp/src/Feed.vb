@@ -22,6 +22,7 @@ Public Class Feed
                         O_Farbe2_B), _
                         System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(g, r)
+        g.Dispose()
     End Sub
 
     Private Sub Feed_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -49,7 +50,7 @@ Public Class Feed
         nummer = ""
         AppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         Try
-            Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             ' The split needs CR+LF line ends. The final line end leaves an empty last element,
@@ -87,11 +88,13 @@ Public Class Feed
                             erg2 = 999
                         End Try
                         If Mid(Text2(x), 1, 999).Length > 1 Then
-                            ' A line without "Euro" becomes a name with price "0,00" and only two
-                            ' columns.
+                            ' A line without "Euro" becomes a name with price "0,00" and quantity
+                            ' and reorder level "0".
                             If schalter = "-1" Then
                                 tier = .Add(Mid(Text2(x), 1, 999))
                                 tier.SubItems.Add("0,00")
+                                tier.SubItems.Add("0")
+                                tier.SubItems.Add("0")
                             Else
                                 ' Mid is 1-based, so length schalter - 1 stops before the space in
                                 ' front of "Euro". Example: "Maus Euro 0,50 Menge 10 Meldebestand
@@ -218,20 +221,22 @@ Public Class Feed
 
 
     Private Sub Btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Save.Click
-        ' FileMode.Truncate needs the file to exist. Here it throws with no Catch unless called
-        ' from the delete handler.
-        Dim myStream As New System.IO.FileStream(AppPath & "\Futter.txt", IO.FileMode.Truncate)
+        ' FileMode.Create makes the file if it is missing and empties it otherwise.
+        Dim myStream As New System.IO.FileStream(AppPath & "\Futter.txt", IO.FileMode.Create)
         Dim sw As New IO.StreamWriter(myStream, System.Text.Encoding.Default)
 
         Dim x As Integer = 0
         Dim tier As ListViewItem
 
 
-        For Each tier In LV_Food.Items()
-            sw.WriteLine(Trim(tier.SubItems(0).Text) & " Euro " & Trim(tier.SubItems(1).Text) & " Menge " & Trim(tier.SubItems(2).Text) & " Meldebestand " & Trim(tier.SubItems(3).Text))
-            x = x + 1
-        Next
-        sw.Close()
+        Try
+            For Each tier In LV_Food.Items()
+                sw.WriteLine(Trim(tier.SubItems(0).Text) & " Euro " & Trim(tier.SubItems(1).Text) & " Menge " & Trim(tier.SubItems(2).Text) & " Meldebestand " & Trim(tier.SubItems(3).Text))
+                x = x + 1
+            Next
+        Finally
+            sw.Close()
+        End Try
         Btn_TUeber.Enabled = False
         Saveschalter = 0
         Btn_Save.Enabled = False
@@ -248,7 +253,7 @@ Public Class Feed
     Sub sortieren()
         Dim xy As Int16
         ListBox1.Items.Clear()
-        Dim sr As New System.IO.StreamReader(AppPathV & "\Futter.txt", System.Text.Encoding.UTF7)
+        Dim sr As New System.IO.StreamReader(AppPathV & "\Futter.txt", System.Text.Encoding.Default)
         While sr.Peek >= 0
             Dim schleife As String = sr.ReadLine()
             ListBox1.Items.Add(schleife)
@@ -272,14 +277,17 @@ Public Class Feed
         Catch
         End Try
         TB_Tier.Text = ""
+        Btn_TAendern.Enabled = False
         Btn_Save.Enabled = True
         Try
             ' Deleting saves at once. Because the whole list is written, unsaved additions or
             ' edits are saved too.
             Btn_Save_Click(Nothing, Nothing)
         Catch
+            Saveschalter = 1
+            MsgBox("Datei Futter.txt konnte nicht gespeichert werden.", MsgBoxStyle.Critical)
         End Try
-        Btn_Save.Enabled = False
+        Btn_Save.Enabled = (Saveschalter = 1)
     End Sub
 
     Private Sub Btn_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Exit.Click
