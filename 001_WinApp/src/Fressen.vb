@@ -11,6 +11,7 @@ Public Class Fressen
         Dim br As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), _
          Color.FromArgb(ModulS.O_Farbe1_R, ModulS.O_Farbe1_G, ModulS.O_Farbe1_B), Color.FromArgb(ModulS.O_Farbe2_R, ModulS.O_Farbe2_G, ModulS.O_Farbe2_B), Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(br, New Rectangle(0, 0, Width, Height))
+        br.Dispose()
     End Sub
 
 
@@ -55,10 +56,9 @@ Public Class Fressen
             ' Each line reads name, ".csx", count, then optionally "?" and the assignment.
             ' LastIndexOf is zero-based while Mid is one-based, so the offsets below add 1.
             intTrenner1 = myarray(i).LastIndexOf(".csx")
-            ' A line without ".csx" is skipped and the next line is read in its place.
+            ' A line without ".csx" is skipped.
             If intTrenner1 = "-1" Then
-                i = i + 1
-                intTrenner1 = myarray(i).LastIndexOf(".csx")
+                Continue For
             End If
             Try
 
@@ -190,12 +190,12 @@ Public Class Fressen
                     If myarray.Item(i).ToString = "" Then
                         Continue For
                     End If
-                    ' zw1 is the text before the first space and zw2 the text before ".csx". The
-                    ' selected name may match either.
-                    zw1 = Mid(myarray(i), 1, InStr(myarray(i), " ") - 1)
-                    zw2 = Mid(myarray(i), 1, myarray(i).LastIndexOf(".csx"))
+                    ' zw1 is the text before the first space and zw2 the text before ".csx". A
+                    ' line with ".csx" is matched on zw2 only.
+                    If InStr(myarray(i), " ") > 0 Then zw1 = Mid(myarray(i), 1, InStr(myarray(i), " ") - 1)
+                    If myarray(i).LastIndexOf(".csx") >= 0 Then zw2 = Mid(myarray(i), 1, myarray(i).LastIndexOf(".csx"))
                     Try
-                        If zw1 = bez Then
+                        If zw1 = bez AndAlso myarray(i).LastIndexOf(".csx") < 0 Then
                             ' Only the first matching line is removed, and the whole file is
                             ' rewritten at once.
                             myarray.RemoveAt(i)
