@@ -37,6 +37,7 @@ Partial Public Class G_Futter
         Dim rec As New Rectangle(0, 0, Me.Width, Me.Height)
         Dim br As New Drawing2D.LinearGradientBrush(rec, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(br, rec)
+        br.Dispose()
     End Sub
 
     Private Sub G_Futter_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -88,6 +89,8 @@ Partial Public Class G_Futter
 
     Public Sub GattungsAuswahl()
         LV_Namen.Items.Clear()
+        CB_10.Items.Clear()
+        CB_01.Items.Clear()
         Try
             ' A file belongs to the chosen genus when the text after the first space on its 19th
             ' line equals CB_Gattungen. For example, "Gattung Python" yields "Python".
@@ -96,15 +99,20 @@ Partial Public Class G_Futter
                 If myFileInfo Like "*.csx" Then
                     ' The animal files are read as UTF-7, so they must be written in the same
                     ' encoding.
-                    Sreader = New StreamReader(AppPathV & "\" & myFileInfo, System.Text.Encoding.UTF7)
-                    strContents = Sreader.ReadToEnd()
-                    Sreader.Close()
+                    Try
+                        Sreader = New StreamReader(AppPathV & "\" & myFileInfo, System.Text.Encoding.UTF7)
+                        strContents = Sreader.ReadToEnd()
+                        Sreader.Close()
+                    Catch
+                        Continue For
+                    End Try
                     Text1 = Split(strContents, vbNewLine)
                     Try
-                        ' If that line has no space, InStr returns 0 and Mid throws. The empty
-                        ' Catch then leaves CB_Gattung with its previous text.
+                        ' If that line has no space, InStr returns 0 and Mid throws. The Catch
+                        ' then empties CB_Gattung.
                         CB_Gattung.Text = Trim(Mid(Text1(18), InStr(1, Text1(18), " "), 999))
                     Catch
+                        CB_Gattung.Text = ""
                     End Try
                     If CB_Gattung.Text = CB_Gattungen.Text Then
                         LV_Namen.Items.Add(myFileInfo)
