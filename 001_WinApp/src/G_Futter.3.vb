@@ -43,7 +43,7 @@ Partial Public Class G_Futter
 
                 End Try
 
-                Sreader = New StreamReader(AppPathV + "\" + customerName, System.Text.Encoding.UTF7)
+                Sreader = New StreamReader(AppPathV + "\" + customerName, System.Text.Encoding.Default)
                 strContents = Sreader.ReadToEnd
                 Sreader.Close()
                 Dateiname = customerName
@@ -81,6 +81,7 @@ Partial Public Class G_Futter
                     PB_Snake.Image = Image.FromFile(Bildpfad)
                     PB_Snake.SizeMode = PictureBoxSizeMode.StretchImage
                 Catch
+                    Bildpfad = Mid(Text1(17), InStr(1, Text1(17), " "), 999)
                     If Mid(Text1(17), InStr(1, Text1(17), " "), 999).Length > 2 Then
                         PB_Snake.Image = Nothing
                     Else
