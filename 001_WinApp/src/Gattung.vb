@@ -40,6 +40,7 @@ Public Class Gattung
             LinearGradientBrush(r, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), LinearGradientMode.Vertical)
 
         e.Graphics.FillRectangle(gb, r)
+        gb.Dispose()
     End Sub
 
 
@@ -89,7 +90,7 @@ Public Class Gattung
 
 
         Try
-            Sreader = New System.IO.StreamReader(AppPath & "\Gattung.txt", Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\Gattung.txt", Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text2 = Split(strContents, vbNewLine)
@@ -143,6 +144,7 @@ Public Class Gattung
         Dim lvItem As ListViewItem
         Dim lvItems As ListView.ListViewItemCollection
         lvItems = LV_Zeich.Items
+        If Trim(TB_Zeich.Text).Length <= 1 Then Exit Sub
         lvItem = lvItems.Add(TB_Zeich.Text)
         lvItems = Nothing
 
@@ -177,7 +179,7 @@ Public Class Gattung
     Private Sub Btn_Save_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Save.Click
 
         Dim objLVItem As ListViewItem
-        Dim fs As FileStream = New FileStream("Gattung.txt", FileMode.Truncate)
+        Dim fs As FileStream = New FileStream(AppPathV & "\Gattung.txt", FileMode.Create)
         Dim sw As StreamWriter = New StreamWriter(fs, System.Text.Encoding.Default)
         Dim i As Integer = 0 ' Iterator deklarieren 
         ' für alle Einträge der ListView-Collection jeweils 
@@ -249,7 +251,7 @@ Public Class Gattung
 
         ListBox1.Items.Clear()
         Dim j As Short
-        Dim Reader As New System.IO.StreamReader(AppPathV & "\Gattung.txt", Encoding.UTF7)     'Die Datei mit der Sortierung
+        Dim Reader As New System.IO.StreamReader(AppPathV & "\Gattung.txt", Encoding.Default)     'Die Datei mit der Sortierung
         While Reader.Peek >= 0
             Dim nextline As String
             nextline = Reader.ReadLine
@@ -284,6 +286,9 @@ Public Class Gattung
             ' not read by Btn_Save_Click.
             Btn_Save_Click(Nothing, Nothing)
         Catch
+            SaveSchalter = 1
+            Btn_Save.Enabled = True
+            MsgBox("Datei Gattung.txt konnte nicht gespeichert werden.", MsgBoxStyle.Critical)
         End Try
 
     End Sub
