@@ -1,12 +1,13 @@
 Public Class Gelege
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-        Dim backBrush As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush( _
+        Using backBrush As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush( _
             New Rectangle(0, 0, Me.Width, Me.Height), _
             Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), _
             Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), _
             Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(backBrush, New Rectangle(0, 0, Me.Width, Me.Height))
+        End Using
     End Sub
 
     Private Sub Gelege_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -36,6 +37,8 @@ Public Class Gelege
                 Exit Sub
             End If
         Catch
+            MsgBox("Bitte eine gültige Zahl eingeben!", MsgBoxStyle.Critical, "Ungültige Eingabe...")
+            Exit Sub
         End Try
         Try
             ' Counts this entry together with SchlupfG, so 8 laid and 3 already hatched allows at
