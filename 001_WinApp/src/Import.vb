@@ -51,12 +51,12 @@ Public Class Import
                 .FilterIndex = 1
                 .InitialDirectory = AppPathV
                 .Title = "TXT-Daten importieren"
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
             End With
 
-            ' The whole file is read as UTF-7 and split on CRLF only, so lines ending in a bare LF
-            ' stay joined in one element.
-            Sreader = New StreamReader(OFD_SM.FileName.ToString, System.Text.Encoding.UTF7)
+            ' The whole file is read in the system ANSI code page and split on CRLF only, so lines
+            ' ending in a bare LF stay joined in one element.
+            Sreader = New StreamReader(OFD_SM.FileName.ToString, System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text1 = (Split(strContents, vbCrLf))
@@ -67,7 +67,7 @@ Public Class Import
             Dim tmpZ As Integer = 0
             Dim tmpS As Integer = 0
 
-            Dim objReader3 As New StreamReader(OFD_SM.FileName.ToString, System.Text.Encoding.UTF7)
+            Dim objReader3 As New StreamReader(OFD_SM.FileName.ToString, System.Text.Encoding.Default)
             While objReader3.Peek >= 0
                 tmpZeile = objReader3.ReadLine
                 ' Like with a trailing * is a prefix match, and under the default binary
@@ -110,6 +110,7 @@ Public Class Import
                     tmpS = 0
                 End If
             End While
+            objReader3.Close()
 
             Try
                 ' Like without wildcards needs the exact word. Any other text leaves
