@@ -19,6 +19,7 @@ Public Class Info_Datei
         ' colour.
         Dim brushGradient As New System.Drawing.Drawing2D.LinearGradientBrush(rectGradient, System.Drawing.Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), System.Drawing.Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(brushGradient, rectGradient)
+        brushGradient.Dispose()
     End Sub
 
     Private Sub Btn_Zeichnungen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Zeichnungen.Click
