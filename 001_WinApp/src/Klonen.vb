@@ -20,6 +20,7 @@ Public Class Klonen
         Dim FormRect As New Rectangle(0, 0, Me.Width, Me.Height)
         Dim myBrush As New LinearGradientBrush(FormRect, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), LinearGradientMode.Vertical)
         g.FillRectangle(myBrush, FormRect)
+        myBrush.Dispose()
     End Sub
     Private Sub Klonen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AppPath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
@@ -164,6 +165,7 @@ Public Class Klonen
         End If
         Dim AnlegBefehlX As Integer = 0
         Dim StartNX As Integer = 0
+        Dim AngelegtX As Integer = 0
         StartNX = CInt(TB_Start.Text)
         ' The prompt shows the first name and the second name so the user can check the numbering
         ' before anything is written.
@@ -190,10 +192,10 @@ Public Class Klonen
             Else
 
                 StartNX = StartNX + 1
-                ' The next name reuses the leading zeros from VK1 and VK2. With "001", VK1 = "0"
-                ' and VK2 = "0", so 1 + 1 gives "002". With "01", only VK1 is "0", giving "02".
+                ' The next name keeps the width of the current number, padded with leading zeros.
+                ' With "001", 1 + 1 gives "002" and 9 + 1 gives "010". With "01", this gives "02".
                 ' TB_Start keeps the current number, so each pass builds on the one before.
-                TB_Start.Text = VK1 & VK2 & CDbl(TB_Start.Text) + 1
+                TB_Start.Text = (CDbl(TB_Start.Text) + 1).ToString().PadLeft(TB_Start.Text.Length, "0"c)
             End If
             ' If the name already exists, the user can skip it or stop. A skipped number is still
             ' used up, because the next pass adds one again.
@@ -201,7 +203,7 @@ Public Class Klonen
                 If MsgBox("Die Bezeichnung existiert bereits!" & Chr(13) & Chr(10) & TB_Bezeichnung.Text & TB_Start.Text & ".csx" & Chr(13) & Chr(10) & "Soll mit dem nächsten Tier weiter gemacht werden?", MsgBoxStyle.YesNo, "Duplizieren fehlgeschlagen...") = MsgBoxResult.Yes Then
                     Continue For
                 Else
-                    MsgBox("Es wurden bereits :" & StartNX & " Tiere angelegt!", MsgBoxStyle.Information)
+                    MsgBox("Es wurden bereits :" & AngelegtX & " Tiere angelegt!", MsgBoxStyle.Information)
                     Exit Sub
                 End If
 
@@ -211,11 +213,13 @@ Public Class Klonen
                 ' Creating the StreamWriter creates or empties the file. The FileStream below
                 ' opens with FileMode.Open, which needs the file to exist already, so this step
                 ' must come first.
-                objDateiMacher = New StreamWriter(TB_Bezeichnung.Text & TB_Start.Text & ".csx")
+                objDateiMacher = New StreamWriter(AppPath & "\" & TB_Bezeichnung.Text & TB_Start.Text & ".csx")
             Catch
+                MsgBox("Fehler beim Anlegen der Datei!" & Chr(13) & Chr(10) & TB_Bezeichnung.Text & TB_Start.Text & ".csx", MsgBoxStyle.Critical, "Daten anlegen...")
+                Exit Sub
             End Try
             objDateiMacher.Close()
-            Dim objDateiStream As New FileStream(TB_Bezeichnung.Text & TB_Start.Text & ".csx", FileMode.Open)
+            Dim objDateiStream As New FileStream(AppPath & "\" & TB_Bezeichnung.Text & TB_Start.Text & ".csx", FileMode.Open)
             ' Encoding.Default writes with the system ANSI code page.
             Dim StreamX As New StreamWriter(objDateiStream, System.Text.Encoding.Default)
             ' Each record line is a fixed key, a space and a value. Every animal in the batch gets
@@ -263,6 +267,7 @@ Public Class Klonen
 
 
             StreamX.Close()
+            AngelegtX = AngelegtX + 1
             objDateiMacher = Nothing
         Next
         Me.Close()
