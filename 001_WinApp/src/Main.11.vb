@@ -369,7 +369,8 @@ Public Function ByteArrayToString(ByRef Barr As Byte()) As String
             Else
                 MsgBox("Backup abbgebrochen", MsgBoxStyle.Critical, "Abbruch")
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox("Backup abgebrochen!" & vbNewLine & ex.Message, MsgBoxStyle.Critical, "Abbruch")
         End Try
     End Sub
 
@@ -463,7 +464,7 @@ Public Function ByteArrayToString(ByRef Barr As Byte()) As String
     ''' </summary>
     Public Sub Speichern2()
         Try
-            Sreader = New StreamReader(IntervallTier, System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(IntervallTier, System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             ' Splits on CR+LF only, so each file line keeps its position in Text1 and is written
@@ -498,7 +499,11 @@ Public Function ByteArrayToString(ByRef Barr As Byte()) As String
             Dim filestream As New FileStream(IntervallTier, System.IO.FileMode.Create)
             Dim filestr As New StreamWriter(filestream, System.Text.Encoding.Default)
             For j = 0 To Text1.Length - 1
-                filestr.WriteLine(Text1(j))
+                If j < Text1.Length - 1 Then
+                    filestr.WriteLine(Text1(j))
+                Else
+                    filestr.Write(Text1(j))
+                End If
             Next j
             filestr.Close()
         Catch
