@@ -330,12 +330,19 @@ Partial Public Class Main
     End Sub
 
 
+    Private LayoutMaximiert As Boolean
+    Private GelegeGroesse As Size
+    Private FuttertiereGroesse As Size
+
     Private Sub Main_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         Try
 
             Me.Left = (Me.Width - Me.Width) / 2
             Me.Top = (Me.Height - Me.Height) / 2
-            If WindowState = FormWindowState.Maximized Then
+            If WindowState = FormWindowState.Maximized AndAlso Not LayoutMaximiert Then
+                LayoutMaximiert = True
+                GelegeGroesse = Pnl_Gelege.Size
+                FuttertiereGroesse = Pnl_Futtertiere.Size
                 ' Scale factors are the current size divided by FormbreiteS and FormhöheS. With a
                 ' height of 1080 and FormhöheS of 540, FormbreiteH is 2, so the lists below double
                 ' in height.
@@ -359,7 +366,7 @@ Partial Public Class Main
 
 
                 PB_Snake.Location = New Point(12, TV_Snakes.Size.Height + 140)
-                PB_Snake.Size = New Size(PB_Snake.Size.Width * FormbreiteW + 40, PB_Snake.Size.Width * FormbreiteH)
+                PB_Snake.Size = New Size(PB_Snake.Size.Width * FormbreiteW + 40, PB_Snake.Size.Height * FormbreiteH)
 
                 LV_Gelege.Location = New Point(24, 66)
 
@@ -412,6 +419,11 @@ Partial Public Class Main
             ' Restores the fixed sizes and positions of the normal layout. TV_Snakes is only reset
             ' when O_Gewicht is not -1.
             If WindowState = FormWindowState.Normal Then
+                If LayoutMaximiert Then
+                    Pnl_Gelege.Size = GelegeGroesse
+                    Pnl_Futtertiere.Size = FuttertiereGroesse
+                End If
+                LayoutMaximiert = False
                 Me.Left = (Me.Width - Me.Width) / 2
                 Me.Top = (Me.Height - Me.Height) / 2
                 LV_Zeiten.Size = New Size(309, 269)
@@ -482,8 +494,8 @@ Partial Public Class Main
 
 
     Private Sub Btn_Saveall_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Saveall.Click
-        ' The pending-change controls are hidden up front and come back only when saving is
-        ' refused for a missing Gattung.
+        ' The pending-change controls are hidden up front and come back when saving is
+        ' refused for a missing Gattung or fails.
         Btn_Saveall.Visible = False
         Btn_CancelALL.Visible = False
         Lbl_Changes.Visible = False
@@ -502,8 +514,12 @@ Partial Public Class Main
 
             End If
         Catch
-            ' A save error is shown, but the steps below still run.
+            ' A save error is shown and the pending changes stay marked.
             MsgBox(Err.Description)
+            Btn_Saveall.Visible = True
+            Btn_CancelALL.Visible = True
+            Lbl_Changes.Visible = True
+            Exit Sub
 
         End Try
 
