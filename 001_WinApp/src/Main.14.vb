@@ -69,7 +69,12 @@ Partial Public Class Main
                     'die Umbennennung in die Datei für die Anzahl der Fressvorgänge an...
                     FressZaehlerNN()
                 End If
-            Catch
+            Catch ex As Exception
+                If File.Exists(AppPathV + "\" + DateinameX) = True Then
+                    MsgBox("Die Datei konnte nicht umbenannt werden!" & vbNewLine & ex.Message & vbNewLine & "Vorgang wurde abgebrochen!", MsgBoxStyle.Critical, "Umbenennen fehlgeschlagen...")
+                    NeuerName = 0
+                    Exit Sub
+                End If
             End Try
             Try
                 ' This has its own Try so that a record without a .gal file is still renamed; a
