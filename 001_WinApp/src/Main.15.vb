@@ -120,7 +120,9 @@ Partial Public Class Main
             Try
                 TB_Bildpfad.Text = Trim(Mid(Text1(17), InStr(1, Text1(17), " "), 999))
                 If Not TB_Bildpfad.Text = "" Then
+                    Dim altesBild As Image = PB_Snake.Image
                     PB_Snake.Image = Image.FromFile(TB_Bildpfad.Text)
+                    If altesBild IsNot Nothing Then altesBild.Dispose()
                 End If
             Catch
             End Try
