@@ -9,7 +9,7 @@ Partial Public Class Main
     Public Sub Export_CSV()
 
         'Prüfung ob eine Schlange (Extension=.CSX) ausgewählt wurde
-        If TV_Snakes.SelectedNode.Text Like "*.csx" = True Then
+        If TV_Snakes.SelectedNode IsNot Nothing AndAlso TV_Snakes.SelectedNode.Text Like "*.csx" = True Then
 
         Else
             MsgBox("Bitte wählen Sie zuerst eine Schlange aus!", MsgBoxStyle.Critical, "Auswahl...")
@@ -29,7 +29,13 @@ Partial Public Class Main
 
         ' FileMode.Create replaces an earlier export of the same animal. "Kaa.csx" becomes
         ' "Kaa.csv".
-        Dim FS As New FileStream(AppPathV & "\Export_CSV\" & Replace(TV_Snakes.SelectedNode.Text, ".csx", "") & ".csv", FileMode.Create)
+        Dim FS As FileStream = Nothing
+        Try
+            FS = New FileStream(AppPathV & "\Export_CSV\" & Replace(TV_Snakes.SelectedNode.Text, ".csx", "") & ".csv", FileMode.Create)
+        Catch ex As IOException
+            MsgBox("Exportdatei konnte nicht geschrieben werden." & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Hinweis")
+            Exit Sub
+        End Try
         ' Encoding.Default is the system ANSI code page, which umlauts and the € sign in the file
         ' depend on.
         Dim SW As New StreamWriter(FS, System.Text.Encoding.Default)
@@ -79,7 +85,7 @@ Partial Public Class Main
         SW.WriteLine("Datum;Bemerkung")
         For Each Item In LV_Haut.Items
             Try
-                SW.WriteLine(Trim(Item.SubItems(0).Text) & ";" & Trim(Item.SubItems(1).Text))
+                SW.WriteLine(Trim(Item.SubItems(0).Text) & ";" & CsvFeld(Trim(Item.SubItems(1).Text)))
             Catch
 
             End Try
@@ -118,6 +124,14 @@ Partial Public Class Main
         MsgBox("Export gespeichert unter:" & vbCrLf & AppPathV & "\Export_CSV\" & Replace(TV_Snakes.SelectedNode.Text, ".csx", ".csv"), MsgBoxStyle.Information, "Export CSV...")
 
     End Sub
+
+    'Setzt ein Feld mit Trennzeichen oder Anführungszeichen in Anführungszeichen
+    Private Function CsvFeld(ByVal Wert As String) As String
+        If Wert.Contains(";") OrElse Wert.Contains("""") Then
+            Return """" & Wert.Replace("""", """""") & """"
+        End If
+        Return Wert
+    End Function
 
     'Liefert den Doppelklick auf eine Schlange
     Private Sub TV_Snakes_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TV_Snakes.MouseDoubleClick
@@ -320,6 +334,11 @@ Partial Public Class Main
     End Sub
 
     Private Sub DatenblattToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatenblattToolStripMenuItem.Click
+
+        If Me.TV_Snakes.SelectedNode Is Nothing OrElse Not (Me.TV_Snakes.SelectedNode.Text Like "*.csx") Then
+            MsgBox("Bitte wählen Sie zuerst eine Schlange aus!", MsgBoxStyle.Critical, "Auswahl...")
+            Exit Sub
+        End If
 
         ' Übergabe des Dateinamens
         SB_Snake = Me.TV_Snakes.SelectedNode.Text
