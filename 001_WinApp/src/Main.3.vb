@@ -19,6 +19,7 @@ Partial Public Class Main
         Dim c As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
         Dim br As LinearGradientBrush = New LinearGradientBrush(c, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(br, c)
+        br.Dispose()
     End Sub
 #End Region
 
@@ -90,6 +91,8 @@ Partial Public Class Main
         LV_Gelege.Enabled = False
         LV_Haut.Enabled = False
         LV_Zeiten.Enabled = False
+        Btn_Detail.Enabled = False
+        Btn_DUeber.Enabled = False
         ' The backup menu item is set to enabled here on purpose, so backups stay possible while
         ' the record fields are locked.
         BackupErstellenToolStripMenuItem.Enabled = True
@@ -224,7 +227,10 @@ Partial Public Class Main
                     Dim TH_ftpBuffer As Byte() = New Byte(2047) {}
                     Dim TH_ftpReadBytes As Integer = 0
                     TH_ftpReadBytes = TH_ftpStream.Read(TH_ftpBuffer, 0, TH_ftpBuffer.Length)
-                    TH_fileStream.Write(TH_ftpBuffer, 0, TH_ftpReadBytes)
+                    Do While TH_ftpReadBytes > 0
+                        TH_fileStream.Write(TH_ftpBuffer, 0, TH_ftpReadBytes)
+                        TH_ftpReadBytes = TH_ftpStream.Read(TH_ftpBuffer, 0, TH_ftpBuffer.Length)
+                    Loop
                     TH_ftpStream.Close()
                     TH_fileStream.Flush()
                     TH_fileStream.Close()
@@ -318,7 +324,10 @@ Partial Public Class Main
                     Dim TH_ftpBuffer As Byte() = New Byte(2047) {}
                     Dim TH_ftpReadBytes As Integer = 0
                     TH_ftpReadBytes = TH_ftpStream.Read(TH_ftpBuffer, 0, TH_ftpBuffer.Length)
-                    TH_fileStream.Write(TH_ftpBuffer, 0, TH_ftpReadBytes)
+                    Do While TH_ftpReadBytes > 0
+                        TH_fileStream.Write(TH_ftpBuffer, 0, TH_ftpReadBytes)
+                        TH_ftpReadBytes = TH_ftpStream.Read(TH_ftpBuffer, 0, TH_ftpBuffer.Length)
+                    Loop
                     TH_ftpStream.Close()
                     TH_fileStream.Flush()
                     TH_fileStream.Close()
