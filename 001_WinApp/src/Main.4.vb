@@ -77,7 +77,7 @@ Partial Public Class Main
         Try
 
 
-            If My.Computer.Screen.Bounds.Width <= 1280 And My.Computer.Screen.Bounds.Height <= 1024 Then
+            If My.Computer.Screen.Bounds.Width <= 1280 And My.Computer.Screen.Bounds.Height <= 1024 And Not (My.Computer.Screen.Bounds.Width <= 1024 And My.Computer.Screen.Bounds.Height <= 768) Then
                 Me.AutoScroll = True
                 ControlBox = True
                 FormBorderStyle = FormBorderStyle.Sizable
