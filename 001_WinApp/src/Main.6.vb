@@ -21,7 +21,7 @@ Partial Public Class Main
         AppPath = System.IO.Path.GetDirectoryName( _
                   System.Reflection.Assembly.GetExecutingAssembly().Location)
         Try
-            Sreader = New StreamReader(AppPath & "\Zeich.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath & "\Zeich.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             ' Split uses vbNewLine (CR+LF). A file with LF-only line ends stays one element and is
