@@ -50,9 +50,10 @@ Partial Public Class Main
                 ' the group.
                 aSW.WriteLine(Trim(TV_Snakes.SelectedNode.Text) & " " & Trim(TB_FA_Z.Text & " ?" & Trim(CB_Gattung.Text)))
             End Try
+        Catch
+        Finally
             aSW.Close()
             aFS.Close()
-        Catch
         End Try
     End Sub
 
@@ -78,6 +79,7 @@ Partial Public Class Main
         ' Encoding.Default is the system ANSI code page, so umlauts in the fields depend on the
         ' machine that writes the file.
         Dim aSW = New StreamWriter(aFS, System.Text.Encoding.Default)
+        Try
 
         ' Each line is a fixed key, one space, then the value. Z0000 records when the file was
         ' saved.
@@ -215,7 +217,9 @@ Partial Public Class Main
             cg += 1
         Next
 
-        aSW.Close()
+        Finally
+            aSW.Close()
+        End Try
         objDateiMacher = Nothing
         ' Clearing BildS makes the next save derive the photo path again.
         BildS = ""
@@ -249,6 +253,7 @@ Partial Public Class Main
 
                     Dim aFS = New FileStream(SFD_Main.FileName.ToString, FileMode.Open)
                     Dim aSW = New StreamWriter(aFS, System.Text.Encoding.Default)
+                    Try
 
                     aSW.WriteLine("Z0000 " & Date.Now)
 
@@ -355,7 +360,9 @@ Partial Public Class Main
                         cg += 1
                     Next
 
-                    aSW.Close()
+                    Finally
+                        aSW.Close()
+                    End Try
                     objDateiMacher = Nothing
                 Else
                     ' Cancelling the dialog leaves before the message, the counter update and the
@@ -364,6 +371,8 @@ Partial Public Class Main
                 End If
             End With
         Catch
+            MsgBox(Err.Description)
+            Exit Sub
         End Try
         SaveSchalter = 2
         MsgBox("Daten erfolgreich gespeichert!", MsgBoxStyle.Information, "Daten speichern unter...")
