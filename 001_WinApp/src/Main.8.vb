@@ -65,6 +65,7 @@ Partial Public Class Main
             End Try
         Else
             MsgBox("Sie müssen ein Futtertier auswählen", 64)
+            Exit Sub
         End If
 
         Dim x As Integer
@@ -125,6 +126,7 @@ Partial Public Class Main
         ' empty Catch then skips the whole stock update, while the feeding row stays added.
         Dim fs As New System.IO.FileStream("Futtern.txt", IO.FileMode.CreateNew)
         Dim sw As New System.IO.StreamWriter(fs, System.Text.Encoding.Default)
+        Try
 
         Try
             Zeile = Text2.Length
@@ -240,7 +242,9 @@ Partial Public Class Main
             counter = counter + 1
         Loop
         sw.Flush()
+        Finally
         sw.Close()
+        End Try
 
         'ProvisorischerAbbruch, falls Anzahl < 0
         If Schalter = 1 Then
@@ -310,7 +314,9 @@ Partial Public Class Main
         TB_Gekauftam.Text = ""
         TB_Gekauftfuer.Text = ""
         TB_GekauftVon.Text = ""
+        Dim AltesBild As Image = PB_Snake.Image
         PB_Snake.Image = Nothing
+        If AltesBild IsNot Nothing Then AltesBild.Dispose()
         CB_Arten.Text = ""
         TB_TagF.Text = ""
         TB_Gewicht.Text = ""
