@@ -102,6 +102,10 @@ Partial Public Class Main
     End Sub
 
     Private Sub LV_Zeiten_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles LV_Zeiten.ColumnClick
+        Dim editItem As ListViewItem = Nothing
+        If LVELISAZeile >= 0 AndAlso LVELISAZeile < LV_Zeiten.Items.Count Then
+            editItem = LV_Zeiten.Items(LVELISAZeile)
+        End If
         Try
             ' col is shared by all four lists. A click on the same column number as the last click
             ' in any list toggles the direction instead of starting ascending.
@@ -130,6 +134,9 @@ Partial Public Class Main
                 Case 3
                     LV_Zeiten.ListViewItemSorter = New lvsorter(Of Integer)(e.Column)
             End Select
+            If editItem IsNot Nothing Then
+                LVELISAZeile = editItem.Index
+            End If
 
         Catch
 
@@ -188,7 +195,7 @@ Partial Public Class Main
         If LV_Zeiten.Items(LVELISAZeile).SubItems(0).Text <> CB_Arten.Text Then
 
         End If
-        ' The row is the index stored at the last selection change. Sorting or deleting since then
+        ' The row is the index stored at the last selection change. Deleting since then
         ' changes which row that index names.
         LV_Zeiten.Items(LVELISAZeile).SubItems(0).Text = CB_Arten.Text
         LV_Zeiten.Items(LVELISAZeile).SubItems(1).Text = TB_TagF.Text
