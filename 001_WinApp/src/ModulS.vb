@@ -396,7 +396,9 @@ Module ModulS
                 ' Main here is the default form instance, not Formular or frmMain, so the image
                 ' goes there whichever form is being coloured. A missing or unreadable file leaves
                 ' the image unchanged.
+                Dim AltesBild As Drawing.Image = Main.BackgroundImage
                 Main.BackgroundImage = Bitmap.FromFile(O_Watermark)
+                If AltesBild IsNot Nothing Then AltesBild.Dispose()
                 Main.BackgroundImageLayout = ImageLayout.Zoom
             End If
         Catch
