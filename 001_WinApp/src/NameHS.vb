@@ -8,8 +8,9 @@ Public Class NameHS
         ' area and the gradient covers the whole form.
         Dim r As New Rectangle(0, 0, Me.Width, Me.Height)
         ' Each colour component must be in 0 to 255, or FromArgb throws.
-        Dim b As New Drawing2D.LinearGradientBrush(r, Color.FromArgb(ModulS.O_Farbe1_R, ModulS.O_Farbe1_G, ModulS.O_Farbe1_B), Color.FromArgb(ModulS.O_Farbe2_R, ModulS.O_Farbe2_G, ModulS.O_Farbe2_B), Drawing2D.LinearGradientMode.Vertical)
-        e.Graphics.FillRectangle(b, r)
+        Using b As New Drawing2D.LinearGradientBrush(r, Color.FromArgb(ModulS.O_Farbe1_R, ModulS.O_Farbe1_G, ModulS.O_Farbe1_B), Color.FromArgb(ModulS.O_Farbe2_R, ModulS.O_Farbe2_G, ModulS.O_Farbe2_B), Drawing2D.LinearGradientMode.Vertical)
+            e.Graphics.FillRectangle(b, r)
+        End Using
     End Sub
     Private Sub NameHS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Reset so the caller gets an empty name unless OK is pressed.
