@@ -23,6 +23,7 @@ Public Class NamenS
             Color.FromArgb(ModulS.O_Farbe2_R, ModulS.O_Farbe2_G, ModulS.O_Farbe2_B), _
             System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(br, rec)
+        br.Dispose()
     End Sub
 
     Private Sub NamenS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -214,6 +215,7 @@ Public Class NamenS
         Dim bbr As New System.Drawing.SolidBrush(Color.Red)
         Dim bw As New System.Drawing.SolidBrush(Color.White)
         g = e.Graphics
+        Try
 
         Dim StartX, StartY As Integer
         Elterntier0 = ""
@@ -318,7 +320,11 @@ Public Class NamenS
                 ' The header separator is drawn whether or not the genus is printed, so the grid
                 ' stays the same.
                 g.DrawLine(pn, StartX - 2, StartY - 2, StartX + 248, StartY - 2)
-                g.DrawString(O_Gattung & ": " & Mid(Text1(18), InStr(1, Text1(18), " "), 999), FontFett3, Brushes.Black, New PointF(StartX, (StartY - 15)))
+                Try
+                    g.DrawString(O_Gattung & ": " & Mid(Text1(18), InStr(1, Text1(18), " "), 999), FontFett3, Brushes.Black, New PointF(StartX, (StartY - 15)))
+                Catch
+                    g.DrawString(O_Gattung & ": ", FontFett3, Brushes.Black, New PointF(StartX, (StartY - 15)))
+                End Try
             Else
                 g.DrawLine(pn, StartX - 2, StartY - 2, StartX + 248, StartY - 2)
 
@@ -629,6 +635,7 @@ Public Class NamenS
                         g.DrawLine(pn, StartX - 2, StartY + 140, StartX + 248, StartY + 140)
                         g.DrawLine(pn, StartX - 2, StartY + 158, StartX + 248, StartY + 158)
                     End If
+                    StartY = StartY + 72 - 18 * FutterNr
 
                 ElseIf CB_FutterF.Checked = False And CB_Futter.Checked = True Then
                     ' One feeding leaves FutterNr at 2. That gives 70 + 54 - 36 = 88, and 88 + 108
@@ -659,6 +666,7 @@ Public Class NamenS
                         g.DrawLine(pn, StartX - 2, StartY + 140, StartX + 248, StartY + 140)
                         g.DrawLine(pn, StartX - 2, StartY + 158, StartX + 248, StartY + 158)
                     End If
+                    StartY = StartY + 72 - 18 * FutterNr
                 ElseIf CB_FutterF.Checked = False And CB_Futter.Checked = False Then
                     If CB_Frei1.Checked = True Then
                         g.DrawString(TB_Freitext1.Text, Font3, Brushes.Black, New PointF(StartX, (StartY + 108)))
@@ -767,9 +775,15 @@ Public Class NamenS
         Else
             e.HasMorePages = False
             ' Resetting here lets the next job start with the first checked file.
-            ' Btn_Preview_Click does not reset Anz itself.
+            ' Btn_Preview_Click also resets Anz before showing the preview.
             Anz = 0
         End If
+        Finally
+            Font1.Dispose() : FontFett1.Dispose() : Font2.Dispose() : FontFett2.Dispose()
+            FontFettUnter2.Dispose() : Font3.Dispose() : FontFett3.Dispose() : Font4.Dispose()
+            FontFett4.Dispose() : Font5.Dispose() : FontFett6.Dispose() : pn.Dispose()
+            bbg.Dispose() : bby.Dispose() : bb.Dispose() : bbr.Dispose() : bw.Dispose()
+        End Try
 
     End Sub
 
@@ -884,7 +898,7 @@ Public Class NamenS
             CB_FutterF.Checked = False
             CB_Frei1.Checked = False
             CB_Frei2.Checked = False
-            CB_Frei2.Checked = False
+            CB_Frei3.Checked = False
             CB_Futtertiere.Checked = False
             CB_Haeutung.Checked = False
 
@@ -939,6 +953,7 @@ Public Class NamenS
                 .WindowState = Windows.Forms.FormWindowState.Maximized
                 ' Zoom 1 shows the page at 100 percent instead of fitting it to the window.
                 .PrintPreviewControl.Zoom = 1
+                Anz = 0
                 .ShowDialog()
             End With
         End If
