@@ -22,13 +22,13 @@ Public Class NamenSMesse
   Private Sub Btn_HG1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_HG1.Click
     Dim Retval As Integer
     Retval = CD_H1.ShowDialog()
-    ' The A_Farbe fields, which the print uses, take the dialog colour even when the dialog is
-    ' cancelled. Only ROT1, GELB1 and BLAU1 wait for OK.
-    A_Farbe1_R = CD_H1.Color.R
-    A_Farbe1_G = CD_H1.Color.G
-    A_Farbe1_B = CD_H1.Color.B
+    ' The A_Farbe fields, which the print uses, take the dialog colour only when the dialog is
+    ' confirmed with OK, as do ROT1, GELB1 and BLAU1.
     ' vbOK and DialogResult.OK share the value 1, so the integer comparison works.
     If Retval = vbOK Then
+      A_Farbe1_R = CD_H1.Color.R
+      A_Farbe1_G = CD_H1.Color.G
+      A_Farbe1_B = CD_H1.Color.B
       ROT1 = A_Farbe1_R
       GELB1 = A_Farbe1_G
       BLAU1 = A_Farbe1_B
@@ -45,12 +45,12 @@ Public Class NamenSMesse
   Private Sub Btn_HG2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_HG2.Click
     Dim Retval As Integer
     Retval = CD_H2.ShowDialog()
-    ' The A_Farbe fields take the dialog colour even when the dialog is cancelled. Only ROT2,
-    ' GELB2 and BLAU2 wait for OK.
-    A_Farbe2_R = CD_H2.Color.R
-    A_Farbe2_G = CD_H2.Color.G
-    A_Farbe2_B = CD_H2.Color.B
+    ' The A_Farbe fields take the dialog colour only when the dialog is confirmed with OK, as do
+    ' ROT2, GELB2 and BLAU2.
     If Retval = vbOK Then
+      A_Farbe2_R = CD_H2.Color.R
+      A_Farbe2_G = CD_H2.Color.G
+      A_Farbe2_B = CD_H2.Color.B
       ROT2 = A_Farbe2_R
       GELB2 = A_Farbe2_G
       BLAU2 = A_Farbe2_B
@@ -71,6 +71,7 @@ Public Class NamenSMesse
     Dim r As New Rectangle(0, 0, Me.Width, Me.Height)
     Dim lgBrush As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), System.Drawing.Drawing2D.LinearGradientMode.Vertical)
     e.Graphics.FillRectangle(lgBrush, r)
+    lgBrush.Dispose()
   End Sub
   ''' <summary>
   ''' Channel values are held as strings from 0 to 255. Color.FromArgb converts them implicitly, so
@@ -263,10 +264,11 @@ Public Class NamenSMesse
       If O_Farbig001 = "Lila" Then Farbe001 = Color.DarkViolet
       If O_Farbig001 = "Braun" Then Farbe001 = Color.Chocolate
 
-      ' Files are opened under AppPath, while the load step lists them from AppPathV.
+      ' Files are opened under AppPathV, the folder the load step lists them from.
       For z = 0 To LV_Namen.Items.Count - 1
+        Try
         ' Files are decoded as UTF-7, the same as in the print routine.
-        Sreader = New System.IO.StreamReader(AppPath & "\" & LV_Namen.Items(z).Text, System.Text.Encoding.UTF7)
+        Sreader = New System.IO.StreamReader(AppPathV & "\" & LV_Namen.Items(z).Text, System.Text.Encoding.UTF7)
 
         strContents = Sreader.ReadToEnd()  '' Den Current Inhalt zurückgeben
         Sreader.Close()
@@ -278,6 +280,9 @@ Public Class NamenSMesse
         ElseIf Trim(Mid(Text1(2), InStr(1, Text1(2), " "), 999)) = "0.0.1" Then
           LV_Namen.Items(z).ForeColor = Farbe001
         End If
+        Catch
+          If Sreader IsNot Nothing Then Sreader.Close()
+        End Try
       Next
     Catch
     End Try
@@ -318,6 +323,7 @@ Public Class NamenSMesse
       ' For strings, Nothing compares equal to "", so this also catches an empty printer name.
       If Drucker2 = Nothing Then
         MsgBox("Sie haben noch keinen Drucker in den Stammdaten hinterlegt!", MsgBoxStyle.Critical, "Drucken...")
+        Me.TopMost = True
         Exit Sub
       End If
       Try
@@ -395,6 +401,7 @@ Public Class NamenSMesse
     Dim myFont12 As New Font("Arial", 12, FontStyle.Bold)
     Dim myFont_h As New Font("Arial", 24, FontStyle.Bold)
     Dim myPen As Pen = New Pen(Drawing.Color.Black, 1)
+    Try
     Dim Codeart As String
     Dim Zeichnung As String
     Dim ZX As Integer = 60
@@ -471,6 +478,7 @@ Public Class NamenSMesse
         grafik.DrawRectangle(myPen, ZX, ZY, 300, 310)
 
         e.Graphics.FillRectangle(GradientBrush, MyRectangle)
+        GradientBrush.Dispose()
         grafik.DrawString("wissenschaftlicher Name / scientific name: ", myFont06, Brushes.Black, ZX, ZY + 2)
         grafik.DrawLine(myPen, ZX + 2, ZY + 11, ZX + 296, ZY + 11)
 
@@ -606,6 +614,21 @@ Public Class NamenSMesse
       e.HasMorePages = False
       Anz = 0
     End If
+    Catch
+      Anz = 0
+      Throw
+    Finally
+      myFont06.Dispose()
+      myFont06F.Dispose()
+      myFont06U.Dispose()
+      myFont07.Dispose()
+      myFont07F.Dispose()
+      myFont.Dispose()
+      myFontF.Dispose()
+      myFont12.Dispose()
+      myFont_h.Dispose()
+      myPen.Dispose()
+    End Try
 
   End Sub
   ''' <summary>
