@@ -15,8 +15,13 @@ Partial Public Class Optionen
         Dim SW As StreamWriter
         Dim FS As FileStream
         Dim Git_Extra As Integer
-        O_Breite = CInt(TB_Breite.Text)
-        O_Hoehe = CInt(TB_Hoehe.Text)
+        Try
+            O_Breite = CInt(TB_Breite.Text)
+            O_Hoehe = CInt(TB_Hoehe.Text)
+        Catch
+            MsgBox("Fehler beim Speichern der Daten!", MsgBoxStyle.Critical, "Stammdaten speichern...")
+            Exit Sub
+        End Try
         ' Width is checked before height, so a height over 3 is only reported on the next click
         ' once the width is valid. A value of 0 is not checked against the limit.
         If O_Breite <> 0 Then
@@ -165,5 +170,6 @@ Partial Public Class Optionen
         ' throws if any component is outside 0–255.
         GradBrush = New LinearGradientBrush(Rect, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(GradBrush, Rect)
+        GradBrush.Dispose()
     End Sub
 End Class
