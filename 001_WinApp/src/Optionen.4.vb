@@ -212,19 +212,19 @@ Partial Public Class Optionen
 
         'Bilder laden
         Try
-            PB_Logo.Image = Image.FromFile(O_Logo)
+            PB_Logo.Image = BildLaden(O_Logo)
             PB_Logo.SizeMode = Windows.Forms.PictureBoxSizeMode.StretchImage
             Logo = O_Logo
         Catch
         End Try
         Try
-            PB_Stempel.Image = Image.FromFile(O_Stempel)
+            PB_Stempel.Image = BildLaden(O_Stempel)
             PB_Stempel.SizeMode = Windows.Forms.PictureBoxSizeMode.StretchImage
             Stempel = O_Stempel
         Catch
         End Try
         Try
-            PB_Watermark.Image = Image.FromFile(O_Watermark)
+            PB_Watermark.Image = BildLaden(O_Watermark)
             PB_Watermark.SizeMode = Windows.Forms.PictureBoxSizeMode.StretchImage
             Watermark = O_Watermark
         Catch
@@ -456,6 +456,25 @@ Partial Public Class Optionen
             ' failed read.
             TB_Waehrung.Text = "€"
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Loads an image into memory so the file itself is not kept open.
+    ''' </summary>
+    Private Function BildLaden(ByVal pfad As String) As Image
+        Using fs As New FileStream(pfad, FileMode.Open, FileAccess.Read)
+            Using img As Image = Image.FromStream(fs)
+                Return New Bitmap(img)
+            End Using
+        End Using
+    End Function
+
+    Private Sub Optionen_BilderFreigeben(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        For Each pb As Windows.Forms.PictureBox In New Windows.Forms.PictureBox() {PB_Logo, PB_Stempel, PB_Watermark}
+            If pb IsNot Nothing AndAlso pb.Image IsNot Nothing Then
+                pb.Image.Dispose()
+            End If
+        Next
     End Sub
 
 End Class
