@@ -27,11 +27,9 @@ Partial Public Class Optionen
         ' triggered by the trim refreshes that counter.
         If CDbl(Me.TB_Count.Text) > CDbl(1650) Then
             MsgBox("Bitte nur maximal 1650 Zeichen verwenden.")
-            ' Setting Text raises TextChanged again, so an overlong paste is cut by up to two
-            ' characters per pass until 1650 remain. Math.Min keeps the removal inside the string:
-            ' at 1651 characters it removes one, at 1700 it removes two and the following passes
-            ' continue from 1698.
-            RTB_Abgabe.Text = RTB_Abgabe.Text.Remove(1650, Math.Min(2, RTB_Abgabe.Text.Length - 1650))
+            ' Setting Text raises TextChanged again, so an overlong paste is cut back to 1650
+            ' characters in a single pass and the following pass finds the text within the limit.
+            RTB_Abgabe.Text = RTB_Abgabe.Text.Remove(1650)
         End If
     End Sub
 
@@ -105,6 +103,7 @@ Partial Public Class Optionen
                        MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Registryeditor")
             End Try
         End If
+        If key IsNot Nothing Then key.Close()
     End Sub
 
     'Funktion zum Löschen eines Eintrags
@@ -131,6 +130,7 @@ Partial Public Class Optionen
             MsgBox("Fehler beim entfernen des Eintrags aus der Registry!" & vbNewLine & Err.Description, _
                    MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Registryeditor")
         End Try
+        If key IsNot Nothing Then key.Close()
     End Sub
 
 
@@ -480,7 +480,7 @@ Partial Public Class Optionen
         Btn_Farben.FlatStyle = FlatStyle.Standard
         Btn_Optionen.FlatStyle = FlatStyle.Standard
         Btn_Abgabebedingungen.FlatStyle = FlatStyle.Standard
-        Btn_Individuelles.FlatStyle = FlatStyle.Standard
+        Btn_Individuelles.FlatStyle = FlatStyle.Flat
 
         Pnl_Allgemeines.Visible = False
         Pnl_Abgabebedingungen.Visible = False
