@@ -13,6 +13,7 @@ Public Class Spende
         ' runs from the first colour at the top to the second at the bottom.
         Dim Pinsel As New LinearGradientBrush(rec, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(Pinsel, rec)
+        Pinsel.Dispose()
 
     End Sub
 
