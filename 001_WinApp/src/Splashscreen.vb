@@ -9,8 +9,9 @@ Public Class Splashscreen
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         Dim rec As New Rectangle(0, 0, Me.Width, Me.Height)
-        Dim Pinsel As New LinearGradientBrush(rec, Color.White, Color.Black, LinearGradientMode.ForwardDiagonal)
-        e.Graphics.FillRectangle(Pinsel, rec)
+        Using Pinsel As New LinearGradientBrush(rec, Color.White, Color.Black, LinearGradientMode.ForwardDiagonal)
+            e.Graphics.FillRectangle(Pinsel, rec)
+        End Using
     End Sub
 
 
