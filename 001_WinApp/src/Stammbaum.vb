@@ -401,7 +401,7 @@ Public Class Stammbaum
         ' Replace changes every ".csx" in the name, so Tiger.csx becomes Tiger.stb.
         Dateiname = Replace(G1, ".csx", ".stb")
         ' The Stammbaum subfolder must already exist, because nothing here creates it.
-        Dim objStream As New FileStream(ModulS.AppPathV & "/Stammbaum/" & Dateiname, FileMode.OpenOrCreate)       'Einrichten des Stream
+        Dim objStream As New FileStream(ModulS.AppPathV & "/Stammbaum/" & Dateiname, FileMode.Create)       'Einrichten des Stream
         ' Encoding.Default is the system ANSI code page, and characters outside it are written as
         ' '?'.
         Dim objWriter As New StreamWriter(objStream, Encoding.Default)                                      'Daten in der Datei abspeichern
@@ -723,10 +723,21 @@ Public Class Stammbaum
         End If
 
         g.DrawString("Dieses Dokument wurde mit dem Programm Schlangenverwaltung erstellt - Sie erhalten dieses Programm kostenlos unter http://www.schlangensoftware.example oder http://www.reptilienprogramm.example", Font, Brushes.Gray, 70, 770)
+        If myImage IsNot Nothing Then myImage.Dispose()
+        Font.Dispose()
+        FontReg.Dispose()
+        FontReg1.Dispose()
+        FontRegWERT1.Dispose()
+        FontRegWERT.Dispose()
+        pi.Dispose()
+        brush1.Dispose()
+        brush2.Dispose()
+        brush3.Dispose()
     End Sub
 
     Private Sub Btn_HG1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_HG1.Click
         Dim oFrm As Integer = CD_H1.ShowDialog()                                        'Farbauswahl anzeigen
+        If oFrm <> DialogResult.OK Then Exit Sub
         A_Farbe1_R = CD_H1.Color.R
         A_Farbe1_G = CD_H1.Color.G
         A_Farbe1_B = CD_H1.Color.B
@@ -745,6 +756,7 @@ Public Class Stammbaum
 
     Private Sub Btn_HG2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_HG2.Click
         Dim oFrm As Integer = CD_H2.ShowDialog()                                        'Farbauswahl anzeigen
+        If oFrm <> DialogResult.OK Then Exit Sub
         A_Farbe2_R = CD_H2.Color.R
         A_Farbe2_G = CD_H2.Color.G
         A_Farbe2_B = CD_H2.Color.B
