@@ -31,10 +31,11 @@ Public Class Steckbrief
                         Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), _
                         Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(lGBrush, recTemp)
+        lGBrush.Dispose()
     End Sub
 
     Private Sub Steckbrief_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Name = "Steckbrief von: " & SB_Snake
+        Me.Text = "Steckbrief von: " & SB_Snake
         Call Steckbrief_Laden()
     End Sub
 
@@ -96,13 +97,15 @@ Public Class Steckbrief
     End Sub
 
     ''' <summary>
-    ''' Copies the plain text lines for printing. sData has indexes 0 to 100, so it holds at most
-    ''' 101 lines. Formatting is not kept.
+    ''' Copies the plain text lines for printing. sData is resized to hold every line. Formatting
+    ''' is not kept.
     ''' </summary>
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, _
    ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintRTB.BeginPrint
         ' Initialize array size to 0
         iArraySize = 0
+        iOffset = 0
+        ReDim sData(RTB_Steckbrief.Lines.Length)
         ' Populate string array with lines of text 
         ' in the RichTextBox control
         Dim line As String
@@ -146,13 +149,14 @@ Public Class Steckbrief
             ' raises PrintPage again, continuing from iOffset.
             e.HasMorePages = True
         End If
+        BrushPrint.Dispose()
     End Sub 'PrintRTB_PrintPage
 
     Private Sub Btn_B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_B.Click
-        ' The test compares the whole style. Bold is removed only when it is the only style; with
-        ' Bold plus Italic the Or branch runs and leaves the style unchanged. SelectionFont is
-        ' Nothing when the selection mixes fonts, and that is not caught.
-        If RTB_Steckbrief.SelectionFont.Style = FontStyle.Bold Then
+        ' The test checks only the Bold flag, so Bold is removed also when other styles are set.
+        ' SelectionFont is Nothing when the selection mixes fonts, and then nothing changes.
+        If RTB_Steckbrief.SelectionFont Is Nothing Then Exit Sub
+        If (RTB_Steckbrief.SelectionFont.Style And FontStyle.Bold) = FontStyle.Bold Then
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Xor FontStyle.Bold)
         Else
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Or FontStyle.Bold)
@@ -160,7 +164,8 @@ Public Class Steckbrief
     End Sub
 
     Private Sub Btn_K_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_K.Click
-        If RTB_Steckbrief.SelectionFont.Style = FontStyle.Italic Then
+        If RTB_Steckbrief.SelectionFont Is Nothing Then Exit Sub
+        If (RTB_Steckbrief.SelectionFont.Style And FontStyle.Italic) = FontStyle.Italic Then
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Xor FontStyle.Italic)
         Else
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Or FontStyle.Italic)
@@ -168,7 +173,8 @@ Public Class Steckbrief
     End Sub
 
     Private Sub Btn_U_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_U.Click
-        If RTB_Steckbrief.SelectionFont.Style = FontStyle.Underline Then
+        If RTB_Steckbrief.SelectionFont Is Nothing Then Exit Sub
+        If (RTB_Steckbrief.SelectionFont.Style And FontStyle.Underline) = FontStyle.Underline Then
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Xor FontStyle.Underline)
         Else
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Or FontStyle.Underline)
@@ -255,7 +261,8 @@ Public Class Steckbrief
     ''' Must stay the same as Btn_K_Click.
     ''' </summary>
     Private Sub KursivToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KursivToolStripMenuItem.Click
-        If RTB_Steckbrief.SelectionFont.Style = FontStyle.Italic Then
+        If RTB_Steckbrief.SelectionFont Is Nothing Then Exit Sub
+        If (RTB_Steckbrief.SelectionFont.Style And FontStyle.Italic) = FontStyle.Italic Then
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Xor FontStyle.Italic)
         Else
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Or FontStyle.Italic)
@@ -266,7 +273,8 @@ Public Class Steckbrief
     ''' Must stay the same as Btn_B_Click.
     ''' </summary>
     Private Sub FettToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FettToolStripMenuItem.Click
-        If RTB_Steckbrief.SelectionFont.Style = FontStyle.Bold Then
+        If RTB_Steckbrief.SelectionFont Is Nothing Then Exit Sub
+        If (RTB_Steckbrief.SelectionFont.Style And FontStyle.Bold) = FontStyle.Bold Then
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Xor FontStyle.Bold)
         Else
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Or FontStyle.Bold)
@@ -277,7 +285,8 @@ Public Class Steckbrief
     ''' Must stay the same as Btn_U_Click.
     ''' </summary>
     Private Sub UnterstreichenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnterstreichenToolStripMenuItem.Click
-        If RTB_Steckbrief.SelectionFont.Style = FontStyle.Underline Then
+        If RTB_Steckbrief.SelectionFont Is Nothing Then Exit Sub
+        If (RTB_Steckbrief.SelectionFont.Style And FontStyle.Underline) = FontStyle.Underline Then
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Xor FontStyle.Underline)
         Else
             RTB_Steckbrief.SelectionFont = New System.Drawing.Font(RTB_Steckbrief.SelectionFont, RTB_Steckbrief.SelectionFont.Style Or FontStyle.Underline)
