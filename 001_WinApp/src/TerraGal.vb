@@ -56,6 +56,7 @@ Public Class TerraGal
                         Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), _
                         LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(b, rec)
+        b.Dispose()
     End Sub
 
 
@@ -83,7 +84,7 @@ Public Class TerraGal
         str = SnakeG & ".tgx"
         ' The save routine writes this file with Encoding.Default, so the two encodings have to be
         ' changed together.
-        Sreader = New System.IO.StreamReader(AppPath & "\Terra\" & str, System.Text.Encoding.UTF7)
+        Sreader = New System.IO.StreamReader(AppPath & "\Terra\" & str, System.Text.Encoding.[Default])
         strContents = Sreader.ReadToEnd
         Sreader.Close()
 
@@ -616,7 +617,7 @@ Public Class TerraGal
                 PB_Snake01.Refresh()
                 ' A Bitmap created from a file keeps that file open while the image is in use. If
                 ' this throws, the Catch skips every step below.
-                PB_Snake01.Image = New Bitmap(dateiname)
+                BildSetzen(PB_Snake01, New Bitmap(dateiname))
                 PB_Snake01.SizeMode = PictureBoxSizeMode.StretchImage
 
                 ' The path and the unsaved flag are set only after the bitmap has loaded, so an
@@ -650,7 +651,7 @@ Public Class TerraGal
 
                 dateiname = OFD_Picture01.FileName
                 PB_Snake02.Refresh()
-                PB_Snake02.Image = New Bitmap(dateiname)
+                BildSetzen(PB_Snake02, New Bitmap(dateiname))
                 PB_Snake02.SizeMode = PictureBoxSizeMode.StretchImage
 
                 Bild02 = dateiname
@@ -682,7 +683,7 @@ Public Class TerraGal
 
                 dateiname = OFD_Picture01.FileName
                 PB_Snake03.Refresh()
-                PB_Snake03.Image = New Bitmap(dateiname)
+                BildSetzen(PB_Snake03, New Bitmap(dateiname))
                 PB_Snake03.SizeMode = PictureBoxSizeMode.StretchImage
 
                 Bild03 = dateiname
@@ -714,7 +715,7 @@ Public Class TerraGal
 
                 dateiname = OFD_Picture01.FileName
                 PB_Snake04.Refresh()
-                PB_Snake04.Image = New Bitmap(dateiname)
+                BildSetzen(PB_Snake04, New Bitmap(dateiname))
                 PB_Snake04.SizeMode = PictureBoxSizeMode.StretchImage
 
                 Bild04 = dateiname
@@ -746,7 +747,7 @@ Public Class TerraGal
 
                 dateiname = OFD_Picture01.FileName
                 PB_Snake05.Refresh()
-                PB_Snake05.Image = New Bitmap(dateiname)
+                BildSetzen(PB_Snake05, New Bitmap(dateiname))
                 PB_Snake05.SizeMode = PictureBoxSizeMode.StretchImage
 
                 Bild05 = dateiname
@@ -778,7 +779,7 @@ Public Class TerraGal
 
                 dateiname = OFD_Picture01.FileName
                 PB_Snake06.Refresh()
-                PB_Snake06.Image = New Bitmap(dateiname)
+                BildSetzen(PB_Snake06, New Bitmap(dateiname))
                 PB_Snake06.SizeMode = PictureBoxSizeMode.StretchImage
 
                 Bild06 = dateiname
@@ -810,7 +811,7 @@ Public Class TerraGal
 
                 dateiname = OFD_Picture01.FileName
                 PB_Snake07.Refresh()
-                PB_Snake07.Image = New Bitmap(dateiname)
+                BildSetzen(PB_Snake07, New Bitmap(dateiname))
                 PB_Snake07.SizeMode = PictureBoxSizeMode.StretchImage
 
                 Bild07 = dateiname
@@ -842,7 +843,7 @@ Public Class TerraGal
 
                 dateiname = OFD_Picture01.FileName
                 PB_Snake08.Refresh()
-                PB_Snake08.Image = New Bitmap(dateiname)
+                BildSetzen(PB_Snake08, New Bitmap(dateiname))
                 PB_Snake08.SizeMode = PictureBoxSizeMode.StretchImage
 
                 Bild08 = dateiname
@@ -858,6 +859,15 @@ Public Class TerraGal
 
     ' Clear Bild -------------------------------------------------------------------------------
 
+    ''' <summary>
+    ''' Puts a picture into a slot and releases the one it held, so its file is not kept open.
+    ''' </summary>
+    Private Sub BildSetzen(ByVal Platz As PictureBox, ByVal Bild As Image)
+        Dim altesBild As Image = Platz.Image
+        Platz.Image = Bild
+        If altesBild IsNot Nothing Then altesBild.Dispose()
+    End Sub
+
     Private Sub Btn_PB_Clear01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_PB_Clear01.Click
         ' An empty path box means nothing to clear, so no prompt appears. Info text in a slot
         ' without a path stays in place.
@@ -868,7 +878,7 @@ Public Class TerraGal
             MsgBoxResult.No Then Exit Sub
 
             Try
-                PB_Snake01.Image = Nothing
+                BildSetzen(PB_Snake01, Nothing)
                 TB1_Snake01.Text = ""
                 TB2_Snake01.Text = ""
                 RTB_Snake01.Text = ""
@@ -890,7 +900,7 @@ Public Class TerraGal
             MsgBoxResult.No Then Exit Sub
 
             Try
-                PB_Snake02.Image = Nothing
+                BildSetzen(PB_Snake02, Nothing)
                 TB1_Snake02.Text = ""
                 TB2_Snake02.Text = ""
                 RTB_Snake02.Text = ""
@@ -910,7 +920,7 @@ Public Class TerraGal
             MsgBoxResult.No Then Exit Sub
 
             Try
-                PB_Snake03.Image = Nothing
+                BildSetzen(PB_Snake03, Nothing)
                 TB1_Snake03.Text = ""
                 TB2_Snake03.Text = ""
                 RTB_Snake03.Text = ""
@@ -930,7 +940,7 @@ Public Class TerraGal
             MsgBoxResult.No Then Exit Sub
 
             Try
-                PB_Snake04.Image = Nothing
+                BildSetzen(PB_Snake04, Nothing)
                 TB1_Snake04.Text = ""
                 TB2_Snake04.Text = ""
                 RTB_Snake04.Text = ""
@@ -950,7 +960,7 @@ Public Class TerraGal
             MsgBoxResult.No Then Exit Sub
 
             Try
-                PB_Snake05.Image = Nothing
+                BildSetzen(PB_Snake05, Nothing)
                 TB1_Snake05.Text = ""
                 TB2_Snake05.Text = ""
                 RTB_Snake05.Text = ""
@@ -970,7 +980,7 @@ Public Class TerraGal
             MsgBoxResult.No Then Exit Sub
 
             Try
-                PB_Snake06.Image = Nothing
+                BildSetzen(PB_Snake06, Nothing)
                 TB1_Snake06.Text = ""
                 TB2_Snake06.Text = ""
                 RTB_Snake06.Text = ""
@@ -990,7 +1000,7 @@ Public Class TerraGal
             MsgBoxResult.No Then Exit Sub
 
             Try
-                PB_Snake07.Image = Nothing
+                BildSetzen(PB_Snake07, Nothing)
                 TB1_Snake07.Text = ""
                 TB2_Snake07.Text = ""
                 RTB_Snake07.Text = ""
@@ -1010,7 +1020,7 @@ Public Class TerraGal
             MsgBoxResult.No Then Exit Sub
 
             Try
-                PB_Snake08.Image = Nothing
+                BildSetzen(PB_Snake08, Nothing)
                 TB1_Snake08.Text = ""
                 TB2_Snake08.Text = ""
                 RTB_Snake08.Text = ""
