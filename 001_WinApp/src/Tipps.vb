@@ -111,4 +111,8 @@ Public Class Tipps
         DrawText(e)
     End Sub
 
+    Private Sub Tipps_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Timer1.Stop()
+    End Sub
+
 End Class
