@@ -16,6 +16,7 @@ Public Class Update
         Dim R As New Rectangle(0, 0, Me.Width, Me.Height) 'gradientenfarbe erzeugen
         Dim GrBrushV As New System.Drawing.Drawing2D.LinearGradientBrush(R, Color.FromArgb(CInt(O_Farbe1_R), CInt(O_Farbe1_G), CInt(O_Farbe1_B)), Color.FromArgb(CInt(O_Farbe2_R), CInt(O_Farbe2_G), CInt(O_Farbe2_B)), Drawing2D.LinearGradientMode.Vertical)
         g.FillRectangle(GrBrushV, R)
+        GrBrushV.Dispose()
     End Sub
 
     ''' <summary>
@@ -40,9 +41,9 @@ Public Class Update
     End Sub
 
     Private Sub Btn_Ja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Ja.Click
-        ' Update.exe is started by relative name, and the application exits without waiting for
+        ' Update.exe is started from the executable's folder, and the application exits without waiting for
         ' it.
-        Diagnostics.Process.Start("Update.exe")
+        Diagnostics.Process.Start(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location), "Update.exe"))
         System.Windows.Forms.Application.Exit()
     End Sub
 End Class
