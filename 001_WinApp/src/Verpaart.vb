@@ -5,6 +5,7 @@ Public Class Verpaart
                 Drawing2D.LinearGradientMode.Vertical)
         ' MyBase.OnPaint is not called, so this gradient fills the whole client area.
         e.Graphics.FillRectangle(linGrBrush, New Rectangle(0, 0, Me.Width, Me.Height))
+        linGrBrush.Dispose()
     End Sub
 
     Private Sub Verpaart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -26,13 +27,14 @@ Public Class Verpaart
             For Each sfile In My.Computer.FileSystem.GetFiles(AppPathV)
                 Dim FileName = System.IO.Path.GetFileName(sfile)
                 If FileName Like "*.csx" Then
+                    Try
                     Sreader = New System.IO.StreamReader(AppPathV & "\" & FileName, System.Text.Encoding.UTF7)
                     strContents = Sreader.ReadToEnd
                     Sreader.Close()
                     Text1 = Split(strContents, vbCrLf)
                     ' Text1(18) holds the genus name and Text1(2) the sex marker, each as the text
-                    ' after the first space. A file with fewer than 19 lines throws and ends the
-                    ' scan of all remaining files, because the Try wraps the whole loop.
+                    ' after the first space. A file with fewer than 19 lines throws and is
+                    ' skipped; the scan goes on with the remaining files.
                     If O_GI = False And Trim(Mid(Text1(18), InStr(1, Text1(18), " "), 999)) = VerpaarungG Then 'GattungName
                         ' "1.0" matches the label above this list, so only these files are offered
                         ' as partners.
@@ -46,6 +48,8 @@ Public Class Verpaart
                     End If
                     Try
                         intMZ += 1
+                    Catch
+                    End Try
                     Catch
                     End Try
                 Else
@@ -63,7 +67,7 @@ Public Class Verpaart
         Dim strDate As String = ""
         AppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         Try
-            Sreader = New System.IO.StreamReader(AppPathV & "\" & Replace(TB_Female.Text, ".csx", ".vp"))
+            Sreader = New System.IO.StreamReader(AppPathV & "\" & Replace(TB_Female.Text, ".csx", ".vp"), System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
             Text1 = Split(strContents, vbCrLf)
@@ -152,14 +156,14 @@ Public Class Verpaart
     ''' ends by closing the form, so a delete also closes it.
     ''' </summary>
     Private Sub Btn_SaveAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_SaveAll.Click
-        If System.IO.File.Exists(Replace(TB_Female.Text, ".csx", ".vp")) Then
+        If System.IO.File.Exists(AppPathV & "\" & Replace(TB_Female.Text, ".csx", ".vp")) Then
         Else
             Dim fs1 As New System.IO.FileStream(AppPathV & "\" & Replace(TB_Female.Text, ".csx", ".vp"), IO.FileMode.Create)
             Dim writer1 As New System.IO.StreamWriter(fs1, System.Text.Encoding.Default) 'Übergabe der Dateien per Stream
             writer1.Close()
         End If
         ' FileMode.Truncate throws if no file exists at this path.
-        Dim fs As New System.IO.FileStream(Replace(TB_Female.Text, ".csx", ".vp"), IO.FileMode.Truncate)
+        Dim fs As New System.IO.FileStream(AppPathV & "\" & Replace(TB_Female.Text, ".csx", ".vp"), IO.FileMode.Truncate)
         Dim writer As New System.IO.StreamWriter(fs, System.Text.Encoding.Default)
         Dim i As Integer = 0
         For Each item As ListViewItem In LV_Paarungen.Items
@@ -180,7 +184,7 @@ Public Class Verpaart
         Catch
         End Try
         '-------------------------
-        Dim auswertung As New System.IO.StreamReader(AppPathV & "\" & Replace(TB_Female.Text, ".csx", ".vp"), System.Text.Encoding.UTF7)
+        Dim auswertung As New System.IO.StreamReader(AppPathV & "\" & Replace(TB_Female.Text, ".csx", ".vp"), System.Text.Encoding.Default)
         Dim AktDatum As String
         While Not auswertung.Peek < 0
             AktDatum = auswertung.ReadLine
