@@ -67,6 +67,7 @@ Public Class frmSnake
          LinearGradientMode.Vertical)
 
         e.Graphics.FillRectangle(lgbg, rect)
+        lgbg.Dispose()
 
     End Sub
 
@@ -89,7 +90,7 @@ Public Class frmSnake
         If (tmpList.Count > 0) Then
             Dim Rnd As New Random
             ' Only free cells (value 0) are candidates. On a full field no food is placed.
-            Dim RndNum As Integer = Rnd.Next(0, tmpList.Count - 1)
+            Dim RndNum As Integer = Rnd.Next(0, tmpList.Count)
             Field(tmpList(RndNum).X, tmpList(RndNum).Y) = -1
         End If
 
@@ -279,20 +280,20 @@ Public Class frmSnake
     Public Sub Highscore_laden()
         Dim i As Integer = 0
         Try
-            Sreader = New StreamReader(AppPath & "\Highscore.ini", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath & "\Highscore.ini", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
             Text1 = Split(strContents, vbCrLf, -1, CompareMethod.Binary)
             For i0 As Integer = 0 To Text1.Length
-                If Text1.Length <= i Then
+                If Text1.Length <= i0 Then
                     Exit For
                 Else
                     ' The line format is "Name - Points". For "abc - 50" the dash is at 4, the
                     ' name is Mid(1,3)="abc" and the points start at position 7.
-                    Dim index As Integer = Text1(i).LastIndexOf("-")
-                    If Mid(Text1(i), 1, 999).Length > 1 Then
-                        Me.Lbl_Name.Text = Mid(Text1(i), 1, index - 1)
-                        Me.Lbl_Punkte.Text = Mid(Text1(i), index + 3, 999)
+                    Dim index As Integer = Text1(i0).LastIndexOf("-")
+                    If Mid(Text1(i0), 1, 999).Length > 1 Then
+                        Me.Lbl_Name.Text = Mid(Text1(i0), 1, index - 1)
+                        Me.Lbl_Punkte.Text = Mid(Text1(i0), index + 3, 999)
                         i += 1
                     End If
                 End If
@@ -306,7 +307,7 @@ Public Class frmSnake
 
     Public Sub Highscore_speichern() 'Name - Punkte
         ' Truncate needs the file to exist. Speichern swallows the exception when it doesn't.
-        Dim instream As FileStream = New FileStream("Highscore.ini", FileMode.Truncate)
+        Dim instream As FileStream = New FileStream(AppPath & "\Highscore.ini", FileMode.Truncate)
         Dim sw1 As StreamWriter = New StreamWriter(instream, System.Text.Encoding.Default)
         Dim i As Integer = 0
         sw1.WriteLine(Trim(Me.Lbl_Name.Text) & " - " & Trim(Me.Lbl_Punkte.Text))
@@ -365,6 +366,7 @@ Public Class frmSnake
         objMD5.Clear()
 
         Dim objFilestream As New System.IO.FileStream(Me.AppPath & "\HS.ini", System.IO.FileMode.Open)
+        Try
 
         Dim _objIV(15) As Byte
         ' The first 16 bytes of HS.ini are the plain IV written by Crypt. The rest is ciphertext.
@@ -381,8 +383,8 @@ Public Class frmSnake
 
         ' The plaintext is "Name-Points|Date". For "abcd-250|…", Strll=4 and XX=8, so the name is
         ' Mid(1,4)="abcd" and the points are Mid(6,3)="250", with Mid being 1-based.
-        Dim Strll As Integer = Wort.LastIndexOf("-")
         Dim XX As Integer = Wort.LastIndexOf("|")
+        Dim Strll As Integer = Wort.LastIndexOf("-", XX)
 
         Dim gh As Integer
         Try
@@ -396,6 +398,9 @@ Public Class frmSnake
         objStreamReader.Close()
         objCryptoStream.Close()
         objFilestream.Close()
+        Finally
+            objFilestream.Close()
+        End Try
         objRijndaelManaged.Clear()
     End Sub
 #End Region
