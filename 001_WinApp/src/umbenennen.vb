@@ -4,8 +4,9 @@ Public Class umbenennen
         Dim g As Graphics = e.Graphics
 
         Dim R As New Rectangle(0, 0, Me.Width, Me.Height) 'gradientenfarbe erzeugen
-        Dim GrBrushV As New System.Drawing.Drawing2D.LinearGradientBrush(R, Color.FromArgb(CInt(O_Farbe1_R), CInt(O_Farbe1_G), CInt(O_Farbe1_B)), Color.FromArgb(CInt(O_Farbe2_R), CInt(O_Farbe2_G), CInt(O_Farbe2_B)), Drawing2D.LinearGradientMode.Vertical)
-        g.FillRectangle(GrBrushV, R)
+        Using GrBrushV As New System.Drawing.Drawing2D.LinearGradientBrush(R, Color.FromArgb(CInt(O_Farbe1_R), CInt(O_Farbe1_G), CInt(O_Farbe1_B)), Color.FromArgb(CInt(O_Farbe2_R), CInt(O_Farbe2_G), CInt(O_Farbe2_B)), Drawing2D.LinearGradientMode.Vertical)
+            g.FillRectangle(GrBrushV, R)
+        End Using
     End Sub
 
     ''' <summary>
