@@ -33,6 +33,7 @@ Public Class Starter
                     ' Strips the extension, so "abc.csx" gives InStr 4 and the row name "abc".
                     filename = Trim(Mid(filename, 1, InStr(filename, ".csx") - 1))
                     Text1 = Split(strContents, vbCrLf)
+                    If Text1.Length < 16 Then Continue For
                     Dim DatumF As Date
                     Dim NaechsteFD As Date
                     Dim Zeile As Integer = 0
@@ -63,8 +64,8 @@ Public Class Starter
                             RestTage = DateDiff(DateInterval.Day, Date.Today, NaechsteFD, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
                         Catch
                         End Try
-                        ' A file with fewer than 16 lines throws in this block. The outer Catch
-                        ' then ends the scan, so files not yet reached are not listed.
+                        ' Files with fewer than 16 lines were skipped above, as this block reads
+                        ' up to line 16.
                         SubItem = .Add(filename)
                         SubItem.SubItems.Add(Trim(Mid(Text1(13), InStr(1, Text1(13), " "), 999)))     'letzte Fütterung
                         SubItem.SubItems.Add(Trim(Mid(Text1(12), InStr(1, Text1(12), " "), 999)))     'Intervall
@@ -92,10 +93,10 @@ Public Class Starter
         End Try
         'Überfällige Fütterung suchen, SchlangenName + Tage in globale Variable schreiben
         Dim LoopC1 As Integer
-        ' Only the first row is ever examined. If it is red and remarked "Normal", its values are
-        ' stored and the loop is left for the overdue reminder below. Any other first row shows
-        ' the OK balloon and returns. After the ascending sort by days, that row has the fewest
-        ' days left.
+        ' Rows are examined in order. The first one that is red and remarked "Normal" has its values
+        ' stored and the loop is left for the overdue reminder below. If no row matches, the OK
+        ' balloon is shown and the sub returns. After the ascending sort by days, the first match
+        ' has the fewest days left.
         For LoopC1 = 0 To LV_Interval.Items.Count - 1
             If LV_Interval.Items(LoopC1).BackColor = Color.IndianRed And LV_Interval.Items(LoopC1).SubItems(5).Text = "Normal" Then
                 Try
@@ -106,6 +107,8 @@ Public Class Starter
                 End Try
                 Exit For
             End If
+        Next
+        If LoopC1 = LV_Interval.Items.Count Then
             With NFI1
                 Try
                     .Icon = New System.Drawing.Icon(AppPathV & "\" & "main.ico")
@@ -120,7 +123,7 @@ Public Class Starter
             End With
             Timer_Notify.Start()
             Exit Sub
-        Next
+        End If
         ' Benachrichtigung starten und Icon setzen
         With NFI1
             Try
