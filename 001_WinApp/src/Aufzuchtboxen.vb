@@ -168,7 +168,7 @@ Public Class Aufzuchtboxen
             For i = 0 To LV_Namen.Items.Count - 1
                 ' The encoding must match the one used in PrintPage, because both read the same
                 ' record files.
-                Sreader = New StreamReader(AppPathV & "\" & LV_Namen.Items(i).Text, System.Text.Encoding.UTF7)
+                Sreader = New StreamReader(AppPathV & "\" & LV_Namen.Items(i).Text, System.Text.Encoding.Default)
                 strContents = Sreader.ReadToEnd
                 Sreader.Close()
                 Text1 = Split(strContents, vbCrLf)
@@ -301,7 +301,7 @@ Public Class Aufzuchtboxen
                 End If
 
                 Dim Temp As String = TableD.Rows.Item(Anz - 1).Item(1)
-                Sreader = New StreamReader(XX & "\" & Temp, System.Text.Encoding.UTF7)
+                Sreader = New StreamReader(XX & "\" & Temp, System.Text.Encoding.Default)
 
                 strContents = Sreader.ReadToEnd
                 Sreader.Close()

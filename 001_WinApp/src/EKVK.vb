@@ -210,9 +210,9 @@ Public Class EKVK
                 Dim Datei As String = System.IO.Path.GetFileName(r)
 
                 If Datei Like "*.csx" Then
-                    ' Files are decoded as UTF-7 here and in every other reader in this class.
+                    ' Files are read in the ANSI code page here and in every other reader in this class.
                     Try
-                        Sreader = New System.IO.StreamReader(AppPathEK + "\" + Datei, System.Text.Encoding.UTF7) 'Datei lesen
+                        Sreader = New System.IO.StreamReader(AppPathEK + "\" + Datei, System.Text.Encoding.Default) 'Datei lesen
                         strContents = Sreader.ReadToEnd()
                         Sreader.Close()
                     Catch
@@ -281,7 +281,7 @@ Public Class EKVK
                 Dim Datei As String = System.IO.Path.GetFileName(r)
 
                 If Datei Like "*.csx" Then
-                    Sreader = New System.IO.StreamReader(AppPathVK + "\" + Datei, System.Text.Encoding.UTF7) 'Datei lesen
+                    Sreader = New System.IO.StreamReader(AppPathVK + "\" + Datei, System.Text.Encoding.Default) 'Datei lesen
                     strContents = Sreader.ReadToEnd()
                     Sreader.Close()
                     Datei = Trim(Mid(Datei, 1, InStr(Datei, ".csx") - 1))
@@ -337,7 +337,7 @@ Public Class EKVK
                 Dim Datei As String = System.IO.Path.GetFileName(r)
 
                 If Datei Like "*.csx" Then
-                    Sreader = New System.IO.StreamReader(AppPathVK + "\" + Datei, System.Text.Encoding.UTF7) 'Datei lesen
+                    Sreader = New System.IO.StreamReader(AppPathVK + "\" + Datei, System.Text.Encoding.Default) 'Datei lesen
                     strContents = Sreader.ReadToEnd()
                     Sreader.Close()
                     Datei = Trim(Mid(Datei, 1, InStr(Datei, ".csx") - 1))

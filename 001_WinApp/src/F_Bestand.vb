@@ -48,7 +48,7 @@ Public Class F_Bestand
         AppPath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         Try
 
-            Sreader = New StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.Default)
 
             strContents = Sreader.ReadToEnd
             Sreader.Close()

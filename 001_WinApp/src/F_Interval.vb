@@ -81,8 +81,8 @@ Public Class F_Interval
 
                 If Paths Like "*.csx" Then
 
-                    ' The .csx files are decoded as UTF-7.
-                    Sreader = New StreamReader(ModulS.AppPathV & "\" & Paths, System.Text.Encoding.UTF7)
+                    ' The .csx files are read in the system ANSI code page.
+                    Sreader = New StreamReader(ModulS.AppPathV & "\" & Paths, System.Text.Encoding.Default)
                     strContents = Sreader.ReadToEnd
                     Sreader.Close()
 

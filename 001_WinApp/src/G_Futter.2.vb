@@ -97,10 +97,9 @@ Partial Public Class G_Futter
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(AppPathV)
                 Dim myFileInfo = System.IO.Path.GetFileName(foundFile)
                 If myFileInfo Like "*.csx" Then
-                    ' The animal files are read as UTF-7, so they must be written in the same
-                    ' encoding.
+                    ' The animal files are read in the system ANSI code page they are written in.
                     Try
-                        Sreader = New StreamReader(AppPathV & "\" & myFileInfo, System.Text.Encoding.UTF7)
+                        Sreader = New StreamReader(AppPathV & "\" & myFileInfo, System.Text.Encoding.Default)
                         strContents = Sreader.ReadToEnd()
                         Sreader.Close()
                     Catch
@@ -187,7 +186,7 @@ Partial Public Class G_Futter
             If O_Farbig001 = "Braun" Then f001 = System.Drawing.Color.Chocolate
             Dim i As Integer
             For i = 0 To LV_Namen.Items.Count - 1
-                Sreader = New StreamReader(AppPath & "\" & LV_Namen.Items.Item(i).Text, System.Text.Encoding.UTF7)
+                Sreader = New StreamReader(AppPath & "\" & LV_Namen.Items.Item(i).Text, System.Text.Encoding.Default)
                 strContents = Sreader.ReadToEnd()
                 Sreader.Close()
                 Text1 = Split(strContents, vbNewLine)

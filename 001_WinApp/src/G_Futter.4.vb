@@ -114,7 +114,7 @@ Partial Public Class G_Futter
         (System.Reflection.Assembly.GetExecutingAssembly.Location)
         '-----------------------------------------------------------
         Try
-            Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd() : Sreader.Close()
 
             Me.Text3 = Split(strContents, vbNewLine)
@@ -153,7 +153,7 @@ Partial Public Class G_Futter
         (System.Reflection.Assembly.GetExecutingAssembly.Location)
         '-----------------------------------------------------------
         Try
-            Sreader = New System.IO.StreamReader(AppPath & "\Zeich.txt", System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\Zeich.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd() : Sreader.Close()
 
             Me.Text2 = Split(strContents, vbNewLine)
@@ -185,7 +185,7 @@ Partial Public Class G_Futter
         (System.Reflection.Assembly.GetExecutingAssembly.Location)
         '-----------------------------------------------------------
         Try
-            Sreader = New System.IO.StreamReader(AppPath & "\Gattung.txt", System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\Gattung.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd() : Sreader.Close()
             Dim strDump As Boolean
 
@@ -226,7 +226,7 @@ Partial Public Class G_Futter
         (System.Reflection.Assembly.GetExecutingAssembly.Location)
         '-----------------------------------------------------------
         Try
-            Sreader = New System.IO.StreamReader(AppPath & "\Terra.txt", System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\Terra.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd() : Sreader.Close()
 
             Me.Text2 = Split(strContents, vbNewLine)
@@ -349,7 +349,7 @@ Partial Public Class G_Futter
         Dim MiZaehler As Integer = 0, MiZaehler2 As Integer = 0, IgCheck As Integer = 0
         'Datei "Futter.txt" einlesen....
         '========================================================================
-        Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.UTF7)
+        Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.Default)
         strContents = Sreader.ReadToEnd()
         Sreader.Close()
         Me.Text2 = Split(strContents, vbNewLine)

@@ -544,7 +544,7 @@ Public Class Import
         ' calls this before any import.
         AppPathV = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
         Try
-            Sreader = New StreamReader(AppPathV & "\Gattung.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPathV & "\Gattung.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text2 = (Split(strContents, vbCrLf))

@@ -68,9 +68,9 @@ Public Class Klonen
         Dim i_start As String = ""
         AppPath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         Try
-            ' The file is read as UTF-7. Lines are added until the first line of one character or
+            ' The file is read in the ANSI code page. Lines are added until the first line of one character or
             ' less, so a blank line ends the list.
-            Sreader = New StreamReader(AppPath + "\Zeich.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath + "\Zeich.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
             Text2 = Split(strContents, vbNewLine)
@@ -100,7 +100,7 @@ Public Class Klonen
         Dim i_start As String = ""
         AppPath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         Try
-            Sreader = New StreamReader(AppPath + "\Gattung.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath + "\Gattung.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
             Text2 = Split(strContents, vbNewLine)

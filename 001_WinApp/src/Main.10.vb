@@ -410,7 +410,7 @@ Partial Public Class Main
 
         Try
             selectedSnake = TV_Snakes.SelectedNode.Text
-            Sreader = New IO.StreamReader(AppPath & "\" & selectedSnake, System.Text.Encoding.UTF7)
+            Sreader = New IO.StreamReader(AppPath & "\" & selectedSnake, System.Text.Encoding.Default)
 
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
@@ -545,7 +545,7 @@ Partial Public Class Main
             DatenLoeffel = 0
             DatenMenge = 0
 
-            Dim DateiTemp As New StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.UTF7)
+            Dim DateiTemp As New StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.Default)
             While DateiTemp.Peek >= 0
                 mtext = DateiTemp.ReadLine()
 

@@ -79,7 +79,7 @@ Partial Public Class Main
         Try
             pfad = TV_Snakes.SelectedNode.Text
 
-            Sreader = New System.IO.StreamReader(AppPath & "\" & pfad, System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\" & pfad, System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
             Text1 = Split(strContents, vbNewLine)
@@ -320,7 +320,7 @@ Partial Public Class Main
         AppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
         Try
 
-            Sreader = New System.IO.StreamReader(AppPathV & "\" & Replace(TV_Snakes.SelectedNode.Text, ".csx", ".vp"))
+            Sreader = New System.IO.StreamReader(AppPathV & "\" & Replace(TV_Snakes.SelectedNode.Text, ".csx", ".vp"), System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
             Text1 = Split(strContents, vbNewLine)

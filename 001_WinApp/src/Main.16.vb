@@ -213,7 +213,7 @@ Partial Public Class Main
     Sub Stamm_Laden()
         Try
             Dim Dateiname As String = Replace(TV_Snakes.SelectedNode.Text, ".csx", ".stb")
-            Sreader = New System.IO.StreamReader(AppPath & "\Stammbaum\" & Dateiname, System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\Stammbaum\" & Dateiname, System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
 
@@ -440,7 +440,7 @@ Partial Public Class Main
                 Dim D As String = nodes.Item(i).ToString
                 ' Drucken Vorbereitung
                 If D Like "*.csx" Then
-                    Sreader = New System.IO.StreamReader(AppPath & "\" & D, System.Text.Encoding.UTF7)
+                    Sreader = New System.IO.StreamReader(AppPath & "\" & D, System.Text.Encoding.Default)
                     strContents = Sreader.ReadToEnd()
                     Sreader.Close()
 

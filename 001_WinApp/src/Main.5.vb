@@ -232,8 +232,8 @@ Partial Public Class Main
 
             For zaehler1 = 0 To LV_Namen.Items.Count - 1
 
-                ' Each item's text is a file name relative to AppPath, read as UTF-7.
-                Sreader = New System.IO.StreamReader(AppPath & "\" & LV_Namen.Items.Item(zaehler1).Text, System.Text.Encoding.UTF7)
+                ' Each item's text is a file name relative to AppPath, read in the system ANSI code page.
+                Sreader = New System.IO.StreamReader(AppPath & "\" & LV_Namen.Items.Item(zaehler1).Text, System.Text.Encoding.Default)
                 strContents = Sreader.ReadToEnd()
                 Sreader.Close()
                 Text1 = Split(strContents, vbNewLine)
@@ -428,7 +428,7 @@ Partial Public Class Main
         Try
             Dim indexOfFirstNewLine As Integer
 
-            Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
 

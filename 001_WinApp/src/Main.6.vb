@@ -229,7 +229,7 @@ Partial Public Class Main
         ' If Gattung.txt cannot be read, there are no roots, and no *.csx file appears in the
         ' tree.
         Try
-            Sreader = New StreamReader(AppPath & "\Gattung.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath & "\Gattung.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text2 = Split(strContents, vbNewLine)
@@ -266,7 +266,7 @@ Partial Public Class Main
                 Dim Dateiname As String = Path.GetFileName(foundFile)
                 ' Only files directly in AppPath whose name ends in ".csx" are listed.
                 If Dateiname Like "*.csx" Then
-                    Sreader = New StreamReader(AppPath & "\" & Dateiname, System.Text.Encoding.UTF7)
+                    Sreader = New StreamReader(AppPath & "\" & Dateiname, System.Text.Encoding.Default)
                     strContents = Sreader.ReadToEnd()
                     Sreader.Close()
                     Text1 = Split(strContents, vbNewLine)
@@ -356,7 +356,7 @@ Partial Public Class Main
         AppPath = System.IO.Path.GetDirectoryName( _
                   System.Reflection.Assembly.GetExecutingAssembly().Location)
         Try
-            Sreader = New StreamReader(AppPath & "\Gattung.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath & "\Gattung.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text2 = Split(strContents, vbNewLine)
@@ -398,7 +398,7 @@ Partial Public Class Main
         Dateispeicher = ""
         AppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
         Try
-            Sreader = New StreamReader(AppPath & "\Gattung.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath & "\Gattung.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text2 = Split(strContents, vbNewLine)
@@ -469,7 +469,7 @@ Partial Public Class Main
         AppPath = System.IO.Path.GetDirectoryName( _
                   System.Reflection.Assembly.GetExecutingAssembly().Location)
         Try
-            Sreader = New StreamReader(AppPath & "\Terra.txt", System.Text.Encoding.UTF7)
+            Sreader = New StreamReader(AppPath & "\Terra.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text2 = Split(strContents, vbNewLine)

@@ -116,7 +116,7 @@ Partial Public Class Main
         Dim MeldeB As Integer
         Dim MeldeWert As Integer
 
-        Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.UTF7)
+        Sreader = New System.IO.StreamReader(AppPath & "\Futter.txt", System.Text.Encoding.Default)
         strContents = Sreader.ReadToEnd()
         Sreader.Close()
         Text2 = Split(strContents, vbNewLine)
@@ -344,7 +344,7 @@ Partial Public Class Main
             Next
 
             'Allgemeine Daten einlesen
-            Sreader = New System.IO.StreamReader(AppPath & "\" & FileName, System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPath & "\" & FileName, System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()
             Text1 = Split(strContents, vbNewLine)

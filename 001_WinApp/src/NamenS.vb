@@ -167,7 +167,7 @@ Public Class NamenS
 
 
             For i As Integer = 0 To Me.CBL_Druck.Items.Count - 1
-                Sreader = New System.IO.StreamReader((ModulS.AppPathV & "\" & ModulS.FileX), System.Text.Encoding.UTF7)
+                Sreader = New System.IO.StreamReader((ModulS.AppPathV & "\" & ModulS.FileX), System.Text.Encoding.Default)
                 strContents = Sreader.ReadToEnd
                 Sreader.Close()
                 Text1 = Split(strContents, vbNewLine)
@@ -255,9 +255,9 @@ Public Class NamenS
             ' Rows are added in CheckedItems order, so row Anz - 1 is the Anz-th checked file.
             Dim Datei As String = TableD.Rows(Anz - 1).Item(1)
 
-            ' Record files are decoded as UTF-7 and must be written in that encoding. A missing or
+            ' Record files are read in the ANSI code page they are written in. A missing or
             ' unreadable file throws out of PrintPage, since this read has no Try.
-            Sreader = New System.IO.StreamReader((Pfad & "\" & Datei), System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader((Pfad & "\" & Datei), System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
             Try

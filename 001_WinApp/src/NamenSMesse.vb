@@ -267,8 +267,8 @@ Public Class NamenSMesse
       ' Files are opened under AppPathV, the folder the load step lists them from.
       For z = 0 To LV_Namen.Items.Count - 1
         Try
-        ' Files are decoded as UTF-7, the same as in the print routine.
-        Sreader = New System.IO.StreamReader(AppPathV & "\" & LV_Namen.Items(z).Text, System.Text.Encoding.UTF7)
+        ' Files are read in the system ANSI code page, the same as in the print routine.
+        Sreader = New System.IO.StreamReader(AppPathV & "\" & LV_Namen.Items(z).Text, System.Text.Encoding.Default)
 
         strContents = Sreader.ReadToEnd()  '' Den Current Inhalt zurückgeben
         Sreader.Close()
@@ -453,7 +453,7 @@ Public Class NamenSMesse
 
         Key = TableD.Rows(Anz - 1).Item(1)
 
-        Sreader = New System.IO.StreamReader(Startpfad & "\" & Key, System.Text.Encoding.UTF7)
+        Sreader = New System.IO.StreamReader(Startpfad & "\" & Key, System.Text.Encoding.Default)
 
         strContents = Sreader.ReadToEnd
         Sreader.Close()

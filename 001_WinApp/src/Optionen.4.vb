@@ -414,10 +414,10 @@ Partial Public Class Optionen
         End Try
 
         Try
-            ' The release text is read as UTF-7. If reading fails, the file is created with a
+            ' The release text is read in the system ANSI code page. If reading fails, the file is created with a
             ' single space line so later reads find it. FileMode.Create also overwrites an
             ' existing file.
-            RTB_Abgabe.Text = IO.File.ReadAllText(AppPathV & "\abgabe.txt", System.Text.Encoding.UTF7)
+            RTB_Abgabe.Text = IO.File.ReadAllText(AppPathV & "\abgabe.txt", System.Text.Encoding.Default)
         Catch
             Dim strm1 As New FileStream(AppPathV & "\abgabe.txt", FileMode.Create)
             Dim sw1 As New StreamWriter(strm1)

@@ -302,10 +302,9 @@ Public Class Stammbaum
         End If
 
         Try
-            ' UTF-7 treats '+' as the start of an encoded run, so a name containing '+' is not
-            ' read literally. If the file is missing or cannot be read, the Catch leaves the morph
+            ' If the file is missing or cannot be read, the Catch leaves the morph
             ' boxes empty and loading still goes on to Bezeichnung_Laden.
-            Me.Sreader = New StreamReader(ModulS.AppPathV & "\Zeich.txt", System.Text.Encoding.UTF7)   'einlesen der Dateinamen aus Zeich.txt um später die Werte in den später anzulegenden Stammbaumdateien korrekt zuzuordnen
+            Me.Sreader = New StreamReader(ModulS.AppPathV & "\Zeich.txt", System.Text.Encoding.Default)   'einlesen der Dateinamen aus Zeich.txt um später die Werte in den später anzulegenden Stammbaumdateien korrekt zuzuordnen
             Me.strContents = Sreader.ReadToEnd()
             Me.Sreader.Close()
             ' Only CR+LF separates entries; a file with bare LF line ends arrives as one single

@@ -96,7 +96,7 @@ Public Class Terra
         AppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
 
         Try
-            Sreader = New IO.StreamReader(AppPath & "\Terra.txt", System.Text.Encoding.UTF7)
+            Sreader = New IO.StreamReader(AppPath & "\Terra.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
 
@@ -399,7 +399,7 @@ Public Class Terra
         'sortieren geht nur über ListBox
         ListBox1.Items.Clear()                  'eine ListBox füllen
 
-        Dim listfilereader As New StreamReader(AppPathV & "\Terra.txt", System.Text.Encoding.UTF7)
+        Dim listfilereader As New StreamReader(AppPathV & "\Terra.txt", System.Text.Encoding.Default)
 
         'hier wird ListBox gefüllt
         While listfilereader.Peek >= 0
@@ -471,7 +471,7 @@ Public Class Terra
         If LV_Zeich.FocusedItem.SubItems(0).Text <> Nothing Then
             If File.Exists(AppPathV & "\Terra\" & LV_Zeich.FocusedItem.SubItems(0).Text) = True Then
 
-                Sreader = New IO.StreamReader(AppPath & "\Terra\" & LV_Zeich.FocusedItem.SubItems(0).Text, System.Text.Encoding.UTF7)
+                Sreader = New IO.StreamReader(AppPath & "\Terra\" & LV_Zeich.FocusedItem.SubItems(0).Text, System.Text.Encoding.Default)
                 strContents = Sreader.ReadToEnd
                 Sreader.Close()
 

@@ -55,7 +55,7 @@ Public Class Verkauf
         End Try
         'Abgabebedingungen aus Optionen
         Try
-            O_AbgabeT = File.ReadAllText(AppPathV & "\abgabe.txt", System.Text.Encoding.UTF7)
+            O_AbgabeT = File.ReadAllText(AppPathV & "\abgabe.txt", System.Text.Encoding.Default)
         Catch
             O_AbgabeT = ""
         End Try
@@ -68,7 +68,7 @@ Public Class Verkauf
     ''' </summary>
     Private Sub Tier_Lesen()
 
-        Dim Sreader As New StreamReader(AppPathV & "\" & K_Korni, System.Text.Encoding.UTF7)
+        Dim Sreader As New StreamReader(AppPathV & "\" & K_Korni, System.Text.Encoding.Default)
         Text1 = Split(Sreader.ReadToEnd, vbNewLine)
         Sreader.Close()
 

@@ -28,7 +28,7 @@ Public Class Verpaart
                 Dim FileName = System.IO.Path.GetFileName(sfile)
                 If FileName Like "*.csx" Then
                     Try
-                    Sreader = New System.IO.StreamReader(AppPathV & "\" & FileName, System.Text.Encoding.UTF7)
+                    Sreader = New System.IO.StreamReader(AppPathV & "\" & FileName, System.Text.Encoding.Default)
                     strContents = Sreader.ReadToEnd
                     Sreader.Close()
                     Text1 = Split(strContents, vbCrLf)
@@ -123,7 +123,7 @@ Public Class Verpaart
 
     Private Sub CB_Male_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Male.SelectedIndexChanged
         Try
-            Sreader = New System.IO.StreamReader(AppPathV & "\" & CB_Male.Text, System.Text.Encoding.UTF7)
+            Sreader = New System.IO.StreamReader(AppPathV & "\" & CB_Male.Text, System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()
             Text1 = Split(strContents, vbCrLf)

@@ -39,7 +39,7 @@ Public Class Zeichnung
 
 
         Try
-            Sreader = New StreamReader(AppPath + "\Zeich.txt", Encoding.UTF7)
+            Sreader = New StreamReader(AppPath + "\Zeich.txt", Encoding.Default)
 
             strContents = Sreader.ReadToEnd
             Sreader.Close()
@@ -157,7 +157,7 @@ Public Class Zeichnung
         Me.ListBox1.Items.Clear()
 
         'Einträge lesen und Zeichenfolge zuweisen'
-        Dim sr As New StreamReader(AppPathV + "\Zeich.txt", Encoding.UTF7) 'Initialisierung des StreamReaders'
+        Dim sr As New StreamReader(AppPathV + "\Zeich.txt", Encoding.Default) 'Initialisierung des StreamReaders'
         Dim Latin1Zeile As String
 
         Do Until sr.Peek() < 0 'bis das Ende der Datei erreicht ist jede Zeile einlesen'

@@ -27,7 +27,7 @@ Public Class Starter
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(AppPathV)
                 filename = System.IO.Path.GetFileName(foundFile)
                 If filename Like "*.csx" Then
-                    Sreader = New IO.StreamReader(AppPathV & "\" & filename, System.Text.Encoding.UTF7)
+                    Sreader = New IO.StreamReader(AppPathV & "\" & filename, System.Text.Encoding.Default)
                     strContents = Sreader.ReadToEnd
                     Sreader.Close()
                     ' Strips the extension, so "abc.csx" gives InStr 4 and the row name "abc".
