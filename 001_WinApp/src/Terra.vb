@@ -262,7 +262,7 @@ Public Class Terra
         Deaktivieren()
     End Sub
     Private Sub Btn_Save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Save.Click
-        Dim outputDatei As New FileStream("Terra.txt", FileMode.Truncate)
+        Dim outputDatei As New FileStream(AppPathV & "\Terra.txt", FileMode.Create)
         Dim myOS As New StreamWriter(outputDatei, System.Text.Encoding.Default)
         Dim listanzahl As Integer = 0
         Dim lvz As ListViewItem

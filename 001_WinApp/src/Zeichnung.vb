@@ -125,7 +125,7 @@ Public Class Zeichnung
     Private Sub Btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Save.Click
 
         'aus dem Inhalt der Listview alle Einträge in eine Textdatei schreiben
-        Dim fs As New System.IO.FileStream("Zeich.txt", IO.FileMode.Truncate)
+        Dim fs As New System.IO.FileStream(AppPathV & "\Zeich.txt", IO.FileMode.Create)
 
         Dim objwriter As New System.IO.StreamWriter(fs, System.Text.Encoding.Default)
 
