@@ -21,6 +21,7 @@ Public Class About
         ' transparent background so this gradient shows through them.
         Dim oBrush As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(oRect, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(oBrush, oRect)
+        oBrush.Dispose()
     End Sub
 
     Private Sub Btn_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -35,6 +35,7 @@ Public Class Gallery
         Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), LinearGradientMode.Vertical)
         ' Rechteck mit Farbverlauf füllen
         e.Graphics.FillRectangle(Verlaufspinsel, Rechteck)
+        Verlaufspinsel.Dispose()
     End Sub
 
     '****************************************************************

@@ -26,6 +26,7 @@ Public Class Import
                                               (Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B)), (Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B)), Drawing2D.LinearGradientMode.Vertical)
         ' Rechteck zeichnen
         e.Graphics.FillRectangle(drawBrush, rect)
+        drawBrush.Dispose()
     End Sub
 
     Private Sub Btn_Choice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Choice.Click

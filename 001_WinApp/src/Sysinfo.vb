@@ -12,6 +12,7 @@ Public Class Sysinfo
             Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), _
             Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(fillBrush, fillArea)
+        fillBrush.Dispose()
     End Sub
 
     Private Sub Sysinfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

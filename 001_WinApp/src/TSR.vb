@@ -6,6 +6,7 @@ Public Class TSR
 
         Dim brush As New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(brush, New Rectangle(0, 0, Me.Width, Me.Height))
+        brush.Dispose()
 
     End Sub
 

@@ -28,6 +28,7 @@ Public Class Terra
         O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, _
         O_Farbe2_G, O_Farbe2_B), Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(brush, rWhole)
+        brush.Dispose()
     End Sub
     ''' <summary>
     ''' Checks only the shape of the text. "#" needs a digit, "&amp;" takes any character, and every

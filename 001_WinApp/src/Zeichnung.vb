@@ -20,6 +20,7 @@ Public Class Zeichnung
         ' Vertical gradient over the whole window, first colour at the top.
         myBrush = New Drawing2D.LinearGradientBrush(kr, Color.FromArgb(O_Farbe1_R, O_Farbe1_G, O_Farbe1_B), Color.FromArgb(O_Farbe2_R, O_Farbe2_G, O_Farbe2_B), Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(myBrush, kr)
+        myBrush.Dispose()
     End Sub
 
     Private Sub Zeichnung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
