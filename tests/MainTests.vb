@@ -286,6 +286,32 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub Pluszeichen_bleiben_beim_Laden_und_Speichern_erhalten()
+        Tier("Kaa.csx", "1.0", "", "HZ000_0 03.02.2020", "HZB000_0 Maus+Ratte")
+        Dim f As Main = Oeffnen("Kaa.csx")
+        Assert.Equal("Maus+Ratte", f.LV_Haut.Items(0).SubItems(1).Text)
+        Klick(f, "DatenSpeichernToolStripMenuItem_Click")
+        Assert.Contains("HZB000_0 Maus+Ratte", Datei("Kaa.csx"))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Fuetterung_aendern_nach_dem_Sortieren_trifft_die_gewaehlte_Zeile()
+        Tier("Kaa.csx", "1.0", "", "FZ000_0 Maus", "FZA000_0 01.02.2020", "FZT000_0 1", "FZG000_0 ", "FZ000_1 Babymaus", "FZA000_1 01.03.2020", "FZT000_1 2", "FZG000_1 ")
+        Dim f As Main = Oeffnen("Kaa.csx")
+        Dim Babymaus As ListViewItem = f.LV_Zeiten.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Babymaus")
+        Dim Gewaehlt As Integer = Babymaus.Index
+        Waehlen(f.LV_Zeiten, Gewaehlt)
+        While Babymaus.Index = Gewaehlt
+            Programmordner.Aufrufen(f, "LV_Zeiten_ColumnClick", f.LV_Zeiten, New ColumnClickEventArgs(1))
+        End While
+        f.TB_Anzahl.Text = "5"
+        Klick(f, "Btn_ZAendern_Click")
+        Assert.Equal({"Babymaus 5", "Maus 1"}, f.LV_Zeiten.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(2).Text).OrderBy(Function(t) t))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Spaltenklick_sortiert_nach_Datum_auf_und_ab()
         Tier("Kaa.csx", "1.0", "", "KZ000_0 90", "KZD000_0 01.12.2019", "KZ000_1 120", "KZD000_1 02.02.2020", "KZ000_2 100", "KZD000_2 15.01.2020")
         Dim f As Main = Oeffnen("Kaa.csx")

@@ -42,6 +42,18 @@ Public Class StammdatenTests
     End Sub
 
     <Fact>
+    Public Sub Futtertier_ohne_Preis_geht_beim_Speichern_nicht_verloren()
+        Dim f = Hauptfenster()
+        File.WriteAllText(Path.Combine(Programmordner.Ordner, "Futter.txt"), "Grille" & vbCrLf & "Maus Euro 0,90 Menge 3 Meldebestand 1" & vbCrLf, Text.Encoding.Default)
+        Dim a As New WinApp.Feed
+        a.Show()
+        Programmordner.Aufrufen(a, "Btn_Save_Click", Nothing, EventArgs.Empty)
+        a.Close()
+        Assert.Equal({"Grille Euro 0,00 Menge 0 Meldebestand 0", "Maus Euro 0,90 Menge 3 Meldebestand 1"}, File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Futter.txt"), Text.Encoding.Default))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Zeichnungen_anlegen_umbenennen_loeschen_ueber_das_Kontextmenue_der_Liste()
         Dim f = Hauptfenster()
         Dim a As New WinApp.Zeichnung

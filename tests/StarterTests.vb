@@ -45,6 +45,25 @@ Public Class StarterTests
     End Sub
 
     <Fact>
+    Public Sub Erinnerung_nennt_das_ueberfaellige_Tier_mit_Bemerkung_Normal_auch_hinter_einem_anderen()
+        Programmordner.Leeren()
+        WinApp.ModulS.O_Autosave = True
+        Dim f As WinApp.Main = Programmordner.Hauptfenster()
+        Tier_speichern(f, "Amy", Date.Today.AddDays(-20), 7, "Krank")
+        Tier_speichern(f, "Bea", Date.Today.AddDays(-10), 7, "")
+        f.Dispose()
+        WinApp.ModulS.O_Autosave = False
+
+        Dim s As New KNVStart.Starter
+        s.Show()
+        Assert.Equal({"Amy", "Bea"}, s.LV_Interval.Items.Cast(Of ListViewItem)().Select(Function(z) z.Text))
+        Assert.Equal(1, s.Schalter)
+        Assert.Equal("Bea", s.Schlange)
+        s.NFI1.Visible = False
+        s.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Beenden_nimmt_das_Symbol_im_Infobereich_ab_solange_die_Schleife_laeuft()
         Programmordner.Leeren()
         WinApp.ModulS.O_Autosave = True

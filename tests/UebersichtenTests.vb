@@ -39,8 +39,10 @@ Public Class UebersichtenTests
         f.LV_Interval.Items(0).Selected = True
         f.CB_Grund.Text = "Winterruhe"
         Programmordner.Aufrufen(f, "Btn_IUeber_Click", Nothing, EventArgs.Empty)
+        Dim Zeilen As Integer = File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Alpha.csx")).Length
         m.Speichern2()
         Assert.Equal("FVER Winterruhe", File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Alpha.csx"))(15))
+        Assert.Equal(Zeilen, File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Alpha.csx")).Length)
         WinApp.ModulS.Intervallgrund = ""
         m.Dispose()
     End Sub
