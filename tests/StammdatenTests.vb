@@ -148,7 +148,7 @@ Public Class StammdatenTests
     <Fact>
     Public Sub Info_zeigt_Groesse_der_Stammdaten_und_der_Config_ini()
         Dim f = Hauptfenster()
-        ' The program's first start creates the file under this name (Main.4.vb, backup reminder).
+        ' The program's first start creates the file under this name (Main.Laden.vb, backup reminder).
         WinApp.ModulS.INISetValue(".\config.ini", "Info", "Backup", "1")
         Dim a As New WinApp.Info_Datei
         a.Show()
