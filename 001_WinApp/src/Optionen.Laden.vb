@@ -469,11 +469,9 @@ Partial Public Class Optionen
         End Using
     End Function
 
-    Private Sub Optionen_BilderFreigeben(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub Optionen_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         For Each pb As Windows.Forms.PictureBox In New Windows.Forms.PictureBox() {PB_Logo, PB_Stempel, PB_Watermark}
-            If pb IsNot Nothing AndAlso pb.Image IsNot Nothing Then
-                pb.Image.Dispose()
-            End If
+            If pb.Image IsNot Nothing Then pb.Image.Dispose()
         Next
     End Sub
 
