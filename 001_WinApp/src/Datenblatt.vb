@@ -497,7 +497,8 @@ nextKG:
 
         For Each Datei In CBL_Druck.CheckedItems
             NewTabelle = Datei.ToString
-            ' The file is read in the ANSI code page, which has to match how the .csx files are written.
+            ' The file is read in the ANSI code page, which has to match how the .csx files are
+            ' written.
             Sreader = New StreamReader(DateiS & "\" & NewTabelle, System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd()
             Sreader.Close()

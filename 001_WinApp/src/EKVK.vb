@@ -210,7 +210,8 @@ Public Class EKVK
                 Dim Datei As String = System.IO.Path.GetFileName(r)
 
                 If Datei Like "*.csx" Then
-                    ' Files are read in the ANSI code page here and in every other reader in this class.
+                    ' Files are read in the ANSI code page here and in every other reader in this
+                    ' class.
                     Try
                         Sreader = New System.IO.StreamReader(AppPathEK + "\" + Datei, System.Text.Encoding.Default) 'Datei lesen
                         strContents = Sreader.ReadToEnd()

@@ -57,8 +57,8 @@ Public Class Gallery
     Sub Laden()
         Dim w As String = ""
         w = SnakeG
-        ' The record file name SnakeG is resolved against AppPath and read in the ANSI code page. The reader is
-        ' closed before parsing, so the file is no longer held open by this method.
+        ' The record file name SnakeG is resolved against AppPath and read in the ANSI code page.
+        ' The reader is closed before parsing, so the file is no longer held open by this method.
         Sreader = New System.IO.StreamReader(AppPath & "\" & w, System.Text.Encoding.Default)
         strContents = Sreader.ReadToEnd
         Sreader.Close()

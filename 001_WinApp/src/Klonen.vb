@@ -68,8 +68,8 @@ Public Class Klonen
         Dim i_start As String = ""
         AppPath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         Try
-            ' The file is read in the ANSI code page. Lines are added until the first line of one character or
-            ' less, so a blank line ends the list.
+            ' The file is read in the ANSI code page. Lines are added until the first line of one
+            ' character or less, so a blank line ends the list.
             Sreader = New StreamReader(AppPath + "\Zeich.txt", System.Text.Encoding.Default)
             strContents = Sreader.ReadToEnd
             Sreader.Close()

@@ -232,7 +232,7 @@ Partial Public Class Main
 
             For zaehler1 = 0 To LV_Namen.Items.Count - 1
 
-                ' Each item's text is a file name relative to AppPath, read in the system ANSI code page.
+                ' Each item's text is a file name relative to AppPath, read in the ANSI code page.
                 Sreader = New System.IO.StreamReader(AppPath & "\" & LV_Namen.Items.Item(zaehler1).Text, System.Text.Encoding.Default)
                 strContents = Sreader.ReadToEnd()
                 Sreader.Close()

@@ -414,9 +414,9 @@ Partial Public Class Optionen
         End Try
 
         Try
-            ' The release text is read in the system ANSI code page. If reading fails, the file is created with a
-            ' single space line so later reads find it. FileMode.Create also overwrites an
-            ' existing file.
+            ' The release text is read in the system ANSI code page. If reading fails, the file is
+            ' created with a single space line so later reads find it. FileMode.Create also
+            ' overwrites an existing file.
             RTB_Abgabe.Text = IO.File.ReadAllText(AppPathV & "\abgabe.txt", System.Text.Encoding.Default)
         Catch
             Dim strm1 As New FileStream(AppPathV & "\abgabe.txt", FileMode.Create)

@@ -41,9 +41,9 @@ Public Class Update
     End Sub
 
     Private Sub Btn_Ja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Ja.Click
-        ' Update.exe is started from the executable's folder, and the application exits without waiting for
-        ' it.
-        Diagnostics.Process.Start(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location), "Update.exe"))
+        ' Update.exe is started from the executable's folder, and the application exits without
+        ' waiting for it.
+        Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\Update.exe")
         System.Windows.Forms.Application.Exit()
     End Sub
 End Class
