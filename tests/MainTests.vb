@@ -145,6 +145,19 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub Bestand_mindern_behaelt_eine_Zeile_ohne_Euro_in_der_Futterliste()
+        O_Futterbestaende = True
+        File.WriteAllText(Path.Combine(Ordner, "Futter.txt"), "Futterliste" & vbCrLf & "Maus Euro 0,90 Menge 10 Meldebestand 2" & vbCrLf, Encoding.Default)
+        Tier("Kaa.csx", "1.0", "")
+        Dim f As Main = Oeffnen("Kaa.csx")
+        f.CB_Arten.Text = "Maus"
+        f.TB_TagF.Text = "01.03.2020"
+        Klick(f, "Btn_ZUeber_Click")
+        Assert.Equal("Futterliste" & vbCrLf & "Maus Euro 0,90 Menge 9 Meldebestand 2" & vbCrLf, Datei("Futter.txt"))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Haeutungen_mit_Bemerkungsvorschlag()
         Tier("Kaa.csx", "1.0", "")
         Dim f As Main = Oeffnen("Kaa.csx")

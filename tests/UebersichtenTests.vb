@@ -104,6 +104,27 @@ Public Class UebersichtenTests
     End Sub
 
     <Fact>
+    Public Sub Gesamtfuetterung_behaelt_eine_Zeile_ohne_Euro_in_der_Futterliste()
+        Programmordner.Leeren()
+        File.WriteAllText(Path.Combine(Programmordner.Ordner, "Futter.txt"), "Futterliste" & vbCrLf & "Maus Euro 0,90 Menge 10 Meldebestand 2" & vbCrLf, Text.Encoding.Default)
+        WinApp.ModulS.INISetValue(".\Config.ini", "Stammdaten", "Futterbestand", "True")
+        Tier("Alpha", "1.0", Gattung, Date.Today.AddDays(-7))
+        Dim m As WinApp.Main = Programmordner.Hauptfenster()
+        Dim f As New WinApp.G_Futter
+        f.Show()
+        f.CB_Gattungen.Text = Gattung
+        f.GattungsAuswahl()
+        f.LV_Namen.Items(0).Checked = True
+        f.SchlangeCSX = "Alpha.csx"
+        f.TB_Status.Text = "Normal"
+        f.CB_Arten.Text = "Maus"
+        Programmordner.Aufrufen(f, "Btn_ZUeber_Click", Nothing, EventArgs.Empty)
+        Assert.Equal({"Futterliste", "Maus Euro 0,90 Menge 9 Meldebestand 2"}, File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Futter.txt")))
+        f.Dispose()
+        m.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Tierbestand_druckt_17_Tiere_je_Seite()
         Programmordner.Leeren()
         For i As Integer = 1 To 18

@@ -301,13 +301,12 @@ Partial Public Class G_Futter
                     End If
                 Catch : End Try
                 Try
-                    ' Swaps the rewritten file in. Futter.txt is deleted first because File.Copy
-                    ' without overwrite throws when the target exists. FutterN.txt is deleted last
-                    ' so the next CreateNew in Bestand_Minus can succeed.
+                    ' Swaps the rewritten file in. File.Copy overwrites Futter.txt, so a copy that
+                    ' fails leaves it as it was. FutterN.txt is deleted last so the next CreateNew
+                    ' in Bestand_Minus can succeed.
                     Dim KustFile As Boolean = System.IO.File.Exists(AppPath & "\FutterN.txt")
                     If KustFile = True Then
-                        System.IO.File.Delete(AppPath & "\Futter.txt")
-                        System.IO.File.Copy(AppPath & "\FutterN.txt", AppPath & "\Futter.txt")
+                        System.IO.File.Copy(AppPath & "\FutterN.txt", AppPath & "\Futter.txt", True)
                         System.IO.File.Delete(AppPath & "\FutterN.txt")
                     End If
                 Catch : End Try
@@ -365,6 +364,9 @@ Partial Public Class G_Futter
         Catch : End Try
         '========================================================================
 
+        ' A rewrite that fails partway is closed and dropped, so the caller finds no FutterN.txt
+        ' to swap in and the next CreateNew can succeed.
+        Try
         Do While Text2.Length = MiZaehler2
             ' The element after the final line break is never copied, so Futter.txt is expected to
             ' end with a line break or its last entry is missing from the new file.
@@ -386,8 +388,8 @@ Partial Public Class G_Futter
 
             ' The name is everything before the last "Euro" minus one character, then trimmed. A
             ' line therefore needs a space before "Euro" to match the name Futter_laden put into
-            ' CB_Arten.
-            If CB_Arten.Text = Trim(Mid(Text2(MiZaehler), 1, (IpEuro - 1))) Then
+            ' CB_Arten. A line without "Euro", such as a header or blank line, is copied unchanged.
+            If IpEuro > 0 AndAlso CB_Arten.Text = Trim(Mid(Text2(MiZaehler), 1, (IpEuro - 1))) Then
                 ' Once Durchlauf is 1, the matching line is copied unchanged. Together with the
                 ' check in Btn_ZUeber_Click, stock is reduced only once until Durchlauf holds
                 ' another value.
@@ -470,6 +472,11 @@ Partial Public Class G_Futter
             End If
             MiZaehler += 1
         Loop
+        Catch
+            strStreamW.Close()
+            System.IO.File.Delete(AppPath & "\FutterN.txt")
+            Throw
+        End Try
         '========================================================================
         strStreamW.Flush() : strStreamW.Close()
         '========================================================================

@@ -164,8 +164,9 @@ Partial Public Class Main
             Dim LagerBeS As Integer = 0
 
             ' The feed name is the trimmed text before "Euro". Only the line whose name equals the
-            ' selected feed is changed; every other line is copied through.
-            If CB_Arten.Text = Trim(Mid(Text2(counter), 1, EUROPOS - 1)) Then
+            ' selected feed is changed; every other line, one without "Euro" too, is copied
+            ' through.
+            If EUROPOS > 0 AndAlso CB_Arten.Text = Trim(Mid(Text2(counter), 1, EUROPOS - 1)) Then
 
                 Try
                     ' "Meldebestand" has 12 characters; +13 turns the 0-based index into the
@@ -242,6 +243,12 @@ Partial Public Class Main
             counter = counter + 1
         Loop
         sw.Flush()
+        Catch
+            ' A rewrite that fails partway is dropped, so the save finds no Futtern.txt to swap
+            ' in for Futter.txt.
+            sw.Close()
+            System.IO.File.Delete("Futtern.txt")
+            Throw
         Finally
         sw.Close()
         End Try

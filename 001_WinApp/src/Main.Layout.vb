@@ -562,11 +562,10 @@ Partial Public Class Main
 
         If O_Futterbestaende Then
             Try
-                ' Futtern.txt replaces Futter.txt only when it exists. File.Delete does not throw
-                ' when Futter.txt is missing.
+                ' Futtern.txt replaces Futter.txt only when it exists. File.Copy overwrites
+                ' Futter.txt, so a copy that fails leaves it as it was.
                 If File.Exists(AppPath & "\Futtern.txt") Then
-                    IO.File.Delete(AppPath & "\Futter.txt")
-                    File.Copy(AppPath & "\Futtern.txt", AppPath & "\Futter.txt")
+                    File.Copy(AppPath & "\Futtern.txt", AppPath & "\Futter.txt", True)
                     File.Delete(AppPath & "\Futtern.txt")
                 End If
 
