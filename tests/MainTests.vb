@@ -278,6 +278,37 @@ Public Class MainTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Verkauft_laesst_die_Liste_wie_sie_ist_wenn_die_Datei_nicht_verschoben_werden_kann()
+        Tier("Kaa.csx", "1.0", "", "VKAM 01.03.2020")
+        File.WriteAllText(Path.Combine(Ordner, "anzahl.txt"), "Kaa.csx 3 ?Pantherophis guttatus" & vbCrLf)
+        Dim f As Main = Oeffnen("Kaa.csx")
+        ' The record is read relative to the working directory, where it is not.
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Dim Meldungen As New List(Of String)
+        Dim Antworter As New Timer With {.Interval = 200}
+        AddHandler Antworter.Tick, Sub()
+                                       For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
+                                           If Fenster.GetType().Name <> "MessageBoxForm" Then Continue For
+                                           Meldungen.Add(Fenster.Text)
+                                           Dim Ja As Button = Alle(Fenster).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes")
+                                           If Ja IsNot Nothing Then Ja.PerformClick() Else Fenster.Close()
+                                       Next
+                                   End Sub
+        Antworter.Start()
+        Klick(f, "VerkauftToolStripMenuItem_Click")
+        Directory.SetCurrentDirectory(Ordner)
+        Assert.DoesNotContain("Vorgang erfolgreich", Meldungen)
+        Assert.Equal("Kaa.csx 3 ?Pantherophis guttatus" & vbCrLf, Datei("anzahl.txt"))
+        ' From the program folder the same sale goes through.
+        Klick(f, "VerkauftToolStripMenuItem_Click")
+        Antworter.Stop()
+        Assert.Contains("Vorgang erfolgreich", Meldungen)
+        Assert.True(File.Exists(Path.Combine(Ordner, "Verkauf", "Kaa.csx")))
+        Assert.Equal("", Datei("anzahl.txt"))
+        f.Dispose()
+    End Sub
+
     Private Function Alle(ByVal Steuerelement As Control) As IEnumerable(Of Control)
         Return Steuerelement.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Alle(c)))
     End Function

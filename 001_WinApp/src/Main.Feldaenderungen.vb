@@ -420,8 +420,8 @@ Partial Public Class Main
         End Try
 
 
-        ' Any failure from here to the end of the move is swallowed, and execution continues with
-        ' anzahl.txt.
+        ' Any failure from here to the end of the moves, other than that of the record's own move,
+        ' is swallowed, and execution continues with anzahl.txt.
         Try
 
             If MsgBox("Wollen Sie die ausgewählte Tier" & vbNewLine & N &
@@ -473,8 +473,15 @@ Partial Public Class Main
                 End If
                 System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\Verkauf")
                 ' N is the bare node text, so the move reads it relative to the current directory,
-                ' while the target is under the application directory.
-                System.IO.File.Move(N, My.Application.Info.DirectoryPath & "\Verkauf\" & N)
+                ' while the target is under the application directory. If the record cannot be
+                ' moved, the sale ends here and the stock list stays as it is.
+                Try
+                    System.IO.File.Move(N, My.Application.Info.DirectoryPath & "\Verkauf\" & N)
+                Catch ex As Exception
+                    MsgBox("Datei" & vbNewLine & N & vbNewLine & "konnte nicht verschoben werden!" &
+                           vbNewLine & ex.Message & vbNewLine & "Vorgang wurde abgebrochen!", vbCritical, "Verkauft....")
+                    Exit Sub
+                End Try
 
 
                 ' The .gal companion is moved only when no file of that name is already in
@@ -549,8 +556,8 @@ Partial Public Class Main
         Catch
         End Try
 
-        ' This line is reached on every path past the confirmation, including when the move or the
-        ' list update failed.
+        ' This line is reached on every path past the confirmation and the record's move,
+        ' including when the .gal move or the list update failed.
         MsgBox("Vorgang durchgeführt!", vbInformation, "Vorgang erfolgreich")
 
     End Sub
