@@ -309,6 +309,27 @@ Public Class MainTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Neues_Tier_aus_einem_anderen_Ordner_heisst_im_Baum_wie_seine_Datei()
+        Dim Anderswo As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "Anderswo")).FullName
+        File.Delete(Path.Combine(Anderswo, "Abu.csx"))
+        Dim f As Main = Oeffnen("")
+        Dim Waehler As New Timer With {.Interval = 200}
+        AddHandler Waehler.Tick, Sub()
+                                     For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
+                                         If Fenster IsNot f AndAlso Fenster.AcceptButton IsNot Nothing Then
+                                             Alle(Fenster).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(Anderswo, "Abu.csx")
+                                             CType(Fenster.AcceptButton, Button).PerformClick()
+                                         End If
+                                     Next
+                                 End Sub
+        Waehler.Start()
+        Klick(f, "NeueKornnatterToolStripMenuItem_Click")
+        Waehler.Stop()
+        Assert.Equal("Abu.csx", f.TV_Snakes.SelectedNode.Text)
+        f.Dispose()
+    End Sub
+
     Private Function Alle(ByVal Steuerelement As Control) As IEnumerable(Of Control)
         Return Steuerelement.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Alle(c)))
     End Function
@@ -323,7 +344,10 @@ Public Class MainTests
         Assert.Equal("2,7 " & O_Waehrung, f.TB_SummeD.Text)
         Waehlen(f.LV_DetailFT, 0)
         f.TB_PreisD.Text = "1,50"
+        ' A change to the animal that is not saved yet stays marked.
+        f.SaveSchalter = 1
         Klick(f, "Btn_DUeber_Click")
+        Assert.Equal(1, f.SaveSchalter)
         Klick(f, "Btn_CalculateD_Click")
         Assert.Equal("4,5 " & O_Waehrung, f.TB_SummeD.Text)
         f.Dispose()

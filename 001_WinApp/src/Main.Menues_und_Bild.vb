@@ -16,9 +16,9 @@ Partial Public Class Main
                     objDateiMacher = New IO.StreamWriter(SFD_New.FileName.ToString)
                     NPfad = SFD_New.InitialDirectory & "\"
                     Dim L1 As Integer = NPfad.Length()
-                    ' NDatei is the full path with InitialDirectory and a backslash cut off. For
-                    ' AppPath "C:\A" and file "C:\A\x.csx" this gives "x.csx".
-                    NDatei = Mid(SFD_New.FileName.ToString(), (L1 + 1), 999)
+                    ' NDatei is the file name without its folder. For "C:\A\x.csx" this gives
+                    ' "x.csx", also when the file was saved outside AppPath.
+                    NDatei = Path.GetFileName(SFD_New.FileName.ToString())
                     objDateiMacher.Close()
 
                     Dim neuedatei As New System.IO.FileStream(SFD_New.FileName.ToString, FileMode.Open)
@@ -667,8 +667,6 @@ Partial Public Class Main
         LV_DetailFT.Items(LVDetailZeile).SubItems(2).Text = TB_PreisD.Text
         Btn_DUeber.Enabled = True
         TB_PreisD.Text = ""
-        ' Edits in the cost panel set the state to "saved", so exiting does not ask.
-        SaveSchalter = 0
 
 
     End Sub
