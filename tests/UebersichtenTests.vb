@@ -162,7 +162,24 @@ Public Class UebersichtenTests
         Assert.NotNull(f.PB_Snake01.Image)
         Assert.Equal("Schlupf", f.TB1_Snake01.Text)
         Assert.Null(f.PB_Snake02.Image)
+        ' Saved from another working directory, the record is found again.
+        f.TB1_Snake01.Text = "Erste Mahlzeit"
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Dim Schliesser As New Timer With {.Interval = 200}
+        AddHandler Schliesser.Tick, Sub()
+                                        For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
+                                            If Fenster.GetType().Name = "MessageBoxForm" Then Fenster.Close()
+                                        Next
+                                    End Sub
+        Schliesser.Start()
+        Programmordner.Aufrufen(f, "Btn_Speichern_Click", Nothing, EventArgs.Empty)
+        Schliesser.Stop()
+        Directory.SetCurrentDirectory(Programmordner.Ordner)
         f.Dispose()
+        Dim g As New WinApp.Gallery
+        g.Show()
+        Assert.Equal("Erste Mahlzeit", g.TB1_Snake01.Text)
+        g.Dispose()
     End Sub
 
     <Fact>

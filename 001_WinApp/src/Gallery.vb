@@ -281,12 +281,12 @@ Public Class Gallery
         ' closing it at once leaves a zero-length file. The FileStream below then writes from the
         ' start with nothing of a longer earlier record left behind.
         Try
-            ' SnakeG is used as given here, so a relative name resolves against the current
-            ' directory rather than AppPath.
-            NDatei = SnakeG
+            ' The record is written under AppPath, where Laden reads it, whatever the current
+            ' directory is.
+            NDatei = AppPath & "\" & SnakeG
             objDateiMacher = New System.IO.StreamWriter(NDatei)
         Catch
-            NDatei = SnakeG
+            NDatei = AppPath & "\" & SnakeG
             objDateiMacher = New System.IO.StreamWriter(NDatei)
         End Try
         objDateiMacher.Close()
