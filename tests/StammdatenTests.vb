@@ -79,6 +79,44 @@ Public Class StammdatenTests
     End Sub
 
     <Fact>
+    Public Sub Zeichnung_und_Terrarium_mit_zu_kurzem_Namen_werden_nicht_angelegt_und_Loeschen_sperrt_Aendern()
+        Dim f = Hauptfenster()
+        Dim Schliesser As New Timer With {.Interval = 200}
+        AddHandler Schliesser.Tick, Sub()
+                                        For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
+                                            If Fenster.GetType().Name = "MessageBoxForm" Then Fenster.Close()
+                                        Next
+                                    End Sub
+        Schliesser.Start()
+        Dim a As New WinApp.Zeichnung
+        a.Show()
+        Programmordner.Aufrufen(a, "Btn_New_Click", Nothing, EventArgs.Empty)
+        a.TB_Zeich.Text = ""
+        Programmordner.Aufrufen(a, "Btn_ZUeber_Click", Nothing, EventArgs.Empty)
+        Programmordner.Aufrufen(a, "Btn_Save_Click", Nothing, EventArgs.Empty)
+        Waehlen(a.LV_Zeich, 0)
+        Programmordner.Aufrufen(a, "LöschenToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+        Assert.False(a.Btn_ZAendern.Enabled)
+        a.Close()
+        Dim b As New WinApp.Zeichnung
+        b.Show()
+        Assert.Equal({"Amelanistic", "Snow"}, Texte(b.LV_Zeich.Items))
+        b.Close()
+        Dim t As New WinApp.Terra
+        t.Show()
+        Programmordner.Aufrufen(t, "Btn_New_Click", Nothing, EventArgs.Empty)
+        t.TB_Zeich.Text = "R"
+        Programmordner.Aufrufen(t, "Btn_ZUeber_Click", Nothing, EventArgs.Empty)
+        t.Close()
+        Dim u As New WinApp.Terra
+        u.Show()
+        Assert.Equal({"Terrarium Nr.1", "Terrarium Nr.2"}, Texte(u.LV_Zeich.Items))
+        u.Close()
+        Schliesser.Stop()
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Gattungen_anlegen_umbenennen_loeschen_und_der_Baum_folgt()
         Dim f = Hauptfenster()
         Dim a As New WinApp.Gattung

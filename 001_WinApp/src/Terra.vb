@@ -191,6 +191,12 @@ Public Class Terra
 
         Dim lvz As ListViewItem
 
+        ' The loaders take a line of one character or less as the end of the list, so such a name
+        ' is not added.
+        If Len(Trim(TB_Zeich.Text)) < 2 Then
+            MsgBox("Bitte geben Sie eine Bezeichnung mit mindestens 2 Zeichen ein!", MsgBoxStyle.Information)
+            Exit Sub
+        End If
         ' The duplicate check compares names exactly, case included.
         For Each lvz In LV_Zeich.Items
             If lvz.Text = TB_Zeich.Text Then
@@ -220,6 +226,11 @@ Public Class Terra
     ''' </summary>
     Private Sub Btn_ZAendern_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_ZAendern.Click
         On Error Resume Next
+        ' A name of one character or less is refused, as in Btn_ZUeber_Click.
+        If Len(Trim(TB_Zeich.Text)) < 2 Then
+            MsgBox("Bitte geben Sie eine Bezeichnung mit mindestens 2 Zeichen ein!", MsgBoxStyle.Information)
+            Exit Sub
+        End If
         Dim atext As String = ""
         atext = LV_Zeich.SelectedItems(0).Text
         Dim lv As ListViewItem

@@ -94,6 +94,12 @@ Public Class Zeichnung
             End If
         End If
 
+        ' The loaders take a line of one character or less as the end of the list, so such a name
+        ' is not added.
+        If Len(Trim(Me.TB_Zeich.Text)) < 2 Then
+            MsgBox("Bitte geben Sie eine Bezeichnung mit mindestens 2 Zeichen ein!", MsgBoxStyle.Information)
+            Exit Sub
+        End If
         Dim Litemsbox As ListView.ListViewItemCollection = LV_Zeich.Items
         Dim Lvi As ListViewItem = Litemsbox.Add(Me.TB_Zeich.Text)
         Litemsbox = Nothing
@@ -110,7 +116,11 @@ Public Class Zeichnung
 
         On Error Resume Next
         ' Any error here is skipped, so the list may stay unchanged while the change is still
-        ' flagged as unsaved.
+        ' flagged as unsaved. A name of one character or less is refused, as in Btn_ZUeber_Click.
+        If Len(Trim(Me.TB_Zeich.Text)) < 2 Then
+            MsgBox("Bitte geben Sie eine Bezeichnung mit mindestens 2 Zeichen ein!", MsgBoxStyle.Information)
+            Exit Sub
+        End If
         Me.LV_Zeich.Items.Item(LVZeichZeile).SubItems(0).Text = Me.TB_Zeich.Text
 
         Me.Btn_ZUeber.Enabled = True
@@ -208,6 +218,8 @@ Public Class Zeichnung
         ' Needs a selected item, otherwise Item(0) throws.
         Me.LV_Zeich.Items.Remove(Me.LV_Zeich.SelectedItems.Item(0))
         Me.TB_Zeich.Text = ""
+        ' LVZeichZeile now points at another entry, so changing waits for a new selection.
+        Me.Btn_ZAendern.Enabled = False
     End Sub
 
     Private Sub Btn_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_New.Click
@@ -254,6 +266,7 @@ Public Class Zeichnung
         End Try
 
         Me.TB_Zeich.Text = ""
+        Me.Btn_ZAendern.Enabled = False
         Try
             ' Deleting through this menu saves at once, so it does not set SaveSchalter.
             Btn_Save_Click(Nothing, Nothing)
