@@ -15,11 +15,15 @@ Partial Public Class Optionen
             ' values.
             If .ShowDialog() = DialogResult.OK Then
                 s = .FileName
-                Logo = OFD_Logo.FileName()
                 PB_Logo.Refresh()
-                ' The path is stored before the image loads, so if New Bitmap throws for a file
-                ' that is not a readable image, Logo already holds the new path.
-                PB_Logo.Image = New Bitmap(s)
+                ' A file that is not a readable image is refused, and Logo keeps its path.
+                Try
+                    PB_Logo.Image = New Bitmap(s)
+                Catch
+                    MsgBox("Die Datei" & vbNewLine & s & vbNewLine & "ist kein lesbares Bild!", MsgBoxStyle.Critical)
+                    Exit Sub
+                End Try
+                Logo = OFD_Logo.FileName()
                 ' StretchImage scales the picture to the box size and does not keep its aspect
                 ' ratio.
                 PB_Logo.SizeMode = PictureBoxSizeMode.StretchImage
@@ -37,11 +41,15 @@ Partial Public Class Optionen
 
             If .ShowDialog() = DialogResult.OK Then
                 s = .FileName
-                Stempel = OFD_Stempel.FileName()
                 PB_Stempel.Refresh()
-                ' As with the logo, Stempel is set before this load, so a load failure leaves the
-                ' new path in place.
-                PB_Stempel.Image = New Bitmap(s)
+                ' As with the logo, a file that is not a readable image is refused.
+                Try
+                    PB_Stempel.Image = New Bitmap(s)
+                Catch
+                    MsgBox("Die Datei" & vbNewLine & s & vbNewLine & "ist kein lesbares Bild!", MsgBoxStyle.Critical)
+                    Exit Sub
+                End Try
+                Stempel = OFD_Stempel.FileName()
                 PB_Stempel.SizeMode = PictureBoxSizeMode.StretchImage
             End If
         End With
@@ -57,11 +65,15 @@ Partial Public Class Optionen
 
             If .ShowDialog() = DialogResult.OK Then
                 s = .FileName
-                Watermark = OFD_Watermark.FileName()
                 PB_Watermark.Refresh()
-                ' Watermark is assigned before the bitmap is created, so it keeps the new path
-                ' even if this line throws.
-                PB_Watermark.Image = New Bitmap(s)
+                ' As with the logo, a file that is not a readable image is refused.
+                Try
+                    PB_Watermark.Image = New Bitmap(s)
+                Catch
+                    MsgBox("Die Datei" & vbNewLine & s & vbNewLine & "ist kein lesbares Bild!", MsgBoxStyle.Critical)
+                    Exit Sub
+                End Try
+                Watermark = OFD_Watermark.FileName()
                 PB_Watermark.SizeMode = PictureBoxSizeMode.StretchImage
                 Try
                     ' The background-image option is offered only when a watermark path is set.

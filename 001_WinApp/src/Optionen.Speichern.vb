@@ -90,10 +90,9 @@ Partial Public Class Optionen
             End If
 
             ' This has to run after the controls are read and before the INI writes, so that demo
-            ' mode overrides the user's choices. Autostart takes the state of the deactivate
-            ' button.
+            ' mode overrides the user's choices. Autostart is off, as autosave is.
             If Demo = 1 Then
-                O_AutostartWindows = RB_Deaktiv.Checked
+                O_AutostartWindows = False
                 O_Autosave = False
                 O_Gattung = "Gattung"
             End If
