@@ -239,6 +239,19 @@ Public Class UebersichtenTests
         Dim g As New WinApp.Steckbrief
         g.Show()
         Assert.Equal("Frisst gut", g.RTB_Steckbrief.Text.Trim())
+        ' Cancelling the colour dialog leaves the text's colour as it was.
+        g.RTB_Steckbrief.SelectAll()
+        g.RTB_Steckbrief.SelectionColor = Color.Blue
+        Dim Abbrecher As New Timer With {.Interval = 200}
+        AddHandler Abbrecher.Tick, Sub()
+                                       For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
+                                           If Fenster IsNot g Then Fenster.Close()
+                                       Next
+                                   End Sub
+        Abbrecher.Start()
+        Programmordner.Aufrufen(g, "Btn_Color_Click", Nothing, EventArgs.Empty)
+        Abbrecher.Stop()
+        Assert.Equal(Color.Blue.ToArgb(), g.RTB_Steckbrief.SelectionColor.ToArgb())
         g.Dispose()
     End Sub
 

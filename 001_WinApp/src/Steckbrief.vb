@@ -181,8 +181,7 @@ Public Class Steckbrief
         End If
     End Sub
     Private Sub Btn_Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Color.Click
-        ' The 255 presets mean that a cancelled dialog sets the selection to white (255, 255,
-        ' 255).
+        ' A cancelled dialog leaves the selection's colour as it is.
         F1 = 255
         F2 = 255
         F3 = 255
@@ -192,8 +191,6 @@ Public Class Steckbrief
             F1 = Me.CD_Farbe.Color.R
             F2 = Me.CD_Farbe.Color.G
             F3 = Me.CD_Farbe.Color.B
-            RTB_Steckbrief.SelectionColor = Color.FromArgb(F1, F2, F3)
-        Else
             RTB_Steckbrief.SelectionColor = Color.FromArgb(F1, F2, F3)
         End If
     End Sub
@@ -294,7 +291,7 @@ Public Class Steckbrief
     End Sub
 
     ''' <summary>
-    ''' Must stay the same as Btn_Color_Click, including the white result on cancel.
+    ''' Must stay the same as Btn_Color_Click, including the unchanged colour on cancel.
     ''' </summary>
     Private Sub TextfarbeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextfarbeToolStripMenuItem.Click
         F1 = 255
@@ -306,8 +303,6 @@ Public Class Steckbrief
             F1 = Me.CD_Farbe.Color.R
             F2 = Me.CD_Farbe.Color.G
             F3 = Me.CD_Farbe.Color.B
-            RTB_Steckbrief.SelectionColor = Color.FromArgb(F1, F2, F3)
-        Else
             RTB_Steckbrief.SelectionColor = Color.FromArgb(F1, F2, F3)
         End If
     End Sub
