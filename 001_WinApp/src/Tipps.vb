@@ -89,15 +89,17 @@ Public Class Tipps
                 ' negative.
                 Dim TextSize As SizeF = .Graphics.MeasureString(TextLines(i), Font, ClientSize.Width)
                 Dim TextX As Single = (ClientSize.Width - TextSize.Width) / 2
-                .Graphics.DrawString(TextLines(i), Font, Brushes.Black, TextX, tmpY)
+                ' Drawn into a box that ends at the window's right edge, so a line wider than the
+                ' window wraps there as it was measured instead of running off the edge.
+                .Graphics.DrawString(TextLines(i), Font, Brushes.Black, New RectangleF(TextX, tmpY, ClientSize.Width - TextX, ClientSize.Height))
 
                 ' Line pitch is 1.5 × font height, rounded to a whole pixel because tmpY is
-                ' Integer.
-                tmpY = tmpY + (h * (1.5F))
+                ' Integer. A wrapped line adds the height of its further rows.
+                tmpY = tmpY + (h * (1.5F)) + (TextSize.Height - .Graphics.MeasureString(TextLines(i), Font).Height)
             Next
             ' The last line's top has scrolled above the client area, so restart from the bottom
-            ' edge. With h = 18, the 32 lines take 32 × 27 = 864 px, so the wrap happens once y
-            ' drops below -864.
+            ' edge. With h = 18 and no wrapped line, the 32 lines take 32 × 27 = 864 px, so the
+            ' wrap happens once y drops below -864.
             If (tmpY < 0) Then y = ClientSize.Height
         End With
     End Sub
