@@ -259,16 +259,7 @@ Public Class MainTests
         Tier("Kaa.csx", "1.0", "")
         Dim f As Main = Oeffnen("Kaa.csx")
         ' Der Dateidialog wird wie von Hand beantwortet: Dateiname eintragen, Öffnen.
-        Dim Waehler As New Timer With {.Interval = 200}
-        AddHandler Waehler.Tick, Sub()
-                                     For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
-                                         If Fenster IsNot f AndAlso Fenster.AcceptButton IsNot Nothing Then
-                                             Alle(Fenster).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(Ordner, "Kaa.png")
-                                             CType(Fenster.AcceptButton, Button).PerformClick()
-                                         End If
-                                     Next
-                                 End Sub
-        Waehler.Start()
+        Dim Waehler As Timer = Programmordner.Meldungen_schliessen(Path.Combine(Ordner, "Kaa.png"))
         Klick(f, "Btn_Picture_Click")
         Waehler.Stop()
         Assert.Contains("BILD " & Path.Combine(Ordner, "Kaa.png") & vbCrLf, Datei("Kaa.csx"))
@@ -291,7 +282,7 @@ Public Class MainTests
                                        For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
                                            If Fenster.GetType().Name <> "MessageBoxForm" Then Continue For
                                            Meldungen.Add(Fenster.Text)
-                                           Dim Ja As Button = Alle(Fenster).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes")
+                                           Dim Ja As Button = Programmordner.Alle(Fenster).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes")
                                            If Ja IsNot Nothing Then Ja.PerformClick() Else Fenster.Close()
                                        Next
                                    End Sub
@@ -314,25 +305,12 @@ Public Class MainTests
         Dim Anderswo As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "Anderswo")).FullName
         File.Delete(Path.Combine(Anderswo, "Abu.csx"))
         Dim f As Main = Oeffnen("")
-        Dim Waehler As New Timer With {.Interval = 200}
-        AddHandler Waehler.Tick, Sub()
-                                     For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
-                                         If Fenster IsNot f AndAlso Fenster.AcceptButton IsNot Nothing Then
-                                             Alle(Fenster).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(Anderswo, "Abu.csx")
-                                             CType(Fenster.AcceptButton, Button).PerformClick()
-                                         End If
-                                     Next
-                                 End Sub
-        Waehler.Start()
+        Dim Waehler As Timer = Programmordner.Meldungen_schliessen(Path.Combine(Anderswo, "Abu.csx"))
         Klick(f, "NeueKornnatterToolStripMenuItem_Click")
         Waehler.Stop()
         Assert.Equal("Abu.csx", f.TV_Snakes.SelectedNode.Text)
         f.Dispose()
     End Sub
-
-    Private Function Alle(ByVal Steuerelement As Control) As IEnumerable(Of Control)
-        Return Steuerelement.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Alle(c)))
-    End Function
 
     <Fact>
     Public Sub Futterkosten_Ein_Uebernehmen_und_Berechnen()

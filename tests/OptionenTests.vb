@@ -23,7 +23,7 @@ Public Class OptionenTests
         o.CB_News.Checked = False
         o.RTB_Backup.Text = "/tmp/Sicherung"
         o.RTB_Abgabe.Text = "Abgabe nur an Halter über 18."
-        Dim Schliesser As Timer = Meldungen_schliessen()
+        Dim Schliesser As Timer = Programmordner.Meldungen_schliessen()
         o.Btn_Speichern.PerformClick()
         Schliesser.Stop()
         Assert.True(o.IsDisposed)
@@ -40,26 +40,6 @@ Public Class OptionenTests
         n.Close()
     End Sub
 
-    ''' <summary>Closes each message box (and answers a file dialog with Datei) while it runs.</summary>
-    Private Shared Function Meldungen_schliessen(Optional ByVal Datei As String = Nothing) As Timer
-        Dim Schliesser As New Timer With {.Interval = 200}
-        AddHandler Schliesser.Tick, Sub()
-                                        For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
-                                            If Fenster.GetType().Name = "MessageBoxForm" Then Fenster.Close()
-                                            If Datei IsNot Nothing AndAlso TypeOf Fenster.AcceptButton Is Button AndAlso Fenster.GetType().Name <> "MessageBoxForm" Then
-                                                Alle(Fenster).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Datei
-                                                CType(Fenster.AcceptButton, Button).PerformClick()
-                                            End If
-                                        Next
-                                    End Sub
-        Schliesser.Start()
-        Return Schliesser
-    End Function
-
-    Private Shared Function Alle(ByVal Steuerelement As Control) As IEnumerable(Of Control)
-        Return Steuerelement.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Alle(c)))
-    End Function
-
     <Fact>
     Public Sub Eine_Datei_die_kein_Bild_ist_wird_als_Logo_nicht_uebernommen()
         Programmordner.Leeren()
@@ -68,7 +48,7 @@ Public Class OptionenTests
         Dim o As New WinApp.Optionen
         o.Show()
         Dim Vorher As String = o.Logo
-        Dim Schliesser As Timer = Meldungen_schliessen(Path.Combine(Programmordner.Ordner, "Notiz.txt"))
+        Dim Schliesser As Timer = Programmordner.Meldungen_schliessen(Path.Combine(Programmordner.Ordner, "Notiz.txt"))
         Programmordner.Aufrufen(o, "Btn_logo_Click", Nothing, EventArgs.Empty)
         Schliesser.Stop()
         Assert.Equal(Vorher, o.Logo)
@@ -79,7 +59,7 @@ Public Class OptionenTests
     Public Sub Demoversion_speichert_den_Autostart_als_aus()
         Programmordner.Leeren()
         WinApp.ModulS.Demo = 1
-        Dim Schliesser As Timer = Meldungen_schliessen()
+        Dim Schliesser As Timer = Programmordner.Meldungen_schliessen()
         Dim o As New WinApp.Optionen
         o.Show()
         o.RB_Deaktiv.Checked = True

@@ -105,6 +105,31 @@ Module Programmordner
         Return Math.Min(Drucke, Directory.GetFiles("/root/PDF").Length - Vorher)
     End Function
 
+    ''' <summary>
+    ''' While the returned timer runs, each message box is closed and each file dialog is answered
+    ''' as by hand: Datei typed as the file name, then the dialog's accept button.
+    ''' </summary>
+    Public Function Meldungen_schliessen(Optional ByVal Datei As String = Nothing) As Timer
+        Dim Schliesser As New Timer With {.Interval = 200}
+        AddHandler Schliesser.Tick, Sub()
+                                        For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
+                                            If Fenster.GetType().Name = "MessageBoxForm" Then
+                                                Fenster.Close()
+                                            ElseIf Datei IsNot Nothing AndAlso Fenster.GetType().Assembly IsNot GetType(WinApp.Main).Assembly AndAlso TypeOf Fenster.AcceptButton Is Button Then
+                                                Alle(Fenster).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Datei
+                                                CType(Fenster.AcceptButton, Button).PerformClick()
+                                            End If
+                                        Next
+                                    End Sub
+        Schliesser.Start()
+        Return Schliesser
+    End Function
+
+    ''' <summary>A control and all controls inside it.</summary>
+    Public Function Alle(ByVal Steuerelement As Control) As IEnumerable(Of Control)
+        Return Steuerelement.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Alle(c)))
+    End Function
+
     ''' <summary>Calls a form's private handler as its event would.</summary>
     Public Function Aufrufen(ByVal Ziel As Object, ByVal Name As String, ParamArray Argumente() As Object) As Object
         Return Ziel.GetType().GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Ziel, Argumente)

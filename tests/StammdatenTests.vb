@@ -81,13 +81,7 @@ Public Class StammdatenTests
     <Fact>
     Public Sub Zeichnung_und_Terrarium_mit_zu_kurzem_Namen_werden_nicht_angelegt_und_Loeschen_sperrt_Aendern()
         Dim f = Hauptfenster()
-        Dim Schliesser As New Timer With {.Interval = 200}
-        AddHandler Schliesser.Tick, Sub()
-                                        For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
-                                            If Fenster.GetType().Name = "MessageBoxForm" Then Fenster.Close()
-                                        Next
-                                    End Sub
-        Schliesser.Start()
+        Dim Schliesser As Timer = Programmordner.Meldungen_schliessen()
         Dim a As New WinApp.Zeichnung
         a.Show()
         Programmordner.Aufrufen(a, "Btn_New_Click", Nothing, EventArgs.Empty)

@@ -165,13 +165,7 @@ Public Class UebersichtenTests
         ' Saved from another working directory, the record is found again.
         f.TB1_Snake01.Text = "Erste Mahlzeit"
         Directory.SetCurrentDirectory(Path.GetTempPath())
-        Dim Schliesser As New Timer With {.Interval = 200}
-        AddHandler Schliesser.Tick, Sub()
-                                        For Each Fenster As Form In Application.OpenForms.OfType(Of Form)().ToList()
-                                            If Fenster.GetType().Name = "MessageBoxForm" Then Fenster.Close()
-                                        Next
-                                    End Sub
-        Schliesser.Start()
+        Dim Schliesser As Timer = Programmordner.Meldungen_schliessen()
         Programmordner.Aufrufen(f, "Btn_Speichern_Click", Nothing, EventArgs.Empty)
         Schliesser.Stop()
         Directory.SetCurrentDirectory(Programmordner.Ordner)
