@@ -49,7 +49,8 @@ Public Class InfoTests
                 Dim Ende As Date = Date.Now.AddSeconds(10)
                 While f.BGW_Update.IsBusy AndAlso (U Is Nothing OrElse Not U.Visible OrElse U.RTB_News.Text = "") AndAlso Date.Now < Ende
                     Application.DoEvents()
-                    U = Application.OpenForms.OfType(Of WinApp.Update)().FirstOrDefault()
+                    ' The worker thread may add its form while the list is read; the next round reads again.
+                    Try : U = Application.OpenForms.OfType(Of WinApp.Update)().FirstOrDefault() : Catch ex As InvalidOperationException : End Try
                 End While
                 Assert.True(Antwort.Wait(1000))
                 If Version.StartsWith("1.2.6") Then
