@@ -166,6 +166,14 @@ Public Class StammdatenTests
         b.Close()
         Assert.Equal({"TERRA Terrarium Nr.2", "BILD ", "MD000_0 03.02.2024", "MB000_0 Reinigung", "FREI1 ", "FREI2 ", "FREI3 "}, File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Terra", "Terrarium Nr.2")))
         Assert.Equal("BILD ", File.ReadAllLines(Path.Combine(Programmordner.Ordner, "Terra", "Rack"))(1))
+        Dim Schliesser As Timer = Programmordner.Meldungen_schliessen()
+        Dim c As New WinApp.Terra
+        c.Show()
+        c.TB_Zeich.Text = "Regal 1/2"
+        Programmordner.Aufrufen(c, "Btn_ZUeber_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(1, c.SaveSchalter)
+        c.Close()
+        Schliesser.Stop()
         File.WriteAllText(Path.Combine(Programmordner.Ordner, "Terra", "Terrarium Nr.1.tgx"), "DATUM 01.01.2024" & vbCrLf & "B0001 " & Bild & vbCrLf & "S0001 Vorne" & vbCrLf & "T0001 Juni" & vbCrLf & "P0001 " & Bild & vbCrLf, Text.Encoding.Default)
         WinApp.ModulS.SnakeG = "Terrarium Nr.1"
         Dim g As New WinApp.TerraGal

@@ -398,6 +398,10 @@ Public Class Terra
 
                 End If
             End If
+        Catch ex As Exception When Not TypeOf ex Is NullReferenceException
+            ' The detail file could not be written, so the changes stay marked as unsaved.
+            MsgBox("Die Daten von " & LV_Zeich.FocusedItem.SubItems(0).Text & " konnten nicht gespeichert werden." & vbNewLine & ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
         Catch
         End Try
         ' The save marks that no changes are pending, so the exit prompt is skipped.
