@@ -15,7 +15,6 @@ Partial Public Class Main
                     ' existing. Closing the writer also closes the stream.
                     objDateiMacher = New IO.StreamWriter(SFD_New.FileName.ToString)
                     NPfad = SFD_New.InitialDirectory & "\"
-                    Dim L1 As Integer = NPfad.Length()
                     ' NDatei is the file name without its folder. For "C:\A\x.csx" this gives
                     ' "x.csx", also when the file was saved outside AppPath.
                     NDatei = Path.GetFileName(SFD_New.FileName.ToString())
